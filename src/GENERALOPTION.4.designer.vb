@@ -1,0 +1,4 @@
+Partial Class GENERALOPTION
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

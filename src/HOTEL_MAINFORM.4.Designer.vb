@@ -1,0 +1,4 @@
+Partial Class HOTEL_MAINFORM
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+End Class

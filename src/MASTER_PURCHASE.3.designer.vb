@@ -1,0 +1,70 @@
+Partial Class MASTER_PURCHASE
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Private WithEvents LPoint1 As DevExpress.XtraEditors.LabelControl
+    Private WithEvents TMessage As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents P1 As DevExpress.XtraEditors.PanelControl
+    Private WithEvents LAccount As DevExpress.XtraEditors.LabelControl
+    Private WithEvents Label2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LStatus As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BTNSearch As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BTN_Refresh As DevExpress.XtraEditors.LabelControl
+    Public WithEvents BTNCancel As DevExpress.XtraEditors.LabelControl
+    Private WithEvents BTNPrint As DevExpress.XtraEditors.LabelControl
+    Public WithEvents BTNReprint As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BTNDELETE As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BTNSave As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BTNNew As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents P2 As DevExpress.XtraEditors.PanelControl
+    Public WithEvents TInvoice As DevExpress.XtraEditors.LabelControl
+    Public WithEvents Label10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Panel22 As DevExpress.XtraEditors.PanelControl
+    Private WithEvents LBalance As DevExpress.XtraEditors.LabelControl
+    Private WithEvents Label14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Private WithEvents LAcccountinformation As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents HPnl As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PP7 As DevExpress.XtraEditors.PanelControl
+    Private WithEvents LInvoicevalue As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Panel34 As DevExpress.XtraEditors.PanelControl
+    Private WithEvents LQuantity As DevExpress.XtraEditors.LabelControl
+    Private WithEvents Label26 As DevExpress.XtraEditors.LabelControl
+    Private WithEvents LTaxable As DevExpress.XtraEditors.LabelControl
+    Private WithEvents Label8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PP2 As DevExpress.XtraEditors.PanelControl
+    Private WithEvents LNetamount As DevExpress.XtraEditors.LabelControl
+    Private WithEvents Label46 As DevExpress.XtraEditors.LabelControl
+    Private WithEvents LTax As DevExpress.XtraEditors.LabelControl
+    Private WithEvents Label38 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PP3 As DevExpress.XtraEditors.PanelControl
+    Private WithEvents LDiesal As DevExpress.XtraEditors.LabelControl
+    Private WithEvents Label9 As DevExpress.XtraEditors.LabelControl
+    Private WithEvents LPetrol As DevExpress.XtraEditors.LabelControl
+    Private WithEvents LMrpValue As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents P8 As DevExpress.XtraEditors.PanelControl
+    Private WithEvents TDate As DevExpress.XtraEditors.LabelControl
+    Private WithEvents Label81 As DevExpress.XtraEditors.LabelControl
+    Public WithEvents Label45 As DevExpress.XtraEditors.LabelControl
+
+    Friend WithEvents PBillNo As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents TVNo As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GridAdjustToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Product As CyneRen.NoEnterColumn
+    Friend WithEvents Quantity As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Purchaserate As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Inclrate As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MRPRate As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Gross As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TAX As CyneRen.NoEnterColumn
+    Friend WithEvents TAXAmount As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NetAmount As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BALANCE As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Salesman As CyneRen.NoEnterColumn
+    Friend WithEvents PAccount As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents TAccount As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Lable As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PVehicle As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents TTowardsvno As DevExpress.XtraEditors.TextEdit
+
+End Class

@@ -1,0 +1,64 @@
+Partial Class MASTER_REPORT2
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Rep_GridUpdate As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Rep_GridAdjust As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BW1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents CenterPanel As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents BarAndDockingController1 As DevExpress.XtraBars.BarAndDockingController
+    Friend WithEvents Bar1 As DevExpress.XtraBars.Bar
+    Friend WithEvents BTN_Option As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BTN_Update As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents BTNRefresh As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BTN_Print As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarSubItem1 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BTN_ExpPDF As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BTN_ExpExcel As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BTN_ExpToText As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents LStatus As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents Reportname As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents Bar3 As DevExpress.XtraBars.Bar
+    Friend WithEvents Btn_ExpExcelX As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Reportbutton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarListItem1 As DevExpress.XtraBars.BarListItem
+    Friend WithEvents Report_Dialog As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PQuick As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents TQuick As System.Windows.Forms.ComboBox
+    Friend WithEvents LQuick As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DGV As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents Panel2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents BTN_Username As System.Windows.Forms.Button
+    Friend WithEvents Username As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Panel1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents BTN_Company As System.Windows.Forms.Button
+    Friend WithEvents companyname As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Ptextname9 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents BTN_textname9 As System.Windows.Forms.Button
+    Friend WithEvents Ttextname9 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Ltextname9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Ptextname8 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents BTN_textname8 As System.Windows.Forms.Button
+    Friend WithEvents Ttextname8 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Ltextname8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Ptextname7 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents BTN_textname7 As System.Windows.Forms.Button
+    Friend WithEvents Ttextname7 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Ltextname7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Ptextname6 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents BTN_textname6 As System.Windows.Forms.Button
+    Friend WithEvents Ttextname6 As DevExpress.XtraEditors.TextEdit
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class SUPER_MAINFORM
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+End Class

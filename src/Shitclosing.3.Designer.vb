@@ -1,0 +1,75 @@
+Partial Class Shitclosing
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents StartTime As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Pumpname As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Opening As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Closing As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Testing As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Balance As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SalesRate As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Sales As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Status As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents BackstageViewClientControl5 As DevExpress.XtraBars.Ribbon.BackstageViewClientControl
+    Friend WithEvents ADgv As CyneRen.MyDataGridView
+    Friend WithEvents PanelControl5 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents BTNAttendance As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ATTENDANCE_TAB As DevExpress.XtraBars.Ribbon.BackstageViewTabItem
+    Friend WithEvents CDgv As CyneRen.MyDataGridView
+    Friend WithEvents BTNLoadRegiste As DevExpress.XtraEditors.SimpleButton
+
+    Friend WithEvents Csno As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Cstarttime As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents cpumpname As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents cOpening As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents cClosing As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CTest As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CBalance As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CRate As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CSales As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Cstatus As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents BTNShiftopen As DevExpress.XtraBars.Ribbon.BackstageViewButtonItem
+    Friend WithEvents BTNSHIFTCLOSE As DevExpress.XtraBars.Ribbon.BackstageViewButtonItem
+    Friend WithEvents LShift As DevExpress.XtraBars.Ribbon.BackstageViewButtonItem
+    Friend WithEvents LManager As DevExpress.XtraBars.Ribbon.BackstageViewButtonItem
+    Friend WithEvents BackstageViewItemSeparator2 As DevExpress.XtraBars.Ribbon.BackstageViewItemSeparator
+    Friend WithEvents CPDGV As CyneRen.MyDataGridView
+    Friend WithEvents CPDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents tdate As DevExpress.XtraBars.Ribbon.BackstageViewButtonItem
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LRDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CPStatus As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents CPsno As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CPStarttime As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CPSalesman As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CPProfession As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CPClosetime As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CPSales As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CPCash As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CPCard As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CPCredit As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CPUPI As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CPExpense As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CPVar As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CPSClose As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CPReceipt As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BackstageViewClientControl6 As DevExpress.XtraBars.Ribbon.BackstageViewClientControl
+    Friend WithEvents BackstageViewTabItem1 As DevExpress.XtraBars.Ribbon.BackstageViewTabItem
+    Friend WithEvents REPS_Panel As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents cms_nosil As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Removenosil As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cms_attendancce As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents btnREMOVESTAFF As System.Windows.Forms.ToolStripMenuItem
+
+    Friend WithEvents AStatus As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents ASNo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AStarttime As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ASalesman As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AProfession As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class
