@@ -2,8 +2,17 @@ Imports DevExpress.XtraBars
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraTabbedMdi
 
-Partial Public Class SCHOOL_MAINFORM
+Partial Public Class MAINFORM
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    'Settings cache: General_Settings Description -> Value1..Value4
+    Public GENERAL_OPTIONS_1 As New Hashtable, GENERAL_OPTIONS_2 As New Hashtable, GENERAL_OPTIONS_3 As New Hashtable, GENERAL_OPTIONS_4 As New Hashtable
+    Public Shift_ID As Integer
+    Public SalesFNO As String, Current_Grid_Form As String
+    Public Address As String, City As String, Powername As String = "POWER"
+    Public PrinterArrayList As New ArrayList
+    Public PreviewTABOBject As PrintPreviewDialog
+    Public Preview_TAB_BILLLID As String
 
     Private Sub ribbonControl_Click(sender As Object, e As EventArgs) Handles ribbonControl.Click
 

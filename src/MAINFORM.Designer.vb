@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class SCHOOL_MAINFORM
+Partial Class MAINFORM
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
     'Required by the Windows Form Designer

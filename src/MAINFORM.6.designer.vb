@@ -1,4 +1,4 @@
-Partial Class SCHOOL_MAINFORM
+Partial Class MAINFORM
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
 End Class

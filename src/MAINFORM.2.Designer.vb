@@ -1,4 +1,4 @@
-Partial Class SCHOOL_MAINFORM
+Partial Class MAINFORM
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
     'NOTE: The following procedure is required by the Windows Form Designer
@@ -19,7 +19,7 @@ Partial Class SCHOOL_MAINFORM
         Dim spreadsheetCommandGalleryItem9 As DevExpress.XtraSpreadsheet.UI.SpreadsheetCommandGalleryItem = New DevExpress.XtraSpreadsheet.UI.SpreadsheetCommandGalleryItem()
         Dim spreadsheetCommandGalleryItem10 As DevExpress.XtraSpreadsheet.UI.SpreadsheetCommandGalleryItem = New DevExpress.XtraSpreadsheet.UI.SpreadsheetCommandGalleryItem()
         Dim spreadsheetCommandGalleryItem11 As DevExpress.XtraSpreadsheet.UI.SpreadsheetCommandGalleryItem = New DevExpress.XtraSpreadsheet.UI.SpreadsheetCommandGalleryItem()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(SCHOOL_MAINFORM))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MAINFORM))
         Me.ribbonControl = New DevExpress.XtraBars.Ribbon.RibbonControl()
         Me.RPG_SCHOOL_CERTIFICATE = New DevExpress.XtraBars.Ribbon.ApplicationMenu(Me.components)
         Me.Menu_Login = New DevExpress.XtraBars.BarButtonItem()
@@ -2804,7 +2804,7 @@ Partial Class SCHOOL_MAINFORM
         Me.RPG_SKIN.Name = "RPG_SKIN"
         Me.RPG_SKIN.Text = "SKINS"
         '
-        'SCHOOL_MAINFORM
+        'MAINFORM
         '
         Me.AllowFormGlass = DevExpress.Utils.DefaultBoolean.[False]
         Me.Appearance.Image = My.Resources.Resources.TELVIRIXLogo
@@ -2817,7 +2817,7 @@ Partial Class SCHOOL_MAINFORM
         Me.Controls.Add(Me.ribbonControl)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.IsMdiContainer = True
-        Me.Name = "SCHOOL_MAINFORM"
+        Me.Name = "MAINFORM"
         Me.Ribbon = Me.ribbonControl
         Me.StatusBar = Me.ribbonStatusBar
         Me.Text = "TELVIRIX Tech Software"
