@@ -70,6 +70,51 @@ Partial Public Class MAINFORM
 
     End Sub
 
+    ''' <summary>Fills the status bar and the settings cache from the database, and opens the screen named on the command line.</summary>
+    Private Sub MAINFORM_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim Company As DataTable = General_Class.Get_Datatable("Select Name,Address,City From Master_Company Where ID=1")
+        If Company.Rows.Count > 0 Then
+            CompanyName.Caption = Company.Rows(0)("Name").ToString : CompanyName.Tag = 1
+            Address = Company.Rows(0)("Address").ToString : City = Company.Rows(0)("City").ToString
+        End If
+        Dim User As DataTable = General_Class.Get_Datatable("Select ID,Name,UserType From Master_User Order By ID")
+        If User.Rows.Count > 0 Then
+            Username.Caption = User.Rows(0)("Name").ToString : Username.Tag = User.Rows(0)("ID")
+            Usertype.Caption = User.Rows(0)("UserType").ToString
+        End If
+        Systemname.Caption = Environment.MachineName
+        Try
+            Using Con = General_Class.Get_Connection()
+                SERVERNAME.Caption = Con.DataSource : Databasename.Caption = Con.Database
+            End Using
+        Catch ex As Exception
+            SERVERNAME.Caption = ex.Message
+        End Try
+        For Each R As DataRow In General_Class.Get_Datatable("Select Description,Value1,Value2,Value3,Value4 From General_Settings").Rows
+            GENERAL_OPTIONS_1(R(0).ToString) = R(1) : GENERAL_OPTIONS_2(R(0).ToString) = R(2)
+            GENERAL_OPTIONS_3(R(0).ToString) = R(3) : GENERAL_OPTIONS_4(R(0).ToString) = R(4)
+        Next
+        Shift_ID = General_Class.SingleInteger("Select ID From Shift_Register Where Status='OPEN'", False)
+        For Each P As String In Printing.PrinterSettings.InstalledPrinters
+            PrinterArrayList.Add(P)
+        Next
+        'The bunk's commands stand in a group that no ribbon page holds: show it on the first page
+        RBN_BACKUP.Groups.Insert(0, CellsRibbonPageGroup3)
+        Dim Args = My.Application.CommandLineArgs
+        If Args.Count > 0 AndAlso GetType(MAINFORM).Assembly.GetType("CyneRen." & Args(0), False, True) IsNot Nothing Then Open_Screen(Args(0), Args.Skip(1).ToArray())
+    End Sub
+
+    ''' <summary>Opens a screen (its default instance) by form name inside the main window, set up as the screen expects from its opener.</summary>
+    Public Function Open_Screen(ByVal FormName As String, ByVal ParamArray Args() As String) As Form
+        Dim Frm As Form = CallByName(My.Forms, FormName, CallType.Get)
+        Frm.TopLevel = False
+        Frm.Dock = DockStyle.Fill
+        MainPanel.Controls.Add(Frm)
+        Frm.Show()
+        Frm.BringToFront()
+        Return Frm
+    End Function
+
     Private Sub MainPanel_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles MainPanel.Paint
 
     End Sub

@@ -104,7 +104,15 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
-            _tabs.TabPages.Clear()
+        End Sub
+
+        'Built when first shown, so that pages and groups added while the form loads show too.
+        Protected Overrides Sub OnVisibleChanged(e As EventArgs)
+            MyBase.OnVisibleChanged(e)
+            If Visible AndAlso _tabs.TabPages.Count = 0 Then BuildPages()
+        End Sub
+
+        Private Sub BuildPages()
             For Each page In Pages.Where(Function(p) p.Visible)
                 Dim tab As New TabPage(page.Text) With {.Tag = page}
                 Dim row As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .WrapContents = False, .AutoScroll = True}
