@@ -112,12 +112,12 @@ Partial Public Class CUI_Voucher
                             If General_Class.Get_Duplicate_Table_Row("cui_field_settings", AL, VL, " Where Line_ID='" & LdT.Rows(LL).Item(0) & "'", "", "") Then
 
                             Else
-                                General_Class.Cmd_Execute("Delete From cui_Page_Settings Where ID='" & _PBillID & "'")
-                                General_Class.Cmd_Execute("Delete From cui_Line_Settings Where ID='" & LdT.Rows(LL).Item(0) & "'")
+                                General_Class.Cmd_Execute("Delete From cui_Page_Settings Where ID='" & Temp_Tableid & "'")
+                                General_Class.Cmd_Execute("Delete From cui_Line_Settings Where ID='" & Temp_LineID & "'")
 
                             End If
                         Else
-                            General_Class.Cmd_Execute("Delete From cui_Page_Settings Where ID='" & _PBillID & "'")
+                            General_Class.Cmd_Execute("Delete From cui_Page_Settings Where ID='" & Temp_Tableid & "'")
 
                         End If
 
@@ -136,8 +136,8 @@ Partial Public Class CUI_Voucher
             PropertyGrid1.SelectedObject = Nothing
             MsgBox("Refresh Successfully")
         ElseIf Field = "UnSetExceptthis" Then
-            General_Class.Cmd_Execute("UPDATE GUI_Page_Settings SET SetDefault =1 WHERE ID='" & _PBillID & "'")
-            General_Class.Cmd_Execute("UPDATE GUI_Page_Settings SET SetDefault =0 WHERE ID<>'" & _PBillID & "'")
+            General_Class.Cmd_Execute("UPDATE CUI_Page_Settings SET SetDefault =1 WHERE ID='" & _PBillID & "'")
+            General_Class.Cmd_Execute("UPDATE CUI_Page_Settings SET SetDefault =0 WHERE ID<>'" & _PBillID & "'")
         ElseIf Field = "Refresh" Then
             Dim LlineHead As New ArrayList
             LlineHead.Add("HEADER")
@@ -211,7 +211,7 @@ Partial Public Class CUI_Voucher
 
 
                     Else
-                        General_Class.Cmd_Execute("Delete From CUI_Line_Settings Where ID='" & lfaldt.Rows(i).Item(0) & "'")
+                        General_Class.Cmd_Execute("Delete From CUI_Line_Settings Where ID='" & Llinemax & "'")
                     End If
                 Next
 
@@ -350,13 +350,13 @@ Partial Public Class CUI_Voucher
         ElseIf Field = "Zoomin" Then
             _PZoom = _PZoom + 0.5
             If _PZoom <= 0 Then _PZoom = 1
-            PRINTTEXT.Font = New Drawing.Font(PRINTTEXT.Font.Name.ToString, _PZoom, FontStyle.Regular)
+            PRINTTEXT.Font = New Drawing.Font(PRINTTEXT.Font.Name.ToString, CSng(_PZoom), FontStyle.Regular)
             Call UPDatePage(_PBillID)
 
         ElseIf Field = "Zoomout" Then
             _PZoom = _PZoom - 0.5
             If _PZoom <= 0 Then _PZoom = 1
-            PRINTTEXT.Font = New Drawing.Font(PRINTTEXT.Font.Name.ToString, _PZoom, FontStyle.Regular)
+            PRINTTEXT.Font = New Drawing.Font(PRINTTEXT.Font.Name.ToString, CSng(_PZoom), FontStyle.Regular)
             Call UPDatePage(_PBillID)
         ElseIf Field = "LMoveup" Then
             Dim linenameminus1 As String

@@ -4,7 +4,7 @@ Imports System.Data.OleDb
 Partial Public Class CUI_Voucher
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub PREVIEW_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub PREVIEW_Click(sender As System.Object, e As System.EventArgs) Handles PRINTING.Click, PreviewOnTab.Click, Preview.Click
         PRINT(TVNo.Text, _PBillID, sender.Name, "DEFAULT")
     End Sub
 
@@ -297,6 +297,7 @@ Partial Public Class CUI_Voucher
     End Function
     Public Function NumToWord(ByVal Text As String) As String
         Dim Val As String = ""
+        If MoneyList.Count = 0 Then LoadMoneyList()
         If IsNumeric(Text) Then
             For i As Integer = 0 To Text.Length - 1
                 Dim CH As String = Text.Chars(i).ToString

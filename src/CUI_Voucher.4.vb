@@ -159,11 +159,11 @@ Partial Public Class CUI_Voucher
                             If Numbertoword Then
                                 PFieldContent = NumToWord(PFieldContent)
                             End If
-                            PrintPage = General_Class.AssignLine(PrintPage, Pr_LeftM, PFieldContent, LeftCount, FieldHeight, Horizantal)
+                            PrintPage = General_Class.AssignLine(PrintPage, Pr_LeftM, PFieldContent, LeftCount, FieldWidth, Horizantal)
                         End If
                         ' LeftCount advances even for fields that are hidden on this page. Later
                         ' fields therefore keep the same column on every page.
-                        LeftCount = LeftCount + FieldHeight
+                        LeftCount = LeftCount + FieldWidth
                     Next
                 End If
             End If
@@ -229,9 +229,9 @@ Partial Public Class CUI_Voucher
                         Else
                             PFieldContent = ""
                         End If
-                        Currow = General_Class.AssignLine(Currow, Pr_LeftM, PFieldContent, LeftCount, FieldHeight, Horizantal)
+                        Currow = General_Class.AssignLine(Currow, Pr_LeftM, PFieldContent, LeftCount, FieldWidth, Horizantal)
                     End If
-                    LeftCount = LeftCount + FieldHeight
+                    LeftCount = LeftCount + FieldWidth
                 Next
                 PreBody_Rows = PreBody_Rows & Currow & vbCrLf
                 Page_Height = Page_Height + LineHeight
@@ -332,9 +332,9 @@ Partial Public Class CUI_Voucher
                             If Numbertoword Then
                                 PFieldContent = NumToWord(PFieldContent)
                             End If
-                            PrintPage = General_Class.AssignLine(PrintPage, Pr_LeftM, PFieldContent, LeftCount, FieldHeight, Horizantal)
+                            PrintPage = General_Class.AssignLine(PrintPage, Pr_LeftM, PFieldContent, LeftCount, FieldWidth, Horizantal)
                         End If
-                        LeftCount = LeftCount + FieldHeight
+                        LeftCount = LeftCount + FieldWidth
                     Next
                 End If
             End If

@@ -356,7 +356,7 @@ Public Class GuI_Field_Propery      ' Property Class
             Return GUI_Voucher._FWordWrap
         End Get
         Set(ByVal value As Boolean)
-            GUI_Voucher._FCommaStyle = value
+            GUI_Voucher._FWordWrap = value
         End Set
     End Property
 

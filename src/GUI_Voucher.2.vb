@@ -429,6 +429,7 @@ Partial Public Class GUI_Voucher
         _PTableList = ""
         _PBaseTable = ""
         _PBaseField = ""
+        _PCondition = ""
     End Sub
 
     Public Sub ClearLine()

@@ -151,11 +151,11 @@ Partial Public Class GUI_Voucher
 
                             If Get_Duplicate_Table_Row("gui_field_settings", Source, Distination, " Where Line_ID='" & DT.Rows(i).Item(0) & "'", FindWhat, IReplcewith) = True Then
                             Else
-                                Cmd_Execute("Delete From Gui_Page_Settings Where ID='" & _PBillID & "'")
-                                Cmd_Execute("Delete From Gui_Line_Settings Where ID='" & DT.Rows(i).Item(0) & "'")
+                                Cmd_Execute("Delete From Gui_Page_Settings Where ID='" & HNewBillID & "'")
+                                Cmd_Execute("Delete From Gui_Line_Settings Where ID='" & LNewBillID & "'")
                             End If
                         Else
-                            Cmd_Execute("Delete From Gui_Page_Settings Where ID='" & _PBillID & "'")
+                            Cmd_Execute("Delete From Gui_Page_Settings Where ID='" & HNewBillID & "'")
                         End If
                     Next
                     MsgBox("Duplicate Successfull")
@@ -235,7 +235,7 @@ Partial Public Class GUI_Voucher
                     If Get_Duplicate_Table_Row("Gui_Field_settings", Source, Distination, " Where ID='" & DT.Rows(i).Item(0) & "'", "", "") Then
 
                     Else
-                        Cmd_Execute("Delete From Gui_Line_Settings Where ID='" & DT.Rows(i).Item(0) & "'")
+                        Cmd_Execute("Delete From Gui_Line_Settings Where ID='" & HNewBillID & "'")
                     End If
                 Next
 

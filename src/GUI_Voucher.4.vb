@@ -28,6 +28,7 @@ Partial Public Class GUI_Voucher
             PRINTTYPE = sender.Name
         End If
         PRINT(T_VNo, CInt(_PBillID), PRINTTYPE)
+        If PRINTTYPE = "PreviewOnTab" Then Show_PreviewTab()
     End Sub
 
 
@@ -77,9 +78,11 @@ Partial Public Class GUI_Voucher
                 P_PrinterName = Printers
             End If
 
-            ' Page numbering and the page selector restart at page 1 on every call.
+            ' Page numbering and the page selector restart at page 1 on every call, and a bill
+            ' without body rows has no page count of its own.
             P_Rows = 0
             P_CPages = 1
+            P_Pages = 0
             TSPage.Items.Clear()
             TSPage.Items.Add(P_CPages)
 

@@ -813,9 +813,8 @@ TT:
                                     Detail = Detail.Replace(N_Suffix, "")
                                 End If
                                 Detail = NumberToWord(Detail, DT1.Rows(K).Item("Prefix"))
-                                ' Unlike the header, the prefix is put back here without
-                                ' removing "TAMIL".
-                                Detail = N_Prefix & Detail & N_Suffix
+                                ' As in the header, the prefix is put back without "TAMIL".
+                                Detail = N_Prefix.Replace("TAMIL", "") & Detail & N_Suffix
                             End If
                             e.Graphics.DrawString(Detail, BF1, BR, New Rectangle(L3, L4, N_Width1, N_Height1), Stringformat(DT1.Rows(K).Item("Horizantal"), DT1.Rows(K).Item("Vertical"), DT1.Rows(K).Item("Direction")))
                         End If

@@ -14,7 +14,7 @@ Partial Public Class GUI_Voucher
         Dim Rupees, Paise As Integer
         Dim Word As String = ""
         Try
-            Rupees = Val(Number)
+            Rupees = Fix(Val(Number))
             ' Strips the whole part and its dot, so "12.05" leaves "05" and Paise 5.
             Paise = Val(Number.Replace(CInt(Number) & ".", ""))
             RupeesWord = General_Class.NumToWord(Rupees, Type)

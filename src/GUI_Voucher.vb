@@ -11,19 +11,8 @@ Imports DevExpress.XtraGrid.Views.Grid
 Partial Public Class GUI_Voucher
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public _PTableList As String, _PBackColor, _PBorderColor As Color, _PBackImage As Image, _PBackType As String, _PPaperType As String,
-        _PPrinterName As String, _PBillName As String, _PBillFor As String, _PBaseTable As String, _PBaseField As String, _PPaperSize As Size,
-        _PPaperRows As String, _PPaperName As String, _PBorderWidth As Integer, _PBorder As Boolean, _PBorderStyle As String,
-        _PSetDefault As Boolean, _PMargin As Padding, _PBillID As String, _PShape As String, _PZoom As String, _PCondition As String, _PShapeAxis As System.Windows.Forms.Padding,
-        _FShape As String, _fShapeAxis As System.Windows.Forms.Padding, _FFieldID As String, _FBackColor As Color, _FSize As Size, _FVisible As Boolean, _FFieldName As String,
-        _FDirection As String, _FHorizantal As String, _FVertical As String, _FFontName As Font, _FFontColor As Color, _FBackImage As Image, _FBackType As String,
-        _FBorder As Boolean, _FBorderColor As Color, _FBorderStyle As String, _FBorderWidth As Integer, _FDecimalPlace As Integer, _FFieldType As String, _FDateFormat As String,
-        _FDataType As String, _FNumberToWord As Boolean, _FPrefix As String, _FSuffix As String, _FFindI As String, _FFindII As String, _FReplaceI As String, _FReplaceII As String,
-        _FRemoveChar As String, _FFormula As Boolean, _FFormulaType As String, _FFormulaExpression As String, _FWordWrap As Boolean, _FSort As String, _FFunctions As String,
-        _FPageTotal As Boolean, _FOnPage As String, _FBaseTable As String, _FBaseField As String, _FTable1 As String, _FField1 As String, _FShow1 As String, _FTable2 As String, _FField2 As String,
-        _FShow2 As String, _FTable3 As String, _FField3 As String, _FShow3 As String, _FTable4 As String, _FField4 As String, _FShow4 As String, _FCondition As String, _LShape As String, _lShapeAxis As System.Windows.Forms.Padding,
-        _HTotalLines As String, _HTotalHeight As String, _LBackColor As Color, _LSize As Size, _LLineHead As String, _LVisible As Boolean, _LLineName As String, _LOnPage As String, _LTFWidth As String,
-        _LBackImage As Image, _LBackType As String, _LBorder As Boolean, _LBorderWidth As Integer, _LBorderColor As Color, _LBorderStyle As String, _LLineID As String, _LCondition As String
+    ' The other page, line and field members are declared in GUI_Voucher.2.vb and GUI_VoucherPrint_Designer.vb.
+    Public _PTableList As String
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadTree1()

@@ -55,7 +55,7 @@ Public Class frmSET_CUI_BILL
             UnSET_All_Bill.Text = "UnSET_(" & UnSET_All_Bill.Tag & ")_All_Default_Bill"
             Dim VnoQuery As String = SingleString("select Defaultqueryvno from CUI_Page_Settings Where ID=" & Val(e.Element.Tag))
             Printername.Text = SingleString("Select PrinterName from CUI_Page_Settings Where ID='" & Val(e.Element.Tag) & "'")
-            ' Any other printer name leaves Printertext showing its previous value.
+            ' Any other printer name is the printer itself.
             If Printername.Text = "Printer1" Then
                 Printertext.Text = My.Settings.PRINTER1
             ElseIf Printername.Text = "Printer2" Then
@@ -66,6 +66,8 @@ Public Class frmSET_CUI_BILL
                 Printertext.Text = My.Settings.PRINTER4
             ElseIf Printername.Text = "Printer5" Then
                 Printertext.Text = My.Settings.PRINTER5
+            Else
+                Printertext.Text = Printername.Text
             End If
             Dim Vno As String = SingleString(VnoQuery)
             ' With no bill number from the layout's default query, the user is asked for one.
