@@ -499,7 +499,7 @@ Friend Class TSql
         Dim x = Function(k As Integer) Xf(a(k))
         Dim all = Function() String.Join(", ", a.Select(Function(p) Xf(p)))
         Select Case name
-            Case "ISNULL" : Return "COALESCE(" & all() & ")"
+            Case "ISNULL" : Return "dbo.tsql_isnull(" & all() & ")"
             Case "CONVERT", "TRY_CONVERT"
                 If a.Count < 2 Then Return Nothing
                 Return ConvertTo(a(0), x(1), If(a.Count > 2, x(2), Nothing))

@@ -19,6 +19,11 @@ CREATE OR REPLACE FUNCTION dbo.tsql_booleq(integer, boolean) RETURNS boolean LAN
 CREATE OR REPLACE FUNCTION dbo.tsql_boolne(boolean, integer) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT $1 <> ($2 <> 0)';
 CREATE OR REPLACE FUNCTION dbo.tsql_boolne(integer, boolean) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT ($1 <> 0) <> $2';
 
+-- ISNULL: the second value takes the first's type, as in T-SQL (a bit with 0 or 1 too).
+CREATE OR REPLACE FUNCTION dbo.tsql_isnull(anycompatible, anycompatible) RETURNS anycompatible LANGUAGE sql IMMUTABLE AS 'SELECT COALESCE($1, $2)';
+CREATE OR REPLACE FUNCTION dbo.tsql_isnull(boolean, integer) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT COALESCE($1, $2 <> 0)';
+CREATE OR REPLACE FUNCTION dbo.tsql_isnull(text, text) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT COALESCE($1, $2)';
+
 -- '+' joins strings; a date plus a number adds days.
 CREATE OR REPLACE FUNCTION dbo.tsql_concat(text, text) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT $1 || $2';
 CREATE OR REPLACE FUNCTION dbo.tsql_adddays(timestamp, integer) RETURNS timestamp LANGUAGE sql IMMUTABLE AS 'SELECT $1 + make_interval(days => $2)';
