@@ -47,6 +47,28 @@ Namespace DevExpress.XtraBars.Ribbon
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection
     End Class
 
+    Public Enum ReduceOperationBehavior
+        [Single]
+        UntilAvailable
+    End Enum
+
+    Public Enum ReduceOperationType
+        LargeButtons
+        SmallButtonsWithText
+        ButtonGroups
+        Gallery
+        CollapseGroup
+    End Enum
+
+    ''' <summary>How a page shrinks when narrow; the stand-in keeps it only.</summary>
+    Public Class ReduceOperation
+        Public Property Behavior As ReduceOperationBehavior
+        Public Property Group As RibbonPageGroup
+        Public Property ItemLinkIndex As Integer
+        Public Property ItemLinksCount As Integer
+        Public Property Operation As ReduceOperationType
+    End Class
+
     Public Class RibbonPageGroupCollection
         Inherits List(Of RibbonPageGroup)
     End Class
@@ -57,6 +79,7 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property Text As String = ""
         Public Property Visible As Boolean = True
         Public ReadOnly Property Groups As New RibbonPageGroupCollection
+        Public ReadOnly Property ReduceOperations As New List(Of ReduceOperation)
     End Class
 
     Public Class RibbonPageCollection
@@ -92,6 +115,9 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property RibbonStyle As RibbonControlStyle
         Public Property StatusBar As RibbonStatusBar
         Public Property ToolbarLocation As RibbonQuickAccessToolbarLocation
+        Public Property Images As Object
+        Public Property LargeImages As Object
+        Public ReadOnly Property MiniToolbars As New List(Of RibbonMiniToolbar)
 
         ''' <summary>The tab control that shows the pages.</summary>
         Public ReadOnly Property PageTabs As TabControl
@@ -118,9 +144,10 @@ Namespace DevExpress.XtraBars.Ribbon
                 Dim row As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .WrapContents = False, .AutoScroll = True}
                 For Each group In page.Groups.Where(Function(g) g.Visible)
                     Dim box As New GroupBox With {.Text = group.Text, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink}
-                    Dim buttons As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .FlowDirection = FlowDirection.TopDown, .AutoSize = True, .MaximumSize = New Size(0, 80)}
-                    For Each link In group.ItemLinks
-                        buttons.Controls.Add(ItemButton(link.Item))
+                    'Three items a column, as many columns as the group needs
+                    Dim buttons As New TableLayoutPanel With {.Dock = DockStyle.Fill, .AutoSize = True, .RowCount = 3, .ColumnCount = Math.Max(1, (group.ItemLinks.Count + 2) \ 3)}
+                    For i = 0 To group.ItemLinks.Count - 1
+                        buttons.Controls.Add(BarItemControls.Create(group.ItemLinks(i), Nothing), i \ 3, i Mod 3)
                     Next
                     box.Controls.Add(buttons)
                     row.Controls.Add(box)
@@ -129,19 +156,6 @@ Namespace DevExpress.XtraBars.Ribbon
                 _tabs.TabPages.Add(tab)
             Next
         End Sub
-
-        Private Shared Function ItemButton(item As BarItem) As Control
-            Dim button As New Button With {.Text = item.Caption, .AutoSize = True, .Name = item.Name, .Tag = item,
-                .FlatStyle = FlatStyle.Flat, .Visible = item.Visibility <> BarItemVisibility.Never, .Enabled = item.Enabled}
-            button.FlatAppearance.BorderSize = 0
-            AddHandler button.Click, Sub() item.PerformClick()
-            AddHandler item.Changed, Sub()
-                                         button.Text = item.Caption
-                                         button.Visible = item.Visibility <> BarItemVisibility.Never
-                                         button.Enabled = item.Enabled
-                                     End Sub
-            Return button
-        End Function
     End Class
 
     ''' <summary>The status bar: a label for each linked item, kept in step with its Caption.</summary>
@@ -197,6 +211,7 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
 
         Public Property Name As String
+        Public Property Ribbon As RibbonControl
         Public Property ShowRightPane As Boolean
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection
         Public ReadOnly Property LinksPersistInfo As New LinksInfo(ItemLinks)
@@ -277,5 +292,14 @@ Namespace DevExpress.Utils.Drawing
         Stretch
         ZoomInside
         Squeeze
+        MiddleLeft
+        MiddleCenter
+    End Enum
+
+    Public Enum ItemHorizontalAlignment
+        [Default]
+        Near
+        Center
+        Far
     End Enum
 End Namespace

@@ -24,27 +24,177 @@ Namespace DevExpress.Utils
         Bottom
     End Enum
 
+    Public Enum VertAlignment
+        [Default]
+        Top
+        Center
+        Bottom
+    End Enum
+
     Public Class AppearanceOptions
         Public Property UseFont As Boolean
         Public Property UseTextOptions As Boolean
         Public Property UseImage As Boolean
         Public Property UseForeColor As Boolean
         Public Property UseBackColor As Boolean
+        Public Property UseBorderColor As Boolean
     End Class
 
     Public Class TextOptions
+        Friend Owner As AppearanceObject
+        Private _h As HorzAlignment
+        Private _v As VertAlignment
+
         Public Property HAlignment As HorzAlignment
+            Get
+                Return _h
+            End Get
+            Set(value As HorzAlignment)
+                _h = value
+                Owner?.OnChanged()
+            End Set
+        End Property
+
+        Public Property VAlignment As VertAlignment
+            Get
+                Return _v
+            End Get
+            Set(value As VertAlignment)
+                _v = value
+                Owner?.OnChanged()
+            End Set
+        End Property
     End Class
 
-    ''' <summary>Font, colours and image of an element; the stand-in applies Font and ForeColor where it draws.</summary>
+    ''' <summary>Font, colours, alignment and image of an element; Changed tells the owner to show them.</summary>
     Public Class AppearanceObject
+        Private _font As Font
+        Private _fontStyleDelta As FontStyle
+        Private _foreColor As Color
+        Private _backColor As Color
+        Private _image As Image
+        Private _imageAlign As ContentAlignment = ContentAlignment.MiddleCenter
+
+        Public Event Changed As EventHandler
+
+        Public Sub New()
+            TextOptions.Owner = Me
+        End Sub
+
+        Friend Sub OnChanged()
+            RaiseEvent Changed(Me, EventArgs.Empty)
+        End Sub
+
         Public Property Font As Font
+            Get
+                Return _font
+            End Get
+            Set(value As Font)
+                _font = value
+                OnChanged()
+            End Set
+        End Property
+
         Public Property FontStyleDelta As FontStyle
+            Get
+                Return _fontStyleDelta
+            End Get
+            Set(value As FontStyle)
+                _fontStyleDelta = value
+                OnChanged()
+            End Set
+        End Property
+
         Public Property ForeColor As Color
+            Get
+                Return _foreColor
+            End Get
+            Set(value As Color)
+                _foreColor = value
+                OnChanged()
+            End Set
+        End Property
+
         Public Property BackColor As Color
+            Get
+                Return _backColor
+            End Get
+            Set(value As Color)
+                _backColor = value
+                OnChanged()
+            End Set
+        End Property
+
         Public Property Image As Image
+            Get
+                Return _image
+            End Get
+            Set(value As Image)
+                _image = value
+                OnChanged()
+            End Set
+        End Property
+
+        Public Property ImageAlign As ContentAlignment
+            Get
+                Return _imageAlign
+            End Get
+            Set(value As ContentAlignment)
+                _imageAlign = value
+                OnChanged()
+            End Set
+        End Property
+
+        Public Property BackColor2 As Color
+        Public Property BorderColor As Color
         Public ReadOnly Property Options As New AppearanceOptions
         Public ReadOnly Property TextOptions As New TextOptions
+
+        ''' <summary>The font to draw with: Font (or the fallback) with FontStyleDelta added.</summary>
+        Public Function GetFont(fallback As Font) As Font
+            Dim f = If(_font, fallback)
+            If f Is Nothing OrElse _fontStyleDelta = FontStyle.Regular Then Return f
+            Return New Font(f, f.Style Or _fontStyleDelta)
+        End Function
+
+        ''' <summary>The content alignment that TextOptions stand for; the fallback where they are Default.</summary>
+        Public Function TextAlign(fallback As ContentAlignment) As ContentAlignment
+            Dim bit = CInt(Math.Log(CInt(fallback), 2))
+            Dim row = bit \ 4, col = bit Mod 4
+            Select Case TextOptions.VAlignment
+                Case VertAlignment.Top : row = 0
+                Case VertAlignment.Center : row = 1
+                Case VertAlignment.Bottom : row = 2
+            End Select
+            Select Case TextOptions.HAlignment
+                Case HorzAlignment.Near : col = 0
+                Case HorzAlignment.Center : col = 1
+                Case HorzAlignment.Far : col = 2
+            End Select
+            Return CType(1 << (row * 4 + col), ContentAlignment)
+        End Function
+
+        ''' <summary>Puts font, colours, text alignment and image on a control.</summary>
+        Public Sub ApplyTo(target As Control)
+            If _font IsNot Nothing OrElse _fontStyleDelta <> FontStyle.Regular Then target.Font = GetFont(target.Font)
+            If Not _foreColor.IsEmpty Then target.ForeColor = _foreColor
+            If Not _backColor.IsEmpty Then
+                Try
+                    target.BackColor = _backColor
+                Catch ex As ArgumentException
+                    'A control that cannot take a transparent back colour keeps its own.
+                End Try
+            End If
+            If TypeOf target Is ButtonBase Then
+                Dim b = DirectCast(target, ButtonBase)
+                b.TextAlign = TextAlign(b.TextAlign)
+                If _image IsNot Nothing Then b.Image = _image : b.ImageAlign = _imageAlign
+            ElseIf TypeOf target Is Label Then
+                Dim l = DirectCast(target, Label)
+                l.TextAlign = TextAlign(l.TextAlign)
+                If _image IsNot Nothing Then l.Image = _image : l.ImageAlign = _imageAlign
+            End If
+        End Sub
     End Class
 
     ''' <summary>The images of an ImageCollection as stored in a form's resources: a base64 PNG strip.</summary>
@@ -112,5 +262,20 @@ Namespace DevExpress.Utils
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
     End Class
+
+End Namespace
+
+Namespace DevExpress.Utils.Drawing.Printing
+
+    ''' <summary>Paper sizes numbered as System.Drawing.Printing.PaperKind. A file that imports DevExpress.Utils
+    ''' and writes Drawing.Printing.PaperKind reaches this namespace, as it does with the real library.</summary>
+    Public Enum PaperKind
+        Custom = 0
+        Letter = 1
+        Legal = 5
+        A3 = 8
+        A4 = 9
+        A5 = 11
+    End Enum
 
 End Namespace

@@ -8,6 +8,14 @@ Namespace DevExpress.XtraSpreadsheet.UI
         Inherits RibbonPage
     End Class
 
+    Public Class FileRibbonPage
+        Inherits RibbonPage
+    End Class
+
+    Public Class HomeRibbonPage
+        Inherits RibbonPage
+    End Class
+
     Public Class ArrangeRibbonPageGroup
         Inherits RibbonPageGroup
     End Class
