@@ -143,6 +143,7 @@ GO
 -- ---------------------------------------------------------------- vouchers
 -- The forms build the names as TABLE & "_Header" / "_Body" with TABLE = Sales or Purchase;
 -- both pairs have the same columns. Date is the voucher day, BillTime the 'hh:mm tt' text.
+-- Body Tax is the tax account's ID written as quoted text ('' when a line has no tax).
 
 CREATE TABLE Sales_Header (
     ID INT IDENTITY(1,1) PRIMARY KEY,
@@ -199,7 +200,7 @@ CREATE TABLE Sales_Body (
     Gross DECIMAL(18,2),
     DiscountRate DECIMAL(18,2),
     DiscountAmount DECIMAL(18,2),
-    Tax INT,
+    Tax NVARCHAR(20),
     TaxAmount DECIMAL(18,2),
     NetAmount DECIMAL(18,2),
     Pricelist NVARCHAR(50),
@@ -265,7 +266,7 @@ CREATE TABLE Purchase_Body (
     Gross DECIMAL(18,2),
     DiscountRate DECIMAL(18,2),
     DiscountAmount DECIMAL(18,2),
-    Tax INT,
+    Tax NVARCHAR(20),
     TaxAmount DECIMAL(18,2),
     NetAmount DECIMAL(18,2),
     Pricelist NVARCHAR(50),
