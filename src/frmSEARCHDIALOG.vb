@@ -95,7 +95,7 @@ Public Class frmSEARCHDIALOG
             WHERECONDITION = "(Name Like '%#VALUES#%') " & Me.AccessibleDescription & "  AND ISGROUP=0 ORDER BY Name"
         End If
         If Me.Tag = "USERRIGHTS" Then
-            RetKey = " 0 AS ID,DISTINCT([USERTYPE])"
+            RetKey = " DISTINCT 0 AS ID,[USERTYPE]"
             tbl = " USER_RIGHTS "
             WHERECONDITION = "(USERTYPE Like '%#VALUES#%') " & Me.AccessibleDescription & " ORDER BY USERTYPE"
         End If
@@ -327,7 +327,7 @@ Public Class frmSEARCHDIALOG
         GridSearch = False
     End Sub
 
-    Private Sub DGV_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles DGV.KeyUp, DGV.KeyUp
+    Private Sub DGV_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles DGV.KeyDown, DGV.KeyUp
         If e.KeyCode = Keys.Down Or e.KeyCode = Keys.Up Then
             If Me.DGV.Rows.Count = 0 Then Exit Sub
             GridSearch = True
@@ -382,7 +382,11 @@ Public Class frmSEARCHDIALOG
     End Sub
 
     Private Sub BTN_OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_OK.Click
-        If Val(SEARCHTXT.Tag = 0) <> 0 Then Exit Sub
+        ' Closes on the current row; the invoice kinds return the constant ID 0, so the row, not the ID, is the pick.
+        If DGV.CurrentRow Is Nothing Then Exit Sub
+        GridSearch = True
+        SEARCHTXT.Text = DGV.CurrentRow.Cells(1).Value.ToString
+        SEARCHTXT.Tag = DGV.CurrentRow.Cells(0).Value
         Me.DialogResult = DialogResult.OK
         Me.Close()
     End Sub
