@@ -100,6 +100,9 @@ Partial Public Class MAINFORM
         Next
         'The bunk's commands stand in a group that no ribbon page holds: show it on the first page
         RBN_BACKUP.Groups.Insert(0, CellsRibbonPageGroup3)
+        CellsRibbonPageGroup3.ItemLinks.Add(PI_PURCHASEINVOICE)
+        CellsRibbonPageGroup3.ItemLinks.Add(BarButtonItem31)
+        CellsRibbonPageGroup3.ItemLinks.Add(PR_OPENING_STOCK)
         Dim Args = My.Application.CommandLineArgs
         If Args.Count > 0 AndAlso GetType(MAINFORM).Assembly.GetType("CyneRen." & Args(0), False, True) IsNot Nothing Then Open_Screen(Args(0), Args.Skip(1).ToArray())
     End Sub
@@ -107,6 +110,18 @@ Partial Public Class MAINFORM
     ''' <summary>Opens a screen (its default instance) by form name inside the main window, set up as the screen expects from its opener.</summary>
     Public Function Open_Screen(ByVal FormName As String, ByVal ParamArray Args() As String) As Form
         Dim Frm As Form = CallByName(My.Forms, FormName, CallType.Get)
+        Select Case FormName.ToUpper
+            Case "MASTER_SALES"
+                With DirectCast(Frm, MASTER_SALES)
+                    .TABLE = "Sales" : .SalesType_Text = "Sales" : .Tag = 1
+                    .SalesType_Tag = General_Class.SingleInteger("Select ID From Master_Account Where Name='SALES ACCOUNT'", False)
+                End With
+            Case "MASTER_PURCHASE"
+                With DirectCast(Frm, MASTER_PURCHASE)
+                    .TABLE = "Purchase" : .SalesType_Text = "Purchase" : .Tag = 2
+                    .SalesType_Tag = General_Class.SingleInteger("Select ID From Master_Account Where Name='PURCHASE ACCOUNT'", False)
+                End With
+        End Select
         Frm.TopLevel = False
         Frm.Dock = DockStyle.Fill
         MainPanel.Controls.Add(Frm)
@@ -114,6 +129,17 @@ Partial Public Class MAINFORM
         Frm.BringToFront()
         Return Frm
     End Function
+
+    ''' <summary>The sales and purchase screens: the vouchers, opening balances and stock, the account entry.</summary>
+    Private Sub Sales_ItemClick(sender As Object, e As ItemClickEventArgs) Handles SI_SALES_INVOICE.ItemClick, PI_PURCHASEINVOICE.ItemClick, BarButtonItem31.ItemClick, PR_OPENING_STOCK.ItemClick, AC_ACCOUNTSENTRY.ItemClick
+        Select Case e.Item.Name
+            Case "SI_SALES_INVOICE" : Open_Screen("MASTER_SALES")
+            Case "PI_PURCHASEINVOICE" : Open_Screen("MASTER_PURCHASE")
+            Case "BarButtonItem31" : Open_Screen("Account_OpeningBalance")
+            Case "PR_OPENING_STOCK" : Open_Screen("Product_Openingstock")
+            Case "AC_ACCOUNTSENTRY" : Open_Screen("MASTER_Accountentry_NEW")
+        End Select
+    End Sub
 
     Private Sub MainPanel_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles MainPanel.Paint
 

@@ -13,13 +13,13 @@ Partial Public Class MASTER_PURCHASE
 
     Public Sub Template()
         Dim I As Integer
-        For I = 0 To PGrid.ColumnCount - 1
-            PGrid.Columns(I).Visible = False
-        Next
-
         Dim ab As New DataTable
         Dim Atemp As New DataTable
         ab = Get_Datatable("Select Field,Width,ISNull(Visiblity,'True') As Visiblity,LabelName,Display_At From GridAdjustment Where GridName='" & SqlSafe(SalesType_Text) & "' Order By Display_At")
+        ' With no saved template the designer's layout stays.
+        For I = 0 To If(ab.Rows.Count = 0, -1, PGrid.ColumnCount - 1)
+            PGrid.Columns(I).Visible = False
+        Next
         For I = 0 To ab.Rows.Count - 1
             Try
                 PGrid.Columns(ab.Rows(I)(0)).Width = Val(ab.Rows(I)(1))
@@ -105,7 +105,7 @@ Partial Public Class MASTER_PURCHASE
             NEWFORM.Tag = "INVOICE"
             NEWFORM.AccessibleDescription = " AND DATE='" & SqlSafe(TDate.Tag) & "'"
             If NEWFORM.ShowDialog = Windows.Forms.DialogResult.OK Then
-                Call Set_PrintInfo(SalesType_Text, TInvoice.Text, True)
+                Call Set_PrintInfo(SalesType_Text, NEWFORM.SEARCHTXT.Text, True)
             End If
         End Using
 

@@ -56,7 +56,7 @@ Partial Public Class MASTER_SALES
         End If
 
 
-        Dim Net As Decimal = (Val(LNetamount.Text))
+        Dim Net As Decimal = Math.Round(CDec(LNetamount.Text), 0)
         Dim rounded As Decimal = Net - CDec(LNetamount.Text)
 
         If iACCOUNTTYPE = 1 Then
@@ -85,7 +85,7 @@ Partial Public Class MASTER_SALES
             "Remarks1,Message,ShiftID,ShiftManager)" & _
             "VALUES ('" & SqlText(TInvoice.Text) & "' ," & TAccount.Tag & " ," & SalesType_Tag & " ," & TVehicle.Tag & " ,NULL" & _
             ",'" & SqlText(PriceLists) & "','" & BillDate & "' ,'" & billtime & "' ,'" & SqlText(LQuantity.Text) & "'" & _
-            ",'" & 0 & "','" & Val(PGrid.RowCount) & "','" & Val(LTax.Text) & "'" & _
+            ",'" & 0 & "','" & Val(PGrid.RowCount - 1) & "','" & Val(LTax.Text) & "'" & _
             ",'" & 0 & "','" & 0 & "'" & _
             "," & 0 & ",Null,'" & SqlText(LNetamount.Text) & "', " & _
             "" & ShiftManager & ", '" & SqlText(MAINFORM.Systemname.Caption) & "','" & Val(MAINFORM.Username.Tag) & "',1," & CashAccount & ",'" & cashreceipt & "','" & rounded & "'" & _
@@ -98,7 +98,7 @@ Partial Public Class MASTER_SALES
             Dim COMPANY_MANDATORY As String = ""
             If MAINFORM.GENERAL_OPTIONS_1("EDITCOMPANYUSER") = 1 Then COMPANY_MANDATORY = ",Username='" & Val(MAINFORM.Username.Tag) & "',Company='" & Val(MAINFORM.CompanyName.Tag) & "'"
             Success = Cmd_Execute("UPDATE " & TABLE & "_Header SET Account=" & TAccount.Tag & ",Contra=" & SalesType_Tag & ",Doctor=" & TVehicle.Tag & ",Patient=NULL,Pricelist='STANDARD',Date='" & BillDate & "',BillTime='" & billtime & "',Quantity='" & Val(LQuantity.Text) & "'" & _
-                                  ",FreeProductQty='" & 0 & "',TotalItems='" & Val(PGrid.RowCount) & "',Tax='" & Val(LTax.Text) & "',Discount='" & Val(0) & "',Discount1='" & Val(0) & "',PointDiscount='" & Val(0) & "',NetAmount='" & SqlText(LNetamount.Text) & "'" & _
+                                  ",FreeProductQty='" & 0 & "',TotalItems='" & Val(PGrid.RowCount - 1) & "',Tax='" & Val(LTax.Text) & "',Discount='" & Val(0) & "',Discount1='" & Val(0) & "',PointDiscount='" & Val(0) & "',NetAmount='" & SqlText(LNetamount.Text) & "'" & _
                                   ",InvoiceValue='" & Net & "',RoundedPaise='" & rounded & "',Salesman=" & ShiftManager & ",Systemname='" & SqlText(MAINFORM.SERVERNAME.Caption.Split("\"c)(0)) & "'" & _
                                   ",Status=0,TowardsVNo='" & TTowardsvno.Text.Replace("'", "''") & "',DiscountID=" & ADISCOUNT & ",Gross='" & Val(LTaxable.Text) & "',Netcharges='" & 0 & "',CashAccount=" & CashAccount & ",Remarks1='" & Remarks1 & "',Message='" & TMessage.Text.Replace("'", "''") & "',ShiftID='" & Val(LShift.Tag) & "',ShiftManager='" & Val(LManager.Tag) & "',CashReceipt='" & cashreceipt & "'" & COMPANY_MANDATORY & _
                                   " Where VNo='" & SqlText(TInvoice.Text) & "'")

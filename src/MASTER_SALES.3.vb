@@ -193,7 +193,7 @@ Partial Public Class MASTER_SALES
         End Try
         Return ""
     End Function
-    Private Sub GridAdjustToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub GridAdjustToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles GridAdjustToolStripMenuItem.Click
         Dim R As New Rep_Gridadjust
         R.Tag = "grid" : R.GridName.Text = SalesType_Text
         If R.ShowDialog = Windows.Forms.DialogResult.OK Then

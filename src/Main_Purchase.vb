@@ -214,11 +214,11 @@ Public Class Main_Purchase
         ' Tag 0 means the row is not in Month_Accounts yet, so it is inserted.
         If Val(GV.Rows(e.RowIndex).Tag) = 0 Then
             ' The values go through Val, so non-numeric entries are stored as 0.
-            If General_Class.Cmd_Execute("Insert Into Month_Accounts(Account,Debit,Credit,Date,Type)Values('" & GV.Rows(e.RowIndex).Cells(Particular.Name).Tag & "','" & Val(GV.Rows(e.RowIndex).Cells(Debit.Name).Value) & "','" & Val(GV.Rows(e.RowIndex).Cells(Credit.Name).Value) & "','" & LDate.Tag & "','" & Replace(Ac_Type, "'", "''") & "')") = True Then
+            If General_Class.Cmd_Execute("Insert Into Month_Accounts(Account,Debit,Credit,Date,Type)Values('" & GV.Rows(e.RowIndex).Cells(Particular.Name).Tag & "','" & Val(GV.Rows(e.RowIndex).Cells(Debit.Name).Value) & "','" & Val(GV.Rows(e.RowIndex).Cells(Credit.Name).Value) & "','" & LDate.Tag & "','" & Strings.Replace(Ac_Type, "'", "''") & "')") = True Then
                 ' The new ID is found by matching every inserted value rather than a returned key.
                 ' Two identical rows for one account, type and date match more than one ID. If the
                 ' insert fails, Tag stays 0 and the next edit tries to insert again.
-                GV.Rows(e.RowIndex).Tag = General_Class.SingleInteger("Select ID from Month_Accounts Where TYPE='" & Replace(Ac_Type, "'", "''") & "' AND aCCOUNT='" & GV.Rows(e.RowIndex).Cells(Particular.Name).Tag & "'aND DEBIT='" & Val(GV.Rows(e.RowIndex).Cells(Debit.Name).Value) & "' AND CREDIT='" & Val(GV.Rows(e.RowIndex).Cells(Credit.Name).Value) & "' AND DATE='" & LDate.Tag & "'", False)
+                GV.Rows(e.RowIndex).Tag = General_Class.SingleInteger("Select ID from Month_Accounts Where TYPE='" & Strings.Replace(Ac_Type, "'", "''") & "' AND aCCOUNT='" & GV.Rows(e.RowIndex).Cells(Particular.Name).Tag & "'aND DEBIT='" & Val(GV.Rows(e.RowIndex).Cells(Debit.Name).Value) & "' AND CREDIT='" & Val(GV.Rows(e.RowIndex).Cells(Credit.Name).Value) & "' AND DATE='" & LDate.Tag & "'", False)
             End If
         Else
             ' Both Debit and Credit are written from the row, whichever cell was edited.

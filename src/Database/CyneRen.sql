@@ -799,6 +799,13 @@ GO
 INSERT INTO Master_Account (ID, Name, ShortName, Parent, AccountType, IsGroup)
 VALUES (37, 'CASH IN HAND', 'CASH', 'CASH', 1, 0)
 GO
+-- the accounts that sales and purchase vouchers post against (their Contra)
+INSERT INTO Master_Account (ID, Name, ShortName, Parent, AccountType, IsGroup)
+VALUES (38, 'SALES ACCOUNT', 'SALES', 'SALES ACCOUNTS', 9, 0)
+GO
+INSERT INTO Master_Account (ID, Name, ShortName, Parent, AccountType, IsGroup)
+VALUES (39, 'PURCHASE ACCOUNT', 'PURCHASE', 'PURCHASE ACCOUNTS', 10, 0)
+GO
 INSERT INTO Master_User (Name, Password, UserType)
 VALUES ('ADMIN', 'admin', 'ADMIN')
 GO
