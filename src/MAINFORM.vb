@@ -100,13 +100,26 @@ Partial Public Class MAINFORM
         Next
         'The bunk's commands stand in a group that no ribbon page holds: show it on the first page
         RBN_BACKUP.Groups.Insert(0, CellsRibbonPageGroup3)
+        'The reports, defined on their items, stand in no group: show them in the bunk's group
+        Report_Definitions()
+        CellsRibbonPageGroup3.ItemLinks.Add(AC_ACCOUNTLEDGER)
+        CellsRibbonPageGroup3.ItemLinks.Add(AC_GROUP_LEDGER)
+        CellsRibbonPageGroup3.ItemLinks.Add(PR_STOCK_LEDGER)
         Dim Args = My.Application.CommandLineArgs
         If Args.Count > 0 AndAlso GetType(MAINFORM).Assembly.GetType("CyneRen." & Args(0), False, True) IsNot Nothing Then Open_Screen(Args(0), Args.Skip(1).ToArray())
     End Sub
 
     ''' <summary>Opens a screen (its default instance) by form name inside the main window, set up as the screen expects from its opener.</summary>
     Public Function Open_Screen(ByVal FormName As String, ByVal ParamArray Args() As String) As Form
+        'A report viewer is made afresh for each report: its Load runs the report it is given
+        If FormName.ToUpper Like "MASTER_REPORT*" Then CallByName(My.Forms, FormName, CallType.Set, New Object() {Nothing})
         Dim Frm As Form = CallByName(My.Forms, FormName, CallType.Get)
+        Select Case FormName.ToUpper
+            Case "MASTER_REPORT", "MASTER_REPORT2"
+                Set_Report(Frm, If(Args.Length > 0, Args(0), AC_ACCOUNTLEDGER.Name))
+            Case "FRMLEDGER"
+                CType(Frm, frmLedger).RefName = If(Args.Length > 0, Args(0), General_Class.Report_Lookup({"", "ACCOUNT", ""}))
+        End Select
         Frm.TopLevel = False
         Frm.Dock = DockStyle.Fill
         MainPanel.Controls.Add(Frm)
@@ -114,6 +127,10 @@ Partial Public Class MAINFORM
         Frm.BringToFront()
         Return Frm
     End Function
+
+    Private Sub Report_ItemClick(sender As Object, e As ItemClickEventArgs) Handles AC_ACCOUNTLEDGER.ItemClick, AC_GROUP_LEDGER.ItemClick, PR_STOCK_LEDGER.ItemClick
+        Open_Screen("MASTER_REPORT", e.Item.Name)
+    End Sub
 
     Private Sub MainPanel_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles MainPanel.Paint
 

@@ -401,26 +401,32 @@ Public Class MASTER_REPORT
     Private Sub BTNExport_Click(sender As Object, e As ItemClickEventArgs) Handles BTN_ExpToText.ItemClick, Btn_ExpExcelX.ItemClick, BTN_ExpPDF.ItemClick, BTN_ExpExcel.ItemClick
         Dim SFD As New SaveFileDialog
         Dim Name As String = e.Item.Name
-        ' The chosen file name gets the format's extension appended.
-        If Not SFD.ShowDialog = Windows.Forms.DialogResult.OK Then Exit Sub
-
+        ' The format's filter and extension are set before the dialog, which adds the extension to
+        ' a name typed without it.
         If Name = BTN_ExpPDF.Name Then
             SFD.Filter = "PDF Document | *.pdf"
             SFD.DefaultExt = "pdf"
-            DGV.ExportToPdf(SFD.FileName + ".pdf")
         ElseIf Name = BTN_ExpExcel.Name Then
             SFD.Filter = "Excel Work Book | *.xls"
             SFD.DefaultExt = "xls"
-            DGV.ExportToXls(SFD.FileName + ".xls")
         ElseIf Name = Btn_ExpExcelX.Name Then
             SFD.Filter = "Excel Work Book | *.xlsx"
             SFD.DefaultExt = "xlsx"
-            DGV.ExportToXlsx(SFD.FileName + ".xlsx")
-
         ElseIf Name = BTN_ExpToText.Name Then
             SFD.Filter = "Text File| *.txt"
             SFD.DefaultExt = "txt"
-            DGV.ExportToText(SFD.FileName + ".txt")
+        End If
+        If Not SFD.ShowDialog = Windows.Forms.DialogResult.OK Then Exit Sub
+
+        If Name = BTN_ExpPDF.Name Then
+            DGV.ExportToPdf(SFD.FileName)
+        ElseIf Name = BTN_ExpExcel.Name Then
+            DGV.ExportToXls(SFD.FileName)
+        ElseIf Name = Btn_ExpExcelX.Name Then
+            DGV.ExportToXlsx(SFD.FileName)
+
+        ElseIf Name = BTN_ExpToText.Name Then
+            DGV.ExportToText(SFD.FileName)
 
         End If
     End Sub

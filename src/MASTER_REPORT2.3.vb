@@ -344,23 +344,30 @@ Partial Public Class MASTER_REPORT2
     Private Sub BTNExport_Click(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BTN_ExpPDF.ItemClick, BTN_ExpExcel.ItemClick, BTN_ExpToText.ItemClick, Btn_ExpExcelX.ItemClick
         Dim Dialog As New SaveFileDialog
         Dim Name As String = e.Item.Name
+        ' The filter and extension go on before the dialog, which adds the extension to a name typed
+        ' without it.
+        If Name = BTN_ExpPDF.Name Then
+            Dialog.Filter = "PDF Document | *.pdf"
+            Dialog.DefaultExt = "pdf"
+        ElseIf Name = BTN_ExpExcel.Name Then
+            Dialog.Filter = "Excel Work Book | *.xls"
+            Dialog.DefaultExt = "xls"
+        ElseIf Name = Btn_ExpExcelX.Name Then
+            Dialog.Filter = "Excel Work Book | *.xlsx"
+            Dialog.DefaultExt = "xlsx"
+        ElseIf Name = BTN_ExpToText.Name Then
+            Dialog.Filter = "Text File| *.txt"
+            Dialog.DefaultExt = "txt"
+        End If
         If Dialog.ShowDialog = Windows.Forms.DialogResult.OK Then
             If Name = BTN_ExpPDF.Name Then
-                Dialog.Filter = "PDF Document | *.pdf"
-                Dialog.DefaultExt = "pdf"
-                DGV.ExportToPdf(Dialog.FileName & ".pdf")
+                DGV.ExportToPdf(Dialog.FileName)
             ElseIf Name = BTN_ExpExcel.Name Then
-                Dialog.Filter = "Excel Work Book | *.xls"
-                Dialog.DefaultExt = "xls"
-                DGV.ExportToXls(Dialog.FileName & ".xls")
+                DGV.ExportToXls(Dialog.FileName)
             ElseIf Name = Btn_ExpExcelX.Name Then
-                Dialog.Filter = "Excel Work Book | *.xlsx"
-                Dialog.DefaultExt = "xlsx"
-                DGV.ExportToXlsx(Dialog.FileName & ".xlsx")
+                DGV.ExportToXlsx(Dialog.FileName)
             ElseIf Name = BTN_ExpToText.Name Then
-                Dialog.Filter = "Text File| *.txt"
-                Dialog.DefaultExt = "txt"
-                DGV.ExportToText(Dialog.FileName & ".txt")
+                DGV.ExportToText(Dialog.FileName)
             End If
         End If
     End Sub
@@ -440,4 +447,25 @@ Partial Public Class MASTER_REPORT2
         Addtable()
         LoadDialog()
     End Sub
+    ''' <summary>
+    ''' Lays out the parameter panel from Dia_String (General_Class.Dia_Fields): the panels of the listed fields show
+    ''' with their captions, the lookup button only where the field has a lookup (kept on the box's Tag); the rest
+    ''' hide. Values already entered stay, since OptionDialog runs this right before reading them.
+    ''' </summary>
+    Sub LoadDialog()
+        Dim Fields = General_Class.Dia_Fields(Dia_String)
+        For Each Key As String In {"quick", "fromdate", "todate", "textname1", "textname2", "textname3", "textname4", "textname5", "textname6", "textname7", "textname8", "textname9"}
+            List("P" & Key).Visible = Fields.ContainsKey(Key)
+            If Not Fields.ContainsKey(Key) Then Continue For
+            If Fields(Key)(0) <> "" Then List("L" & Key).Text = Fields(Key)(0)
+            List("T" & Key).Tag = Fields(Key)
+            If Key.StartsWith("textname") Then List("P" & Key).Controls("BTN_" & Key).Visible = (Fields(Key)(1) <> "")
+        Next
+        Panel1.Visible = Fields.ContainsKey("company")
+        Panel2.Visible = Fields.ContainsKey("username")
+    End Sub
+    Private Sub OK_BUTTON_Click(sender As Object, e As EventArgs) Handles OK_BUTTON.Click
+        Report_Click(sender, e)
+    End Sub
 End Class
+

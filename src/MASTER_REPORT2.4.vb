@@ -80,9 +80,7 @@ Partial Public Class MASTER_REPORT2
         Frm.Tag = "Company"
         Frm.AccessibleName = "All"
         If Frm.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ' The chosen text goes onto the clicked button's own caption through the late-bound
-            ' sender.
-            sender.text = Frm.SEARCHTXT.Text
+            companyname.Text = Frm.SEARCHTXT.Text
         End If
 
     End Sub
@@ -91,7 +89,23 @@ Partial Public Class MASTER_REPORT2
         Frm.Tag = "Username"
         Frm.AccessibleName = "All"
         If Frm.ShowDialog = Windows.Forms.DialogResult.OK Then
-            sender.text = Frm.SEARCHTXT.Text
+            Username.Text = Frm.SEARCHTXT.Text
+        End If
+    End Sub
+    ''' <summary>The lookup of a parameter's field (the Dia_Fields entry that LoadDialog keeps on its box).</summary>
+    Private Sub BTN_textname_Click(sender As Object, e As EventArgs) Handles BTN_textname1.Click, BTN_textname2.Click, BTN_textname3.Click, BTN_textname4.Click, BTN_textname5.Click, BTN_textname6.Click, BTN_textname7.Click, BTN_textname8.Click, BTN_textname9.Click
+        Dim Box As Control = List(sender.Name.ToString.Replace("BTN_", "T"))
+        Dim Pick As String = General_Class.Report_Lookup(Box.Tag)
+        If Pick IsNot Nothing Then Box.Text = Pick
+    End Sub
+    ''' <summary>F5 opens the field's lookup, Enter moves to the next field.</summary>
+    Private Sub Ttextname_KeyDown(sender As Object, e As KeyEventArgs) Handles Ttextname1.KeyDown, Ttextname2.KeyDown, Ttextname3.KeyDown, Ttextname4.KeyDown, Ttextname5.KeyDown, Ttextname6.KeyDown, Ttextname7.KeyDown, Ttextname8.KeyDown, Ttextname9.KeyDown
+        Dim Key As String = sender.Name.ToString.Substring(1)
+        If e.KeyCode = Keys.F5 Then
+            BTN_textname_Click(List("P" & Key).Controls("BTN_" & Key), e)
+        ElseIf e.KeyCode = Keys.Enter Then
+            SelectNextControl(sender, True, True, True, True)
+            e.SuppressKeyPress = True
         End If
     End Sub
 End Class

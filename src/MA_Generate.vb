@@ -22,9 +22,6 @@ Public Class MA_Generate
                 Loadform(Datevalue)
             End If
         End Using
-        BTN_Print.Visible = True
-        BTN_Showdata.Visible = False
-        Loadform(Datevalue)
     End Sub
 
     ''' <summary>

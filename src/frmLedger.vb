@@ -6,11 +6,10 @@ Public Class frmLedger
     Public RefName As String = "", Types As String = ""
     Dim Fromdate As String = "", Todate As String = "", ConFormat As String = ""
     Private Sub Ledger_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        ' This uses the current day number in January. January has 31 days, so any day number
-        ' forms a valid date. On 15 August this gives "<year>-01-15".
-        Fromdate = Now.Year & "-01-" & Now.Day
+        ' The ledger starts on 1 January of the current year.
+        Fromdate = Now.Year & "-01-01"
         Todate = Now.Year & "-" & Now.Month & "-" & Now.Day
-        tfromdate.Value = Now.Year & "-01-" & Now.Day
+        tfromdate.Value = Now.Year & "-01-01"
         ttodate.Value = Now.Year & "-" & Now.Month & "-" & Now.Day
         LoadData()
     End Sub
