@@ -19,11 +19,11 @@ Public Class Daily_Analysis
             " Union All Select 4,'RECEIPT',A.Name,Null,Sum(B.Credit) From Cash_Body B Join Cash_Header H On H.VNo=B.VNo Join Master_Account A On A.ID=B.Account Where H.Date=@Date And B.Credit<>0 Group By A.Name" &
             " Union All Select 5,'PAYMENT',A.Name,Null,Sum(B.Debit) From Cash_Body B Join Cash_Header H On H.VNo=B.VNo Join Master_Account A On A.ID=B.Account Where H.Date=@Date And B.Debit<>0 Group By A.Name" &
             ") T Order By Sort,Particulars", "@Date", Day)
-        Show_Data(Me, Dt, "DAILY REPORT : " & Format(Day, "dd/MM/yyyy"))
+        Show_Data(DGV, LTitle, Dt, "DAILY REPORT : " & Format(Day, "dd/MM/yyyy"))
     End Sub
 
     ''' <summary>Shows the rows (first column the section) with a TOTAL row after each section, and hands grid and title to the preview.</summary>
-    Friend Shared Sub Show_Data(ByVal Frm As Object, ByVal Dt As DataTable, ByVal Title As String)
+    Friend Shared Sub Show_Data(ByVal Grid As DataGridView, ByVal LTitle As Label, ByVal Dt As DataTable, ByVal Title As String)
         Dim Out As DataTable = Dt.Clone()
         For Each Section In Dt.Rows.Cast(Of DataRow).GroupBy(Function(R) R(0).ToString)
             Dim Total As DataRow = Out.NewRow()
@@ -36,13 +36,12 @@ Public Class Daily_Analysis
             Next
             Out.Rows.Add(Total)
         Next
-        Dim Grid As DataGridView = Frm.DGV
         Grid.DataSource = Out
         For C = 2 To Out.Columns.Count - 1
             Grid.Columns(C).DefaultCellStyle.Format = "N2"
             Grid.Columns(C).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
         Next
-        Frm.LTitle.Text = Title
+        LTitle.Text = Title
         My.Settings.Daily_DGV = Grid
         My.Settings.Daily_ReportTitle = Title
     End Sub

@@ -18,7 +18,7 @@ Partial Public Class MAINFORM
             " Union All Select 2,Null,'','','TOTAL','',0,0,'0'" &
             ") T Order By BreakID,Date,dbo.RemoveChar(VNo)"
         AC_ACCOUNTLEDGER.AccessibleDescription = "4,5,6~~Portrait~Sort~Filter"
-        AC_ACCOUNTLEDGER.AccessibleName = "quick~fromdate:From Date~todate:To Date~textname1:Account:ACCOUNT"
+        AC_ACCOUNTLEDGER.AccessibleName = "quick~fromdate:From Date~todate:To Date~company~username~textname1:Account:ACCOUNT"
         AC_ACCOUNTLEDGER.Description = "#textname1# Ledger from #fromdate# To #todate#"
 
         'Group ledger: the rows of every account of a group (all groups when blank), grouped by account (col 2)
@@ -31,7 +31,7 @@ Partial Public Class MAINFORM
             " From S_Accountledger L Join Master_Account A On A.ID=L.Account Where L.Date Between '#fromdate#' And '#todate#' And (A.Parent='#textname1#' Or '#textname1#'='')" &
             ") T Order By Account,BreakID,Date,dbo.RemoveChar(VNo)"
         AC_GROUP_LEDGER.AccessibleDescription = "4,5~4,5~Portrait~Sort~Filter"
-        AC_GROUP_LEDGER.AccessibleName = "quick~fromdate:From Date~todate:To Date~textname1:Group:ACCOUNT: And IsGroup=1"
+        AC_GROUP_LEDGER.AccessibleName = "quick~fromdate:From Date~todate:To Date~company~username~textname1:Group:ACCOUNT: And IsGroup=1"
         AC_GROUP_LEDGER.Description = "Group Ledger #textname1# from #fromdate# To #todate#"
 
         'Stock ledger: opening stock, then purchases (in) and sales (out) of a product; col 8 becomes the running stock
@@ -49,7 +49,7 @@ Partial Public Class MAINFORM
             " From Sales_Body B Join Sales_Header H On H.VNo=B.VNo Join Master_Product P On P.ID=B.Product Where P.Name='#textname1#' And H.Date Between '#fromdate#' And '#todate#'" &
             ") T Order By BreakID,Date,dbo.RemoveChar(VNo)"
         PR_STOCK_LEDGER.AccessibleDescription = "5,6,7,8~6,7~Landscape~Sort~Filter"
-        PR_STOCK_LEDGER.AccessibleName = "quick~fromdate:From Date~todate:To Date~textname1:Product:PRODUCT"
+        PR_STOCK_LEDGER.AccessibleName = "quick~fromdate:From Date~todate:To Date~company~username~textname1:Product:PRODUCT"
         PR_STOCK_LEDGER.Description = "#textname1# Stock Ledger from #fromdate# To #todate#"
     End Sub
 

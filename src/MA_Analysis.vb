@@ -14,7 +14,7 @@ Public Class MA_Analysis
         Dim First As New Date(Day.Year, Day.Month, 1)
         Dim Dt As DataTable = General_Class.Get_Datatable("Select M.Type,A.Name As Particulars,Sum(M.Debit) As Debit,Sum(M.Credit) As Credit From Month_Accounts M Join Master_Account A On A.ID=M.Account" &
             " Where M.Date Between @From And @To Group By M.Type,A.Name Order By M.Type,A.Name", "@From", First, "@To", First.AddMonths(1).AddDays(-1))
-        Daily_Analysis.Show_Data(Me, Dt, "MONTH ACCOUNTS : " & Format(Day, "MMMM yyyy").ToUpper)
+        Daily_Analysis.Show_Data(DGV, LTitle, Dt, "MONTH ACCOUNTS : " & Format(Day, "MMMM yyyy").ToUpper)
     End Sub
 
 End Class
