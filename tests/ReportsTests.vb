@@ -116,8 +116,6 @@ Public Class ReportsTests
         Dim R = CType(Main().Open_Screen("MASTER_REPORT2", "PR_STOCK_LEDGER"), MASTER_REPORT2)
         Assert.That(R.Ptextname1.Visible And R.PQuick.Visible And Not R.Ptextname2.Visible, Iz.True)
         Assert.That(R.Ltextname1.Text, Iz.EqualTo("Product"))
-        R.TQuick.SelectedIndex = 2
-        Assert.That(R.Tfromdate.Value.Date, Iz.EqualTo(New Date(Today.Year, Today.Month, 1)))
         R.Tfromdate.Value = From : R.Ttodate.Value = Till : R.Ttextname1.Text = Oil
         R.OK_BUTTON.PerformClick()
         Dim V = R.GridView1
@@ -211,6 +209,17 @@ Public Class ReportsTests
         R.Reportbutton.Name = "PR_STOCK_LEDGER"
         R.GSTR_1_B_("", "", "", "", St, "", "")
         Assert.That(Rows(R.GridView1, 8), Iz.EqualTo({"10", "6"}))
+    End Sub
+
+    <Test>
+    Public Sub QuickDates_TodayWeekMonthYesterdayLastWeek_InThePanelAndTheLedger()
+        Dim Sunday = Today.AddDays(-Today.DayOfWeek), First = New Date(Today.Year, Today.Month, 1)
+        Dim Expected = {{Today, Today}, {Sunday, Sunday.AddDays(6)}, {First, First.AddMonths(1).AddDays(-1)}, {Today.AddDays(-1), Today.AddDays(-1)}, {Sunday.AddDays(-7), Sunday.AddDays(-1)}}
+        Dim R As New MASTER_REPORT2, L As New frmLedger
+        For i = 0 To 4
+            R.TQuick.SelectedIndex = i : L.TQuick.SelectedIndex = i
+            Assert.That({R.Tfromdate.Value.Date, R.Ttodate.Value.Date, L.tfromdate.Value.Date, L.ttodate.Value.Date}, Iz.EqualTo({Expected(i, 0), Expected(i, 1), Expected(i, 0), Expected(i, 1)}), R.TQuick.Text)
+        Next
     End Sub
 
     <Test>
