@@ -217,6 +217,8 @@ Partial Class GENERALOPTION
                 CHK_NEWCASHFORM.CheckState = Val(Value)
             ElseIf _Option = "ALLOW_CHANGE_BATCH_PRODUCT" Then
                 CHK_ALLOW_CHANGE_BATCH_PRODUCT.CheckState = Val(Value)
+            ElseIf _Option = "Shiftclose" Then
+                CHK_Shiftclose.CheckState = Val(Value)
             End If
 
         Next H

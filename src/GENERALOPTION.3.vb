@@ -22,11 +22,11 @@ Partial Public Class GENERALOPTION
         BTN_SM_DISCOUNT.Click, BTN_SM_PRICELIST.Click, BTN_SUPERMART.Click, BTN_TEXTILES.Click, BTN_TOPSEARCH.Click, BTN_UNSET_REPRINT_SEARCH_SETPRINT_CASHIER.Click, BTN_Companywise.Click, _
         BTN_Uservisevno_sales.Click, BTN_Userwise.Click, BTN_VATTYPE.Click, BTN_WEIGHTSCALE.Click, BTN_ACCOUNTINFO_DETAILED.Click, _
         BTN_Groupvisevno.Click, BTN_BATCHSELECTHIDEZEROQTY.Click, BTN_WEIGHTSCALES.Click, BTN_Petrolbunk.Click, BTN_DAY_USER_BILL_VNO.Click, BTN_SET_ENABLE_QTY_ONLY_CASHIER.Click, _
-        BTN_ZEROQTY.Click, BTN_NETAMOUNT_ADJUST_QTY.Click, BTN_Shiftclose.Click
+        BTN_ZEROQTY.Click, BTN_NETAMOUNT_ADJUST_QTY.Click, BTN_Shiftclose.Click, BTN_SET_ENABLE_QTY_ONLY_CASHIER_SALES_HEADER.Click
         ' Example: BTN_GRID_ROW_HEIGHT gives "GRID_ROW_HEIGHT". Select Case compares
         ' case-sensitively, so keys such as "Groupvisevno" must match the button name exactly. A
         ' key with no matching Case is still stored, with four empty values.
-        Dim APP As String = Sender.Name.ToString.Replace("BTN_", "")
+        Dim APP As String = Sender.Name.ToString.Replace("BTN_", "").Replace("CHK_", "")
         ' All four slots start empty and are always written back, so saving a one-value option
         ' clears Value2 to Value4 of its row.
         Dim OPTION1 As String = ""
@@ -249,6 +249,8 @@ Partial Public Class GENERALOPTION
                 OPTION1 = Val(CHK_NEWCASHFORM.CheckState)
             Case "ALLOW_CHANGE_BATCH_PRODUCT"
                 OPTION1 = Val(CHK_ALLOW_CHANGE_BATCH_PRODUCT.CheckState)
+            Case "Shiftclose"
+                OPTION1 = Val(CHK_Shiftclose.CheckState)
         End Select
 
         ' The key is removed before Add because adding an existing key throws. The cache is

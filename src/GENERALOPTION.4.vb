@@ -37,12 +37,9 @@ Partial Public Class GENERALOPTION
         End Select
     End Sub
     Private Sub BTN_ALLOWDATECHANGE_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTN_NOTALLOWDATECHANGE.Click, BTN_UNSET_REPRINT_SEARCH_SETPRINT.Click
-        ' Setting name is the button name without its "BTN_" prefix, e.g. BTN_NOTALLOWDATECHANGE
-        ' gives NOTALLOWDATECHANGE.
-        Dim mName As String = sender.Name.ToString.Replace("BTN_", "")
         ' CheckState is stored as its number in text: unchecked "0", checked "1", indeterminate
         ' "2".
-        General_Class.AssignTempSettings(mName, CStr(Val(Me.CHK_NOTALLOWDATECHANGE.CheckState)), "Assign", Me.CHK_NOTALLOWDATECHANGE)
-        General_Class.AssignTempSettings(mName, CStr(Val(Me.CHK_UNSET_REPRINT_SEARCH_SETPRINT.CheckState)), "Assign", Me.CHK_UNSET_REPRINT_SEARCH_SETPRINT)
+        General_Class.AssignTempSettings("NOTALLOWDATECHANGE", CStr(Val(Me.CHK_NOTALLOWDATECHANGE.CheckState)), "Assign", Me.CHK_NOTALLOWDATECHANGE)
+        General_Class.AssignTempSettings("UNSET_REPRINT_SEARCH_SETPRINT", CStr(Val(Me.CHK_UNSET_REPRINT_SEARCH_SETPRINT.CheckState)), "Assign", Me.CHK_UNSET_REPRINT_SEARCH_SETPRINT)
     End Sub
 End Class

@@ -100,6 +100,11 @@ Partial Public Class MAINFORM
         Next
         'The bunk's commands stand in a group that no ribbon page holds: show it on the first page
         RBN_BACKUP.Groups.Insert(0, CellsRibbonPageGroup3)
+        CellsRibbonPageGroup3.ItemLinks.Add(Punkdashboard)
+        CellsRibbonPageGroup3.ItemLinks.Add(Dashboard)
+        CellsRibbonPageGroup3.ItemLinks.Add(BarButtonItem3)
+        'The home tiles stand in the main panel, under any screen opened later
+        Open_Screen("frmHome")
         Dim Args = My.Application.CommandLineArgs
         If Args.Count > 0 AndAlso GetType(MAINFORM).Assembly.GetType("CyneRen." & Args(0), False, True) IsNot Nothing Then Open_Screen(Args(0), Args.Skip(1).ToArray())
     End Sub
@@ -107,6 +112,7 @@ Partial Public Class MAINFORM
     ''' <summary>Opens a screen (its default instance) by form name inside the main window, set up as the screen expects from its opener.</summary>
     Public Function Open_Screen(ByVal FormName As String, ByVal ParamArray Args() As String) As Form
         Dim Frm As Form = CallByName(My.Forms, FormName, CallType.Get)
+        Frm.IsMdiContainer = False 'a form drawn as an MDI container (Dashboard) stands in the panel as a plain form
         Frm.TopLevel = False
         Frm.Dock = DockStyle.Fill
         MainPanel.Controls.Add(Frm)
@@ -114,6 +120,18 @@ Partial Public Class MAINFORM
         Frm.BringToFront()
         Return Frm
     End Function
+
+    Private Sub Punkdashboard_ItemClick(sender As Object, e As ItemClickEventArgs) Handles Punkdashboard.ItemClick
+        Open_Screen("frmHome")
+    End Sub
+
+    Private Sub Dashboard_ItemClick(sender As Object, e As ItemClickEventArgs) Handles Dashboard.ItemClick
+        Open_Screen("Dashboard")
+    End Sub
+
+    Private Sub BarButtonItem3_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem3.ItemClick
+        Open_Screen("GENERALOPTION")
+    End Sub
 
     Private Sub MainPanel_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles MainPanel.Paint
 

@@ -42,13 +42,13 @@ Public Class frmHome
         ' Max(Date) the last sale, or the start date if there was none. Accounts that share both
         ' name and phone are merged. A 1200 balance with a last sale 20 days ago counts; one 10
         ' days old does not.
-        TI_Agebalance.Elements(1).Text = SingleInteger("Select SUM(Balance) from (Select  Convert(Decimal(15,2),Sum(Balance)) as Balance from ( " & _
+        TI_Agebalance.Elements(1).Text = SingleDecimal("Select SUM(Balance) from (Select  Convert(Decimal(15,2),Sum(Balance)) as Balance from ( " & _
                                                       " Select (Select Startdate from Master_Company Where ID=1) as Date,Phone1,Name,(Select SUM(IsNull(Debit,0)-ISNULL(Credit,0)) from S_Accountledger  Where M.ID=Account) as Balance " & _
                                                       " from Master_Account M Where AccountType In (3)  " & _
                                                       " Union All  " & _
                                                       " Select Max(date) as Date,(Select Phone1  from Master_Account Where ID=M.Account ) as Phone1,(Select Name from Master_Account Where ID=M.Account ) as Name,0 as Balance from Sales_Header M Where Account In (Select ID from Master_Account Where   AccountType In (3)) " & _
                                                       " Group By Account  )T " & _
-                                                      " group by Name,Phone1 Having SUM(Balance)>0 And Datediff(Day,Max(Date),'" & Format(Date.Today, "MM/dd/yyyy") & "')>=15 )K ", False)
+                                                      " group by Name,Phone1 Having SUM(Balance)>0 And Datediff(Day,Max(Date),'" & Format(Date.Today, "MM/dd/yyyy") & "')>=15 )K ")
     End Sub
 
     Private Sub TI_Receivable_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles TI_Receivable.ItemClick
