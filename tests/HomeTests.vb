@@ -145,19 +145,17 @@ Public Class HomeTests
         Wizard.WizardControl1.BackButton.PerformClick()
         Assert.That(Wizard.WizardControl1.SelectedPage, Iz.SameAs(Wizard.WizardPage1))
         Wizard.Close()
-#If FORM3 Then
         Dim F3 = CType(Main().Open_Screen("Form3"), Form3)
         Dim Accounts = General_Class.SingleInteger("Select Count(*) From Master_Account Where AccountType In (27,1,5,22,23,24)", False)
         Assert.That(CType(F3.LookUpEdit1.Properties.DataSource, DataTable).Rows.Count, Iz.EqualTo(Accounts))
         Assert.That(F3.Account.ColumnEdit, Iz.SameAs(F3.AGrid))
         Assert.That(F3.GridView1.RowCount, Iz.EqualTo(1))
         F3.GridView1.SelectRow(0)
-        F3.GridControl1.Focus()
-        SendKeys.SendWait("{DELETE}")
-        Application.DoEvents()
+        Dim Table = F3.GridControl1.Controls.OfType(Of DataGridView).Single()
+        Table.GetType().GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Table, {New KeyEventArgs(Keys.Delete)})
         Assert.That(F3.GridView1.RowCount, Iz.EqualTo(0))
         F3.Close()
-#End If
+
     End Sub
 
     <Test>
