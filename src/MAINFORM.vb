@@ -108,6 +108,11 @@ Partial Public Class MAINFORM
         CellsRibbonPageGroup3.ItemLinks.Add(AC_ACCOUNTLEDGER)
         CellsRibbonPageGroup3.ItemLinks.Add(AC_GROUP_LEDGER)
         CellsRibbonPageGroup3.ItemLinks.Add(PR_STOCK_LEDGER)
+        CellsRibbonPageGroup3.ItemLinks.Add(Punkdashboard)
+        CellsRibbonPageGroup3.ItemLinks.Add(Dashboard)
+        CellsRibbonPageGroup3.ItemLinks.Add(BarButtonItem3)
+        'The home tiles stand in the main panel, under any screen opened later
+        Open_Screen("frmHome")
         Dim Args = My.Application.CommandLineArgs
         If Args.Count > 0 AndAlso GetType(MAINFORM).Assembly.GetType("CyneRen." & Args(0), False, True) IsNot Nothing Then Open_Screen(Args(0), Args.Skip(1).ToArray())
     End Sub
@@ -133,6 +138,7 @@ Partial Public Class MAINFORM
             Case "FRMLEDGER"
                 CType(Frm, frmLedger).RefName = If(Args.Length > 0, Args(0), General_Class.Report_Lookup({"", "ACCOUNT", ""}))
         End Select
+        Frm.IsMdiContainer = False 'a form drawn as an MDI container (Dashboard) stands in the panel as a plain form
         Frm.TopLevel = False
         Frm.Dock = DockStyle.Fill
         MainPanel.Controls.Add(Frm)
@@ -154,6 +160,18 @@ Partial Public Class MAINFORM
 
     Private Sub Report_ItemClick(sender As Object, e As ItemClickEventArgs) Handles AC_ACCOUNTLEDGER.ItemClick, AC_GROUP_LEDGER.ItemClick, PR_STOCK_LEDGER.ItemClick
         Open_Screen("MASTER_REPORT", e.Item.Name)
+    End Sub
+
+    Private Sub Punkdashboard_ItemClick(sender As Object, e As ItemClickEventArgs) Handles Punkdashboard.ItemClick
+        Open_Screen("frmHome")
+    End Sub
+
+    Private Sub Dashboard_ItemClick(sender As Object, e As ItemClickEventArgs) Handles Dashboard.ItemClick
+        Open_Screen("Dashboard")
+    End Sub
+
+    Private Sub BarButtonItem3_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem3.ItemClick
+        Open_Screen("GENERALOPTION")
     End Sub
 
     Private Sub MainPanel_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles MainPanel.Paint
