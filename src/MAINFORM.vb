@@ -106,6 +106,17 @@ Partial Public Class MAINFORM
 
     ''' <summary>Opens a screen (its default instance) by form name inside the main window, set up as the screen expects from its opener.</summary>
     Public Function Open_Screen(ByVal FormName As String, ByVal ParamArray Args() As String) As Form
+        Select Case FormName.ToUpper
+            Case "FRMSHIFTREGISTER"
+                'A dialog: the shift it opens becomes the current shift
+                Dim Register As New frmShiftregister
+                If Register.ShowDialog() = DialogResult.OK Then Shift_ID = Val(General_Class.SingleObject("Select Max(ID) From Shift_Register Where Name=@Name And Status='OPEN'", "@Name", Register.Text))
+                Return Register
+            Case "FRMADDSERVICE" 'a new service of the vehicle (Master_Account ID) named next
+                Return General_Class.Add_Vehicle_Service(Val(Args.FirstOrDefault()))
+            Case "FRMVEHICLESERVICE" 'the receipt/payment rows of the vehicle service (Vehicleservice ID) named next
+                Return General_Class.Vehicle_Service(Val(Args.FirstOrDefault()))
+        End Select
         Dim Frm As Form = CallByName(My.Forms, FormName, CallType.Get)
         Frm.TopLevel = False
         Frm.Dock = DockStyle.Fill
@@ -114,6 +125,10 @@ Partial Public Class MAINFORM
         Frm.BringToFront()
         Return Frm
     End Function
+
+    Private Sub SI_PUMB_CLOSING_ItemClick(sender As Object, e As ItemClickEventArgs) Handles SI_PUMB_CLOSING.ItemClick, BarButtonItem1.ItemClick
+        Open_Screen("Shitclosing")
+    End Sub
 
     Private Sub MainPanel_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles MainPanel.Paint
 

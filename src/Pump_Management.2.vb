@@ -105,6 +105,8 @@ Partial Public Class Pump_Management
             STR1 = ""
         End If
 
+        ' The Receipt cells below are typed in; Mono keeps every cell of a read-only column read-only.
+        Receipt.ReadOnly = False
         Using dt As DataTable = General_Class.Get_Datatable("select ID,Name +'/'+Capacity as Name,IsNull(OILType,'') as OILType from Tank_Master Order By Description")
             For i As Integer = 0 To dt.Rows.Count - 1
                 TDgv.Rows.Add()
@@ -112,7 +114,7 @@ Partial Public Class Pump_Management
                 TDgv.Rows(i).Cells(TankName.Name).Value = dt.Rows(i)(1)
                 TDgv.Rows(i).Tag = Val(dt.Rows(i)(0))
                 Dim open As Decimal = Val(General_Class.SingleDecimal("Select IsNull(OpeningStock,0) From Tank_Reading Where TankName='" & Val(dt.Rows(i)(0)) & "' and  date='" & Datevalue & "' " & STR1))
-                Dim openold As Decimal = Val(General_Class.SingleDecimal("Select IsNull(ClosingQty,0) From Tank_Reading Where TankName='" & Val(dt.Rows(i)(0)) & "' And Date='" & Format(CDate(Datevalue).AddDays(-1), "MM/dd/yyyy") & "' " & STR1))
+                Dim openold As Decimal = Val(General_Class.SingleDecimal("Select IsNull(ClosingQty,0) From Tank_Reading Where TankName='" & Val(dt.Rows(i)(0)) & "' And Date='" & Format(CDate(Datevalue).AddDays(-1), "MM/dd/yyyy") & "' Order By ID Desc"))
                 TDgv.Rows(i).Cells(Openingstock.Name).Value = open
                 If open = 0 Then
                     TDgv.Rows(i).Cells(Openingstock.Name).Value = openold
@@ -122,8 +124,8 @@ Partial Public Class Pump_Management
                 TDgv.Rows(i).Cells(Receipt.Name).ReadOnly = False
                 TDgv.Rows(i).Cells(Receipt.Name).Value = General_Class.SingleDecimal("Select Receipt from Tank_Reading Where TankName='" & Val(dt.Rows(i)(0)) & "' and date='" & Datevalue & "' " & STR1)
                 TDgv.Rows(i).Cells(TotalStock.Name).Value = Val(TDgv.Rows(i).Cells(Openingstock.Name).Value) + Val(TDgv.Rows(i).Cells(Receipt.Name).Value)
-                TDgv.Rows(i).Cells(SalesByMETER.Name).Value = General_Class.SingleDecimal("Select Convert(Decimal(15,0),IsNull(Sum(Balance),0)) +Convert(Decimal(15,0),IsNull(Sum(Testing),0)) from Pumpreading_Body where pumpname in ( select ID from Master_Account where accounttype=6 And Tank='" & dt.Rows(i)("ID") & "') and date='" & Datevalue & "' " & STR1)
-                TDgv.Rows(i).Cells(PUMPTest.Name).Value = General_Class.SingleDecimal("Select Convert(Decimal(15,0),isNull(Sum(Testing),0)) from Pumpreading_Body where pumpname in ( select ID from Master_Account where accounttype=6 And Tank='" & dt.Rows(i)("ID") & "') and date='" & Datevalue & "' " & STR1)
+                TDgv.Rows(i).Cells(SalesByMETER.Name).Value = General_Class.SingleDecimal("Select Convert(Decimal(15,0),IsNull(Sum(Balance),0)) +Convert(Decimal(15,0),IsNull(Sum(Testing),0)) from Pumpreading_Body where pumpname in ( select ID from Master_Account where accounttype=6 And Tank='" & dt.Rows(i)("ID") & "') and date='" & Datevalue & "' " & STR1.Replace("ShiftID", "Shift"))
+                TDgv.Rows(i).Cells(PUMPTest.Name).Value = General_Class.SingleDecimal("Select Convert(Decimal(15,0),isNull(Sum(Testing),0)) from Pumpreading_Body where pumpname in ( select ID from Master_Account where accounttype=6 And Tank='" & dt.Rows(i)("ID") & "') and date='" & Datevalue & "' " & STR1.Replace("ShiftID", "Shift"))
                 TDgv.Rows(i).Tag = General_Class.SingleInteger("Select ID from Tank_Reading Where TankName='" & Val(dt.Rows(i)(0)) & "' and date='" & Datevalue & "' " & STR1, False)
                 TDgv.Rows(i).Cells(CumulativeSales.Name).Tag = Val(General_Class.SingleDecimal("Select Convert(Decimal(15,2),IsNull(Max(CumulativeSales),0)) From Tank_Reading Where TankName='" & Val(dt.Rows(i)(0)) & "' and date='" & Datevalue & "' " & STR1))
                 TDgv.Rows(i).Cells(NETSales.Name).Value = Val(TDgv.Rows(i).Cells(SalesByMETER.Name).Value) - Val(TDgv.Rows(i).Cells(PUMPTest.Name).Value)

@@ -32,7 +32,7 @@ Public Class Pumpreading
         Dim openingvalue As Decimal = Val(SingleDecimal("Select Opening From " & Tablename & " Where Pumpname='" & Val(DT.Rows(I)(0)) & "' And  Date='" & Datevalue & "'"))
         ' The previous day is formatted the same way as Datevalue so the string comparison in the
         ' query matches.
-        Dim closingvalue As Decimal = Val(SingleDecimal("Select Closing From " & Tablename & " Where Pumpname='" & Val(DT.Rows(I)(0)) & "' And Date='" & Format(CDate(Datevalue).AddDays(-1), "MM/dd/yyyy") & "'"))
+        Dim closingvalue As Decimal = Val(SingleDecimal("Select Closing From " & Tablename & " Where Pumpname='" & Val(DT.Rows(I)(0)) & "' And Date='" & Format(Date.Parse(Datevalue, Globalization.CultureInfo.InvariantCulture).AddDays(-1), "MM/dd/yyyy") & "'"))
         ' The opening always becomes the previous day's closing. Red marks a day whose stored
         ' opening differs from that carried-over value.
         If openingvalue <> closingvalue Then
@@ -265,9 +265,9 @@ Public Class Pumpreading
       If Val(Val(dgv.Rows(i).Cells("GPumpname").Tag)) = 0 Then
       Else
         process = Cmd_Execute("Insert Into " & Tablename & " (Date,Pumpname,Opening,Closing,Testing,Balance,Salesrate,Billing,Missing)Values('" & Datevalue & "','" & Val(dgv.Rows(i).Cells("GPumpname").Tag) & "','" & Val(dgv.Rows(i).Cells("GOpening").Value) & "','" & Val(dgv.Rows(i).Cells("GClosing").Value) & "','" & Val(dgv.Rows(i).Cells("GTesting").Value) & "','" & Val(dgv.Rows(i).Cells("GBalance").Value) & "','" & Val(dgv.Rows(i).Cells(SRate.Name).Value) & "','" & Val(dgv.Rows(i).Cells(Billing.Name).Value) & "','" & Val(dgv.Rows(i).Cells(Missing.Name).Value) & "')")
-        Cmd_Execute("Insert Into Bunk_Stock(Date,Petrol,Diesel)Values('" & Datevalue & "','" & Val(PetrolTxt.Text) & "','" & Val(DieselTxt.Text) & "')")
       End If
     Next
+    Cmd_Execute("Insert Into Bunk_Stock(Date,Petrol,Diesel)Values('" & Datevalue & "','" & Val(PetrolTxt.Text) & "','" & Val(DieselTxt.Text) & "')")
     ' Save(1) from the daily report shows no message on success, but it still reports a failure.
     ' process holds the result of the last pump insert.
     If opt = 0 Or process = False Then
@@ -381,7 +381,7 @@ Public Class Pumpreading
 
     Using DS As New frmMonthCalender
       Try
-        DS.MCalender.SetDate(Datevalue)
+        DS.MCalender.SetDate(Date.Parse(Datevalue, Globalization.CultureInfo.InvariantCulture))
       Catch ex As Exception
       End Try
       If DS.ShowDialog = DialogResult.OK Then
@@ -435,7 +435,10 @@ Public Class Pumpreading
       REP_Panel.Visible = True
 
       Dim CReport As New Daily_Generate
+      CReport.Datevalue = Format(Date.Parse(Datevalue, Globalization.CultureInfo.InvariantCulture), "yyyy-MM-dd")
+      CReport.tdate.Text = tdate.Text
       CReport.TopLevel = False
+      CReport.Loadform(CReport.Datevalue)
       REP_Panel.Dock = DockStyle.Fill
       REP_Panel.Controls.Clear()
       REP_Panel.Controls.Add(CReport)

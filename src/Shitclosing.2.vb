@@ -189,6 +189,8 @@ Partial Public Class Shitclosing
                 tdate.Tag = Format(Shiftdate.Rows(0).Item(0), "yyyy-MM-dd")
             End If
         End If
+        ' The shift's date (else today) starts the shift report and the month picker.
+        Datevalue = If(Val(LShift.Tag) <> 0, tdate.Tag, Format(Now.Date, "yyyy-MM-dd"))
 
         LRDate.Text = Format(Now.Date, "dd/MM/yyyy") : LRDate.Tag = Format(Now.Date, "yyyy-MM-dd")
         CPDate.Text = Format(Now.Date, "dd/MM/yyyy") : CPDate.Tag = Format(Now.Date, "yyyy-MM-dd")

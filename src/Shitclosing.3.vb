@@ -36,11 +36,12 @@ Partial Public Class Shitclosing
                 Dim Petrol As Decimal = Nothing
                 Dim diesel As Decimal = Nothing
                 Dim power As Decimal = Nothing
-                If Mygt.Rows.Count <> 0 Then
-                    Petrol = Val(Mygt.Rows(0)(0))
-                    diesel = Val(Mygt.Rows(0)(1))
-                    power = Val(Mygt.Rows(0)(2))
-                End If
+                ' One row per nozzle reading: the salesman's litres are their sums.
+                For Each Reading As DataRow In Mygt.Rows
+                    Petrol += Val(Reading(0))
+                    diesel += Val(Reading(1))
+                    power += Val(Reading(2))
+                Next
                 Dim closetime As New frmDatesearch
                 If dclosedate IsNot Nothing Then
                     closetime.MCalender.Value = dclosedate.Value

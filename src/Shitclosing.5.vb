@@ -39,6 +39,8 @@ Partial Public Class Shitclosing
                         General_Class.Cmd_Execute("Update Shiftclose_Header Set Manager='" & Val(Manage_r) & "',TimeofClose='" & Format(f.MCalender.Value, "yyyy-MM-dd HH:mm:ss") & "',Status='CLOSED' Where Status='OPEN' And ID='" & ID & "'")
 
                         LoadAttendance()
+                        ' The row now reads CLOSED: the collection must not open for it in this click.
+                        Exit Sub
                     End If
                 End If
             End If
@@ -53,12 +55,12 @@ Partial Public Class Shitclosing
                         Dim p As Decimal = 0
                         Dim Dd As Decimal = 0
                         Dim Pp As Decimal = 0
-                        If Not (dt.Rows.Count = 0) Then
-                            p = Val(dt.Rows(0).Item(0))
-                            Dd = Val(dt.Rows(0).Item(1))
-                            Pp = Val(dt.Rows(0).Item(2))
-
-                        End If
+                        ' One row per nozzle reading: the salesman's litres are their sums.
+                        For Each Reading As DataRow In dt.Rows
+                            p += Val(Reading.Item(0))
+                            Dd += Val(Reading.Item(1))
+                            Pp += Val(Reading.Item(2))
+                        Next
                         Dim f As New frmShiftCollection
                         f.HID = ID
                         f.SalesmanID = Val(ADgv.Rows(e.RowIndex).Cells(ASalesman.Name).Tag)

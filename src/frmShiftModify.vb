@@ -50,7 +50,7 @@ Public Class frmShiftModify
                 MsgBox(s.ToString + " Pump Nosil Readings not closed , please finish first and then start to modify", MsgBoxStyle.OkCancel, s.ToString + " Still in opened")
                 Exit Sub
             End If
-            Dim t As String = SingleString("Select Name from Shift_Register  Where ID =(select max(Shift) from pumpreading_body where Status='OPEN')")
+            Dim t As String = SingleString("Select Name from Shift_Register  Where ID =(select max(Shift) from Shiftclose_Header where Status='OPEN')")
             If Not t = "" Then
                 MsgBox(t + " shiftattendance not closed , please finish first and then start to modify", MsgBoxStyle.OkCancel, t + " Still in opened")
                 Exit Sub
@@ -68,6 +68,7 @@ Public Class frmShiftModify
                 End If
                 If MsgBox("Confirm To Open", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                     If Cmd_Execute("Update Shift_Register Set Status='OPEN' WHERE ID='" & Val(Dgv.Rows(e.RowIndex).Tag) & "'") Then
+                        MAINFORM.Shift_ID = Val(Dgv.Rows(e.RowIndex).Tag)
                         LoadData()
                     End If
                 End If
@@ -77,6 +78,7 @@ Public Class frmShiftModify
 
                 If MsgBox("Confirm To Close", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                     If Cmd_Execute("Update Shift_Register Set Status='CLOSED' WHERE ID='" & Val(Dgv.Rows(e.RowIndex).Tag) & "'") Then
+                        If MAINFORM.Shift_ID = Val(Dgv.Rows(e.RowIndex).Tag) Then MAINFORM.Shift_ID = 0
                         LoadData()
                     End If
                 End If
