@@ -111,6 +111,7 @@ Partial Public Class MAINFORM
         CellsRibbonPageGroup3.ItemLinks.Add(Punkdashboard)
         CellsRibbonPageGroup3.ItemLinks.Add(Dashboard)
         CellsRibbonPageGroup3.ItemLinks.Add(BarButtonItem3)
+        Bill_Items()
         'The home tiles stand in the main panel, under any screen opened later
         Open_Screen("frmHome")
         Dim Args = My.Application.CommandLineArgs

@@ -13,10 +13,11 @@ Public Class RawPrinterHelper
         Using Doc As New PrintDocument, TextFont As New Font(FontFamily.GenericMonospace, 10)
             If szPrinterName <> "" Then Doc.PrinterSettings.PrinterName = szPrinterName
             Doc.DocumentName = "Bill"
+            MonoPrintController.Use(Doc)
             AddHandler Doc.PrintPage,
                 Sub(sender As Object, e As PrintPageEventArgs)
                     Dim Top As Single = e.MarginBounds.Top
-                    Dim LineHeight As Single = TextFont.GetHeight(e.Graphics)
+                    Dim LineHeight As Single = TextFont.GetHeight(100.0F)
                     Do While NextLine < Lines.Length AndAlso (Top + LineHeight <= e.MarginBounds.Bottom OrElse Top = e.MarginBounds.Top)
                         e.Graphics.DrawString(Lines(NextLine), TextFont, Brushes.Black, e.MarginBounds.Left, Top, StringFormat.GenericTypographic)
                         Top += LineHeight

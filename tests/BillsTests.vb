@@ -1,0 +1,304 @@
+Imports CyneRen
+
+''' <summary>
+''' J14-J18: the bill designers, bill output and the bill settings screens, opened from the main window. Layouts are
+''' made through the designers' own menus and property grids; the fixture's sales voucher is printed through them on
+''' the CUPS PDF printer "PDF" (stubs/Printer/start), whose PDFs in ~/PDF are read back with pdftotext.
+''' </summary>
+<TestFixture, Apartment(Threading.ApartmentState.STA)>
+Public Class BillsTests
+
+    Private ReadOnly K As String = "B" & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper
+    Private VNo, Oil, Kind As String
+
+    <OneTimeSetUp>
+    Public Sub Voucher()
+        VNo = K & "S1" : Oil = K & " OIL" : Kind = K & "KIND"
+        Exec("Insert Into Master_Product(Name,IsGroup) Values(@N,0)", "@N", Oil)
+        Exec("Insert Into Sales_Header(VNo,Date,NetAmount) Values(@V,@D,1234.50)", "@V", VNo, "@D", New Date(2030, 3, 1))
+        For Each Amount In {1000.25D, 234.25D}
+            Exec("Insert Into Sales_Body(VNo,Product,Quantity,NetAmount) Values(@V,(Select ID From Master_Product Where Name=@N),1,@A)", "@V", VNo, "@N", Oil, "@A", Amount)
+        Next
+        CyneRen.My.MySettings.Default.PRINTER1 = "PDF"
+    End Sub
+
+    <OneTimeTearDown>
+    Public Sub Clean()
+        For Each T In {"GUI", "CUI"}
+            For Each Part In {"Field", "Line"}
+                Exec("Delete From " & T & "_" & Part & "_Settings Where Bill_ID In (Select ID From " & T & "_Page_Settings Where BillName Like @K)", "@K", K & "%")
+            Next
+            Exec("Delete From " & T & "_Page_Settings Where BillName Like @K", "@K", K & "%")
+        Next
+        Exec("Delete From Sales_Body Where VNo Like @K", "@K", K & "%")
+        Exec("Delete From Sales_Header Where VNo Like @K", "@K", K & "%")
+        Exec("Delete From Master_Product Where Name Like @K", "@K", K & "%")
+    End Sub
+
+    ' ---- helpers ----
+
+    Private Shared Sub Exec(ByVal Sql As String, ByVal ParamArray Args() As Object)
+        Assert.That(General_Class.Cmd_Execute(Sql, Args), Iz.True, Sql)
+    End Sub
+
+    Private Shared Function Table(ByVal Sql As String, ByVal ParamArray Args() As Object) As DataTable
+        Return General_Class.Get_Datatable(Sql, Args)
+    End Function
+
+    Private Shared Function Main() As MAINFORM
+        Dim M = CyneRen.My.MyProject.Forms.MAINFORM
+        M.Show()
+        Application.DoEvents()
+        Return M
+    End Function
+
+    ''' <summary>Selects a tree node as a click does: section by name, then line and field names below it.</summary>
+    Private Shared Sub Pick(ByVal Tree As TreeView, ByVal ParamArray Path() As String)
+        Dim Node As TreeNode = Tree.Nodes(0)
+        For Each P In Path
+            Node = Node.Nodes(P)
+        Next
+        Tree.SelectedNode = Node
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Edits a property in the property grid as a user does: its row selected, the value entered through the grid.</summary>
+    Private Shared Sub Edit(ByVal Grid As PropertyGrid, ByVal Name As String, ByVal Value As Object)
+        Dim Root As GridItem = Grid.SelectedGridItem
+        Do While Root.Parent IsNot Nothing
+            Root = Root.Parent
+        Loop
+        Dim Item = Find(Root, Name)
+        Assert.That(Item, Iz.Not.Null, Name & " in " & Grid.SelectedObject.GetType().Name & String.Join("|", Dialogs.Seen))
+        Item.Select()
+        Dim Args As Object() = {Value, Nothing}
+        Item.GetType().GetMethod("SetValue", {GetType(Object), GetType(String).MakeByRefType()}).Invoke(Item, Args)
+        Assert.That(Args(1), Iz.Null, Name)
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function Find(ByVal Item As GridItem, ByVal Name As String) As GridItem
+        If Item.Label = Name Then Return Item
+        For Each C As GridItem In Item.GridItems
+            Dim F = Find(C, Name)
+            If F IsNot Nothing Then Return F
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>Answers the next Newvoucher (new bill name and kind) with OK.</summary>
+    Private Shared Sub NewBill(ByVal Name As String, ByVal Kind As String)
+        Dialogs.Answer(Sub(f)
+                           With DirectCast(f, Newvoucher)
+                               .NewBillName.Text = Name : .BillFor.Text = Kind : .OK_Button.PerformClick()
+                           End With
+                       End Sub)
+    End Sub
+
+    ''' <summary>Answers the next Searchvoucher with the bill of that name.</summary>
+    Private Shared Sub PickBill(ByVal Name As String)
+        Dialogs.Answer(Sub(f)
+                           With DirectCast(f, Searchvoucher)
+                               .BillList.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("BillName").Value.ToString = Name).Selected = True
+                               .OK_Button.PerformClick()
+                           End With
+                       End Sub)
+    End Sub
+
+    Private Shared Sub InputText(ByVal Text As String)
+        Dialogs.Answer(Sub(f)
+                           All(f).OfType(Of TextBox).First().Text = Text
+                           f.AcceptButton.PerformClick()
+                       End Sub)
+    End Sub
+
+    ''' <summary>A click on a control that works as a button (a LabelControl).</summary>
+    Private Shared Sub Click(ByVal C As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(C, {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function All(ByVal C As Control) As IEnumerable(Of Control)
+        Return C.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(All(x)))
+    End Function
+
+    Private Shared ReadOnly PdfDir As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+
+    Private Shared Function Pdfs() As List(Of String)
+        Return If(IO.Directory.Exists(PdfDir), IO.Directory.GetFiles(PdfDir, "*.pdf").ToList(), New List(Of String))
+    End Function
+
+    ''' <summary>The pages' text of the PDF that the printer writes after Before was taken (pdftotext -layout).</summary>
+    Private Shared Function Printed(ByVal Before As List(Of String)) As String()
+        Dim Limit = Now.AddSeconds(60)
+        Do
+            Dim NewFiles = Pdfs().Except(Before).ToList()
+            If NewFiles.Count > 0 Then
+                Threading.Thread.Sleep(1000)
+                Dim P = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & NewFiles(0) & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                Dim Text = P.StandardOutput.ReadToEnd()
+                P.WaitForExit()
+                Return Text.TrimEnd(ChrW(12), vbLf).Split(ChrW(12))
+            End If
+            Assert.That(Now, Iz.LessThan(Limit), "no PDF printed")
+            Threading.Thread.Sleep(300)
+            Application.DoEvents()
+        Loop
+    End Function
+
+    Private Function Gui() As GUI_Voucher
+        Main().BL_GUI_DESIGNER.PerformClick()
+        Return CyneRen.My.MyProject.Forms.GUI_Voucher
+    End Function
+
+    Private Function Cui() As CUI_Voucher
+        Main().BL_CUI_DESIGNER.PerformClick()
+        Return CyneRen.My.MyProject.Forms.CUI_Voucher
+    End Function
+
+    ''' <summary>
+    ''' A graphical layout made through the designer: page on Sales_Body by VNo printing to PDF, a header line with the
+    ''' voucher number, a body line with product name and amount, a footer line with the amount in words (OnPage Last).
+    ''' </summary>
+    Private Function Design_Gui(ByVal Name As String, ByVal Rows As Integer) As Integer
+        Dim G = Gui()
+        Pick(G.TreeView)
+        NewBill(Name, Kind)
+        G.CMINewbill.PerformClick()
+        Edit(G.PropertyGrid1, "P19_Table", "Sales_Body+Sales_Header+Master_Product")
+        Edit(G.PropertyGrid1, "P20_BaseTable", "Sales_Body")
+        Edit(G.PropertyGrid1, "P21_BaseField", "VNo")
+        Edit(G.PropertyGrid1, "P18_Printername", "PDF")
+        Edit(G.PropertyGrid1, "P15_Rows", CStr(Rows))
+        Pick(G.TreeView, "HEADER")
+        G.CMINewline.PerformClick()
+        Pick(G.TreeView, "HEADER", "Line1")
+        Edit(G.PropertyGrid1, "L16_OnPage", "First")
+        G.CMINewfield.PerformClick()
+        Edit(G.PropertyGrid1, "F25_Prefix", "BILL ")
+        Edit(G.PropertyGrid1, "F43_Table", "Sales_Header")
+        Edit(G.PropertyGrid1, "F44_Field", "VNo")
+        Pick(G.TreeView, "BODY")
+        G.CMINewline.PerformClick()
+        Pick(G.TreeView, "BODY", "Line1")
+        G.CMINewfield.PerformClick()
+        Edit(G.PropertyGrid1, "F17_Size", New Drawing.Size(400, 20))
+        Edit(G.PropertyGrid1, "F44_Field", "Product")
+        Edit(G.PropertyGrid1, "F45_Table_I", "Master_Product")
+        Edit(G.PropertyGrid1, "F46_Field_I", "ID")
+        Edit(G.PropertyGrid1, "F47_Show_I", "Name")
+        G.CMINewfield.PerformClick()
+        Edit(G.PropertyGrid1, "F44_Field", "NetAmount")
+        Edit(G.PropertyGrid1, "F21_DataType", "Number")
+        Edit(G.PropertyGrid1, "F22_DecimalPlace", "2")
+        Pick(G.TreeView, "FOOTER")
+        G.CMINewline.PerformClick()
+        Pick(G.TreeView, "FOOTER", "Line1")
+        Edit(G.PropertyGrid1, "L16_OnPage", "Last")
+        G.CMINewfield.PerformClick()
+        Edit(G.PropertyGrid1, "F43_Table", "Sales_Header")
+        Edit(G.PropertyGrid1, "F44_Field", "NetAmount")
+        Edit(G.PropertyGrid1, "F21_DataType", "Number")
+        Edit(G.PropertyGrid1, "F22_DecimalPlace", "2")
+        Edit(G.PropertyGrid1, "F23_Numbertoword", True)
+        Edit(G.PropertyGrid1, "F25_Prefix", "Rupees ")
+        Edit(G.PropertyGrid1, "F26_Suffix", " Only")
+        Return Val(General_Class.SingleObject("Select ID From GUI_Page_Settings Where BillName=@N", "@N", Name))
+    End Function
+
+    ''' <summary>
+    ''' A character layout made through the designer: 40 characters wide, margins 2/1, on Sales_Body by VNo printing to
+    ''' Printer1 (My.Settings: PDF); a "=" border line, a header line with the voucher number (12 characters) and the
+    ''' net amount right-aligned in 14, a body line with product name (20) and amount right-aligned (12).
+    ''' </summary>
+    Private Function Design_Cui(ByVal Name As String) As Integer
+        Dim C = Cui()
+        Pick(C.TreeView)
+        NewBill(Name, Kind)
+        C.CMINewbill.PerformClick()
+        Edit(C.PropertyGrid1, "P19_Table", "Sales_Body+Sales_Header+Master_Product")
+        Edit(C.PropertyGrid1, "P20_BaseTable", "Sales_Body")
+        Edit(C.PropertyGrid1, "P21_BaseField", "VNo")
+        Edit(C.PropertyGrid1, "P16_Size", New Drawing.Size(40, 20))
+        Edit(C.PropertyGrid1, "P12_Margin", New Padding(2, 1, 1, 1))
+        Pick(C.TreeView, "HEADER")
+        C.CMINewline.PerformClick()
+        C.CMINewline.PerformClick()
+        Pick(C.TreeView, "HEADER", "Line1")
+        Edit(C.PropertyGrid1, "L11_Border", True)
+        Edit(C.PropertyGrid1, "L13_Borderstyle", "DrawDoubleLine")
+        Pick(C.TreeView, "HEADER", "Line2")
+        C.CMINewfield.PerformClick()
+        Edit(C.PropertyGrid1, "F17_Size", New Drawing.Size(12, 1))
+        Edit(C.PropertyGrid1, "F43_Table", "Sales_Header")
+        Edit(C.PropertyGrid1, "F44_Field", "VNo")
+        C.CMINewfield.PerformClick()
+        Edit(C.PropertyGrid1, "F17_Size", New Drawing.Size(14, 1))
+        Edit(C.PropertyGrid1, "F19_Horizantal", "2.Right")
+        Edit(C.PropertyGrid1, "F43_Table", "Sales_Header")
+        Edit(C.PropertyGrid1, "F44_Field", "NetAmount")
+        Edit(C.PropertyGrid1, "F21_DataType", "Number")
+        Edit(C.PropertyGrid1, "F22_DecimalPlace", "2")
+        Pick(C.TreeView, "BODY")
+        C.CMINewline.PerformClick()
+        Pick(C.TreeView, "BODY", "Line1")
+        C.CMINewfield.PerformClick()
+        Edit(C.PropertyGrid1, "F17_Size", New Drawing.Size(20, 1))
+        Edit(C.PropertyGrid1, "F44_Field", "Product")
+        Edit(C.PropertyGrid1, "F45_Table_I", "Master_Product")
+        Edit(C.PropertyGrid1, "F46_Field_I", "ID")
+        Edit(C.PropertyGrid1, "F47_Show_I", "Name")
+        C.CMINewfield.PerformClick()
+        Edit(C.PropertyGrid1, "F17_Size", New Drawing.Size(12, 1))
+        Edit(C.PropertyGrid1, "F19_Horizantal", "2.Right")
+        Edit(C.PropertyGrid1, "F44_Field", "NetAmount")
+        Edit(C.PropertyGrid1, "F21_DataType", "Number")
+        Edit(C.PropertyGrid1, "F22_DecimalPlace", "2")
+        Return Val(General_Class.SingleObject("Select ID From CUI_Page_Settings Where BillName=@N", "@N", Name))
+    End Function
+
+    ' ---- J14 ----
+    <Test>
+    Public Sub J14_GraphicalDesigner_BillLinesAndFieldsMadeThroughTheMenusAndGrid_AreSaved()
+        Dialogs.Reset()
+        Dim ID = Design_Gui(K & "G14", 10)
+        Dim Page = Table("Select BillFor,Tables,BaseTable,BaseField,PrinterName,PaperRows,PaperType,Width,Height From GUI_Page_Settings Where ID=@ID", "@ID", ID)
+        Assert.That(Page.Rows(0).ItemArray.Select(Function(x) x.ToString), Iz.EqualTo({Kind, "Sales_Body+Sales_Header+Master_Product", "Sales_Body", "VNo", "PDF", "10", "Standard", "800", "600"}))
+        Dim Lines = Table("Select LineHead,LineName,OnPage,Width From GUI_Line_Settings Where Bill_ID=@ID Order By ID", "@ID", ID)
+        Assert.That(Lines.Rows.Cast(Of DataRow).Select(Function(r) String.Join("/", r.ItemArray)), Iz.EqualTo({"HEADER/Line1/First/750", "BODY/Line1/All/750", "FOOTER/Line1/Last/750"}))
+        Dim Fields = Table("Select L.LineHead,F.FieldName,F.Width,F.BaseTable,F.BaseField,F.Table1,F.Show1,F.DataType,F.Prefix From GUI_Field_Settings F Join GUI_Line_Settings L On L.ID=F.Line_ID Where F.Bill_ID=@ID Order By F.ID", "@ID", ID)
+        Assert.That(Fields.Rows.Cast(Of DataRow).Select(Function(r) String.Join("/", r.ItemArray)), Iz.EqualTo({
+            "HEADER/Field1/750/Sales_Header/VNo///Text/BILL ", "BODY/Field1/400/Sales_Body/Product/Master_Product/Name/Text/",
+            "BODY/Field2/350/Sales_Body/NetAmount///Number/", "FOOTER/Field1/750/Sales_Header/NetAmount///Number/Rupees "}))
+        Assert.That(Dialogs.Seen.Where(Function(x) x.Contains("rror")), Iz.Empty)
+    End Sub
+
+    ' ---- J15 ----
+    <Test>
+    Public Sub J15_GraphicalOutput_TheSavedVoucherPrintsThroughTheLayout()
+        Dialogs.Reset()
+        Dim ID = Design_Gui(K & "G15", 10)
+        Dim G = Gui()
+        Pick(G.TreeView)
+        PickBill(K & "G15")
+        G.CMIOpenbill.PerformClick()
+        G.TVNo.Text = VNo
+        Dim Before = Pdfs()
+        Click(G.PRINTING)
+        Dim Pages = Printed(Before)
+        Console.WriteLine("DBG " & String.Join(" || ", Dialogs.Seen))
+        Assert.That(Pages.Length, Iz.EqualTo(1))
+        StringAssert.Contains("BILL " & VNo, Pages(0))
+        StringAssert.IsMatch(Oil & " +1000\.25", Pages(0))
+        StringAssert.IsMatch(Oil & " +234\.25", Pages(0))
+        StringAssert.Contains("Rupees One Thousand Two Hundred Thirty Four Only", Pages(0))
+        Click(G.Preview)
+        Dim Preview = G.PREVIEWPANEL.Controls.OfType(Of PrintPreviewControl).Single()
+        Assert.That(Preview.Document, Iz.SameAs(G.PrintDocument1))
+        Click(G.PreviewOnTab)
+        Assert.That(Main().MainPanel.Controls(0), Iz.SameAs(Main().PreviewTABOBject))
+        Main().PreviewTABOBject.Close()
+        Assert.That(Dialogs.Seen.Where(Function(x) x.Contains("rror")), Iz.Empty)
+    End Sub
+
+End Class
