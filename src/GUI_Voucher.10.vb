@@ -13,6 +13,10 @@ Partial Public Class GUI_Voucher
         MonoPrintController.Use(PrintDocument1)
     End Sub
 
+    Private Sub PrintDocument1_EndPrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument1.EndPrint
+        MonoPrintController.Use(PrintDocument1, True)
+    End Sub
+
     ''' <summary>The tab preview (MAINFORM.PreviewTABOBject) shown in the main window's panel, in front of the screens there.</summary>
     Private Sub Show_PreviewTab()
         Dim Preview As PrintPreviewDialog = MAINFORM.PreviewTABOBject

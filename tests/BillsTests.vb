@@ -286,7 +286,6 @@ Public Class BillsTests
         Dim Before = Pdfs()
         Click(G.PRINTING)
         Dim Pages = Printed(Before)
-        Console.WriteLine("DBG " & String.Join(" || ", Dialogs.Seen))
         Assert.That(Pages.Length, Iz.EqualTo(1))
         StringAssert.Contains("BILL " & VNo, Pages(0))
         StringAssert.IsMatch(Oil & " +1000\.25", Pages(0))
@@ -299,6 +298,81 @@ Public Class BillsTests
         Assert.That(Main().MainPanel.Controls(0), Iz.SameAs(Main().PreviewTABOBject))
         Main().PreviewTABOBject.Close()
         Assert.That(Dialogs.Seen.Where(Function(x) x.Contains("rror")), Iz.Empty)
+    End Sub
+
+    ' ---- J16 ----
+    <Test>
+    Public Sub J16_CharacterDesigner_BillLinesAndFieldsMadeThroughTheMenusAndGrid_AreSaved()
+        Dialogs.Reset()
+        Dim ID = Design_Cui(K & "C16")
+        Dim Page = Table("Select BillFor,Tables,BaseTable,BaseField,PrinterName,Width,MLeft,MTop,MRight,MBottom,PaperType,PaperRows From CUI_Page_Settings Where ID=@ID", "@ID", ID)
+        Assert.That(Page.Rows(0).ItemArray.Select(Function(x) x.ToString), Iz.EqualTo({Kind, "Sales_Body+Sales_Header+Master_Product", "Sales_Body", "VNo", "Printer1", "40", "2", "1", "1", "1", "Standard", "15"}))
+        Dim Lines = Table("Select LineHead,LineName,Border,BorderStyle,Width From CUI_Line_Settings Where Bill_ID=@ID Order By ID", "@ID", ID)
+        Assert.That(Lines.Rows.Cast(Of DataRow).Select(Function(r) String.Join("/", r.ItemArray)), Iz.EqualTo({"HEADER/Line1/True/DrawDoubleLine/37", "HEADER/Line2/False/DrawLine/37", "BODY/Line1/False/DrawLine/37"}))
+        Dim Fields = Table("Select L.LineName,F.FieldName,F.Width,F.Horizantal,F.BaseTable,F.BaseField,F.Table1,F.Show1,F.DataType From CUI_Field_Settings F Join CUI_Line_Settings L On L.ID=F.Line_ID Where F.Bill_ID=@ID Order By F.ID", "@ID", ID)
+        Assert.That(Fields.Rows.Cast(Of DataRow).Select(Function(r) String.Join("/", r.ItemArray)), Iz.EqualTo({
+            "Line2/Field1/12/0.Left/Sales_Header/VNo///Text", "Line2/Field2/14/2.Right/Sales_Header/NetAmount///Number",
+            "Line1/Field1/20/0.Left/Sales_Body/Product/Master_Product/Name/Text", "Line1/Field2/12/2.Right/Sales_Body/NetAmount///Number"}))
+        Assert.That(Dialogs.Seen.Where(Function(x) x.Contains("rror")), Iz.Empty)
+    End Sub
+
+    ' ---- J17 ----
+    <Test>
+    Public Sub J17_CharacterOutput_TheSavedVoucherPreviewsAndPrintsAsText()
+        Dialogs.Reset()
+        Design_Cui(K & "C17")
+        Dim C = Cui()
+        Pick(C.TreeView)
+        Dialogs.Answer(Sub(f)
+                           With DirectCast(f, Searchvoucher)
+                               .BillList.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("BillName").Value.ToString = K & "C17").Selected = True
+                               .OK_Button.PerformClick()
+                           End With
+                       End Sub)
+        C.CMIOpenbill.PerformClick()
+        C.TVNo.Text = VNo
+        Click(C.Preview)
+        Dim Text = C.PRINTTEXT.Text.Replace(vbCrLf, vbLf).Split(vbLf)
+        StringAssert.Contains(VNo, Text(2))
+        StringAssert.Contains("1234.50", Text(2))
+        Assert.That(Text.Count(Function(l) l.Contains(Oil)), Iz.EqualTo(2))
+        Dim Before = Pdfs()
+        Click(C.PRINTING)
+        Dim Pages = Printed(Before)
+        StringAssert.IsMatch(VNo & " +1234\.50", Pages(0))
+        StringAssert.IsMatch(Oil & " +1000\.25", Pages(0))
+        Assert.That(Dialogs.Seen.Where(Function(x) x.Contains("rror") Or x.Contains("rinter")), Iz.Empty)
+    End Sub
+
+    ' ---- J18 ----
+    <Test>
+    Public Sub J18_SettingsScreens_ListBothLayoutsAndPreviewTheVoucher()
+        Dialogs.Reset()
+        Design_Gui(K & "G18", 10)
+        Design_Cui(K & "C18")
+        Main().BL_GUI_SETTINGS.PerformClick()
+        Dim SG = CyneRen.My.MyProject.Forms.frmSET_GUI_BILL
+        Dim Group = SG.AC.Elements.Cast(Of DevExpress.XtraBars.Navigation.AccordionControlElement).Single(Function(x) x.Text = Kind.ToUpper)
+        Dim Layout = Group.Elements.Cast(Of DevExpress.XtraBars.Navigation.AccordionControlElement).Single(Function(x) x.Text.StartsWith(K & "G18"))
+        InputText(VNo)
+        SG.AC.PerformClick(Layout)
+        Dim Preview = SG.PanelControl1.Controls.OfType(Of frmPreviewdialog).Single()
+        Assert.That(Preview.LVNo.Text, Iz.EqualTo(VNo))
+        Assert.That(Preview.PrintPreviewControl1.Document, Iz.SameAs(CyneRen.My.MyProject.Forms.GUI_Voucher.PrintDocument1))
+        Dim Before = Pdfs()
+        Preview.BTNPrint.PerformClick()
+        StringAssert.Contains("BILL " & VNo, Printed(Before)(0))
+        Main().BL_CUI_SETTINGS.PerformClick()
+        Dim SC = CyneRen.My.MyProject.Forms.frmSET_CUI_BILL
+        Dim CLayout = SC.AC.Elements.Cast(Of DevExpress.XtraBars.Navigation.AccordionControlElement).Single(Function(x) x.Text = Kind.ToUpper).Elements.Cast(Of DevExpress.XtraBars.Navigation.AccordionControlElement).Single(Function(x) x.Text.StartsWith(K & "C18"))
+        InputText(VNo)
+        SC.AC.PerformClick(CLayout)
+        Assert.That({SC.Printername.Text, SC.Printertext.Text}, Iz.EqualTo({"Printer1", "PDF"}))
+        StringAssert.Contains(Oil, SC.PRINTTEXT.Text)
+        Before = Pdfs()
+        Click(SC.LabelControl1)
+        StringAssert.IsMatch(VNo & " +1234\.50", Printed(Before)(0))
+        Assert.That(Dialogs.Seen.Where(Function(x) x.Contains("rror") Or x.Contains("rinter")), Iz.Empty)
     End Sub
 
 End Class
