@@ -371,7 +371,11 @@ Partial Public Class CUI_Voucher
             If linenameminus1.ToLower.Contains("line") And linename.ToLower.Contains("line") Then
                 General_Class.Cmd_Execute("Update CUI_Line_Settings Set LineName='" & linename & "' Where ID='" & id & "'")
                 General_Class.Cmd_Execute("Update CUI_Line_Settings Set LineName='" & linenameminus1 & "' Where ID='" & Linecurrentid & "'")
-                If TreeView.SelectedNode.Parent.Text.ToLower.Contains("header") Or TreeView.SelectedNode.Parent.Text.ToLower.Contains("footer") Or TreeView.SelectedNode.Parent.Text.ToLower.Contains("body") Then TreeView.SelectedNode.Parent.Nodes.Clear() : Call LoadLineTree(TreeView.SelectedNode.Text)
+                If TreeView.SelectedNode.Parent.Text.ToLower.Contains("header") Or TreeView.SelectedNode.Parent.Text.ToLower.Contains("footer") Or TreeView.SelectedNode.Parent.Text.ToLower.Contains("body") Then
+                    Dim Section As TreeNode = TreeView.SelectedNode.Parent
+                    Section.Nodes.Clear() : TreeView.SelectedNode = Section
+                    If Section.Nodes.Count = 0 Then Call LoadLineTree(Section.Text)
+                End If
 
             End If
 
@@ -387,7 +391,11 @@ Partial Public Class CUI_Voucher
             If linenameplus1.ToLower.Contains("line") And linename.ToLower.Contains("line") Then
                 General_Class.Cmd_Execute("Update CUI_Line_Settings Set LineName='" & linename & "' Where ID='" & id & "'")
                 General_Class.Cmd_Execute("Update CUI_Line_Settings Set LineName='" & linenameplus1 & "' Where ID='" & Linecurrentid & "'")
-                If TreeView.SelectedNode.Parent.Text.ToLower.Contains("header") Or TreeView.SelectedNode.Parent.Text.ToLower.Contains("footer") Or TreeView.SelectedNode.Parent.Text.ToLower.Contains("body") Then TreeView.SelectedNode.Parent.Nodes.Clear() : Call LoadLineTree(TreeView.SelectedNode.Text)
+                If TreeView.SelectedNode.Parent.Text.ToLower.Contains("header") Or TreeView.SelectedNode.Parent.Text.ToLower.Contains("footer") Or TreeView.SelectedNode.Parent.Text.ToLower.Contains("body") Then
+                    Dim Section As TreeNode = TreeView.SelectedNode.Parent
+                    Section.Nodes.Clear() : TreeView.SelectedNode = Section
+                    If Section.Nodes.Count = 0 Then Call LoadLineTree(Section.Text)
+                End If
 
             End If
         ElseIf Field = "FMoveup" Then
@@ -406,7 +414,9 @@ Partial Public Class CUI_Voucher
                     Dim lineid As Integer = TreeView.SelectedNode.Parent.Tag
                     Dim Line As String = TreeView.SelectedNode.Parent.Name
                     Dim LLineHead As String = TreeView.SelectedNode.Parent.Parent.Name
-                    TreeView.SelectedNode.Parent.Nodes.Clear()
+                    Dim LineNode As TreeNode = TreeView.SelectedNode.Parent
+                    LineNode.Nodes.Clear()
+                    TreeView.SelectedNode = LineNode
                     LoadFieldTree(lineid, _PBillID, LLineHead, Line)
 
                 End If
@@ -430,8 +440,9 @@ Partial Public Class CUI_Voucher
                     Dim lineid As Integer = TreeView.SelectedNode.Parent.Tag
                     Dim Line As String = TreeView.SelectedNode.Parent.Name
                     Dim LLineHead As String = TreeView.SelectedNode.Parent.Parent.Name
-                    TreeView.SelectedNode.Parent.Nodes.Clear()
-
+                    Dim LineNode As TreeNode = TreeView.SelectedNode.Parent
+                    LineNode.Nodes.Clear()
+                    TreeView.SelectedNode = LineNode
                     LoadFieldTree(lineid, _PBillID, LLineHead, Line)
 
                 End If

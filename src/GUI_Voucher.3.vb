@@ -436,8 +436,10 @@ Partial Public Class GUI_Voucher
                 Cmd_Execute("Update GUI_Line_Settings Set LineName='" & PrevNodeTextName & "' Where ID='" & SelectedNodeLineID & "'")
 
                 If TreeView.SelectedNode.Parent.Text.ToLower.Contains("header") Or TreeView.SelectedNode.Parent.Text.ToLower.Contains("footer") Or TreeView.SelectedNode.Parent.Text.ToLower.Contains("body") Then
-                    TreeView.SelectedNode.Parent.Nodes.Clear()
-                    LoadLineTree(TreeView.SelectedNode.Text)
+                    Dim Section As TreeNode = TreeView.SelectedNode.Parent
+                    Section.Nodes.Clear()
+                    TreeView.SelectedNode = Section
+                    If Section.Nodes.Count = 0 Then LoadLineTree(Section.Text)
                 End If
             End If
         ElseIf Field = "LMovedown" Then
@@ -450,8 +452,10 @@ Partial Public Class GUI_Voucher
                     Cmd_Execute("Update GUI_Line_Settings Set LineName='" & SelectedNodeTextName & "' Where ID='" & NextNodeLineID & "'")
                     Cmd_Execute("Update GUI_Line_Settings Set LineName='" & NextNodeTextName & "' Where ID='" & SelectedNodeLineID & "'")
                     If TreeView.SelectedNode.Parent.Text.ToLower.Contains("header") Or TreeView.SelectedNode.Parent.Text.ToLower.Contains("footer") Or TreeView.SelectedNode.Parent.Text.ToLower.Contains("body") Then
-                        TreeView.SelectedNode.Parent.Nodes.Clear()
-                        LoadLineTree(TreeView.SelectedNode.Text)
+                        Dim Section As TreeNode = TreeView.SelectedNode.Parent
+                        Section.Nodes.Clear()
+                        TreeView.SelectedNode = Section
+                        If Section.Nodes.Count = 0 Then LoadLineTree(Section.Text)
                     End If
                 End If
             Catch ex As Exception
@@ -471,7 +475,9 @@ Partial Public Class GUI_Voucher
                     Dim RLineid As Integer = TreeView.SelectedNode.Parent.Tag
                     Dim RLineName As String = TreeView.SelectedNode.Parent.Name
                     Dim RSNodeline As String = TreeView.SelectedNode.Parent.Parent.Name
-                    TreeView.SelectedNode.Parent.Nodes.Clear()
+                    Dim LineNode As TreeNode = TreeView.SelectedNode.Parent
+                    LineNode.Nodes.Clear()
+                    TreeView.SelectedNode = LineNode
                     LoadFieldTree(RLineid, _PBillID, RSNodeline, RLineName)
                 End If
             End If
@@ -488,7 +494,9 @@ Partial Public Class GUI_Voucher
                     Dim RLineid As Integer = TreeView.SelectedNode.Parent.Tag
                     Dim RLineName As String = TreeView.SelectedNode.Parent.Name
                     Dim RSNodeline As String = TreeView.SelectedNode.Parent.Parent.Name
-                    TreeView.SelectedNode.Parent.Nodes.Clear()
+                    Dim LineNode As TreeNode = TreeView.SelectedNode.Parent
+                    LineNode.Nodes.Clear()
+                    TreeView.SelectedNode = LineNode
                     LoadFieldTree(RLineid, _PBillID, RSNodeline, RLineName)
                 End If
             End If

@@ -20,7 +20,7 @@ Public Class frmSET_GUI_BILL
             For i = 0 To BILL.Rows.Count - 1
                 If Billfor <> BILL.Rows(i).Item(0) Then
                     Billfor = BILL.Rows(i).Item(0)
-                    newtreenode = i
+                    newtreenode = AC.Elements.Count
 
                     Dim NEW_AC_ELEMENT As AccordionControlElement = New AccordionControlElement
                     NEW_AC_ELEMENT.Text = BILL.Rows(i).Item(0).ToString.ToUpper()

@@ -56,6 +56,7 @@ Public Class BillsTests
     Private Shared Sub Pick(ByVal Tree As TreeView, ByVal ParamArray Path() As String)
         Dim Node As TreeNode = Tree.Nodes(0)
         For Each P In Path
+            Node.Expand()
             Node = Node.Nodes(P)
         Next
         Tree.SelectedNode = Node
@@ -104,6 +105,22 @@ Public Class BillsTests
                            End With
                        End Sub)
     End Sub
+
+    ''' <summary>Answers the next file dialog with a file name.</summary>
+    Private Shared Sub FileName(ByVal Path As String)
+        Dialogs.Answer(Sub(f)
+                           All(f).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown AndAlso c.Visible).Text = Path
+                           All(f).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Save" Or b.Text.Replace("&", "") = "Open").PerformClick()
+                       End Sub)
+    End Sub
+
+    Private Shared Sub Yes()
+        Dialogs.Answer(Sub(f) f.DialogResult = DialogResult.Yes)
+    End Sub
+
+    Private Shared Function Rows(ByVal Sql As String, ByVal ParamArray Args() As Object) As String()
+        Return Table(Sql, Args).Rows.Cast(Of DataRow).Select(Function(r) String.Join("/", r.ItemArray)).ToArray()
+    End Function
 
     Private Shared Sub InputText(ByVal Text As String)
         Dialogs.Answer(Sub(f)
@@ -160,10 +177,10 @@ Public Class BillsTests
     ''' A graphical layout made through the designer: page on Sales_Body by VNo printing to PDF, a header line with the
     ''' voucher number, a body line with product name and amount, a footer line with the amount in words (OnPage Last).
     ''' </summary>
-    Private Function Design_Gui(ByVal Name As String, ByVal Rows As Integer) As Integer
+    Private Function Design_Gui(ByVal Name As String, ByVal Rows As Integer, Optional ByVal BillFor As String = Nothing) As Integer
         Dim G = Gui()
         Pick(G.TreeView)
-        NewBill(Name, Kind)
+        NewBill(Name, If(BillFor, Kind))
         G.CMINewbill.PerformClick()
         Edit(G.PropertyGrid1, "P19_Table", "Sales_Body+Sales_Header+Master_Product")
         Edit(G.PropertyGrid1, "P20_BaseTable", "Sales_Body")
@@ -191,6 +208,7 @@ Public Class BillsTests
         Edit(G.PropertyGrid1, "F44_Field", "NetAmount")
         Edit(G.PropertyGrid1, "F21_DataType", "Number")
         Edit(G.PropertyGrid1, "F22_DecimalPlace", "2")
+        Edit(G.PropertyGrid1, "F38_Sort", "Asc")
         Pick(G.TreeView, "FOOTER")
         G.CMINewline.PerformClick()
         Pick(G.TreeView, "FOOTER", "Line1")
@@ -211,10 +229,10 @@ Public Class BillsTests
     ''' Printer1 (My.Settings: PDF); a "=" border line, a header line with the voucher number (12 characters) and the
     ''' net amount right-aligned in 14, a body line with product name (20) and amount right-aligned (12).
     ''' </summary>
-    Private Function Design_Cui(ByVal Name As String) As Integer
+    Private Function Design_Cui(ByVal Name As String, Optional ByVal BillFor As String = Nothing) As Integer
         Dim C = Cui()
         Pick(C.TreeView)
-        NewBill(Name, Kind)
+        NewBill(Name, If(BillFor, Kind))
         C.CMINewbill.PerformClick()
         Edit(C.PropertyGrid1, "P19_Table", "Sales_Body+Sales_Header+Master_Product")
         Edit(C.PropertyGrid1, "P20_BaseTable", "Sales_Body")
@@ -254,6 +272,7 @@ Public Class BillsTests
         Edit(C.PropertyGrid1, "F44_Field", "NetAmount")
         Edit(C.PropertyGrid1, "F21_DataType", "Number")
         Edit(C.PropertyGrid1, "F22_DecimalPlace", "2")
+        Edit(C.PropertyGrid1, "F38_Sort", "Asc")
         Return Val(General_Class.SingleObject("Select ID From CUI_Page_Settings Where BillName=@N", "@N", Name))
     End Function
 
@@ -352,6 +371,7 @@ Public Class BillsTests
         Design_Cui(K & "C18")
         Main().BL_GUI_SETTINGS.PerformClick()
         Dim SG = CyneRen.My.MyProject.Forms.frmSET_GUI_BILL
+        Click(SG.BTN_DEFAULT_BILL)
         Dim Group = SG.AC.Elements.Cast(Of DevExpress.XtraBars.Navigation.AccordionControlElement).Single(Function(x) x.Text = Kind.ToUpper)
         Dim Layout = Group.Elements.Cast(Of DevExpress.XtraBars.Navigation.AccordionControlElement).Single(Function(x) x.Text.StartsWith(K & "G18"))
         InputText(VNo)
@@ -364,6 +384,7 @@ Public Class BillsTests
         StringAssert.Contains("BILL " & VNo, Printed(Before)(0))
         Main().BL_CUI_SETTINGS.PerformClick()
         Dim SC = CyneRen.My.MyProject.Forms.frmSET_CUI_BILL
+        Click(SC.BTN_DEFAULT_BILL)
         Dim CLayout = SC.AC.Elements.Cast(Of DevExpress.XtraBars.Navigation.AccordionControlElement).Single(Function(x) x.Text = Kind.ToUpper).Elements.Cast(Of DevExpress.XtraBars.Navigation.AccordionControlElement).Single(Function(x) x.Text.StartsWith(K & "C18"))
         InputText(VNo)
         SC.AC.PerformClick(CLayout)
@@ -373,6 +394,133 @@ Public Class BillsTests
         Click(SC.LabelControl1)
         StringAssert.IsMatch(VNo & " +1234\.50", Printed(Before)(0))
         Assert.That(Dialogs.Seen.Where(Function(x) x.Contains("rror") Or x.Contains("rinter")), Iz.Empty)
+    End Sub
+
+    <Test>
+    Public Sub J14_GraphicalDesigner_DuplicateReplaceDeleteCopyPasteMoveExportImport()
+        Dialogs.Reset()
+        Dim ID = Design_Gui(K & "G19", 10)
+        Dim G = Gui()
+        Dim LinesOf = Function(B As Integer) Rows("Select L.LineHead,L.LineName,Count(F.ID) From GUI_Line_Settings L Left Join GUI_Field_Settings F On F.Line_ID=L.ID Where L.Bill_ID=@B Group By L.LineHead,L.LineName Order By L.LineHead,L.LineName", "@B", B)
+        ' duplicate with find/replace, then replace in the copy and delete it
+        Pick(G.TreeView)
+        NewBill(K & "G19D", Kind) : InputText("BILL ") : InputText("INV ")
+        G.CMIDuplicateBill.PerformClick()
+        Dim Copy As Integer = Val(General_Class.SingleObject("Select ID From GUI_Page_Settings Where BillName=@N", "@N", K & "G19D"))
+        Assert.That(LinesOf(Copy), Iz.EqualTo(LinesOf(ID)))
+        Assert.That(Rows("Select Prefix From GUI_Field_Settings Where Bill_ID=@B And BaseField='VNo'", "@B", Copy), Iz.EqualTo({"INV "}))
+        PickBill(K & "G19D")
+        G.CMIOpenbill.PerformClick()
+        InputText("Sales_Body") : InputText("Purchase_Body") : Yes()
+        G.CMIReplace.PerformClick()
+        Assert.That(Rows("Select BaseTable From GUI_Page_Settings Where ID=@B", "@B", Copy), Iz.EqualTo({"Purchase_Body"}))
+        G.CMIDeletebill.PerformClick()
+        Assert.That(Rows("Select ID From GUI_Line_Settings Where Bill_ID=@B Union All Select ID From GUI_Page_Settings Where ID=@B", "@B", Copy), Iz.Empty)
+        ' copy the body line into the footer, move it up, delete its fields and itself
+        Pick(G.TreeView)
+        PickBill(K & "G19")
+        G.CMIOpenbill.PerformClick()
+        Pick(G.TreeView, "BODY")
+        Pick(G.TreeView, "BODY", "Line1")
+        G.CMICopyline.PerformClick()
+        Pick(G.TreeView, "FOOTER")
+        G.CMIPasteline.PerformClick()
+        Assert.That(LinesOf(ID), Has.Member("FOOTER/Line2/2"))
+        Pick(G.TreeView, "FOOTER")
+        Pick(G.TreeView, "FOOTER", "Line2")
+        G.CMILMoveup.PerformClick()
+        Assert.That(LinesOf(ID), Has.Member("FOOTER/Line1/2"))
+        Assert.That(G.TreeView.Nodes(0).Nodes("FOOTER").Nodes.Cast(Of TreeNode).Select(Function(n) n.Text), Iz.EqualTo({"Line1", "Line2"}))
+        Pick(G.TreeView, "FOOTER", "Line1")
+        For Each F In {"Field1", "Field2"}
+            Pick(G.TreeView, "FOOTER", "Line1", F) : Yes()
+            G.CMIDeletefield.PerformClick()
+        Next
+        Pick(G.TreeView, "FOOTER", "Line1") : Yes()
+        G.CMIDeleteline.PerformClick()
+        Assert.That(LinesOf(ID), Iz.EqualTo({"BODY/Line1/2", "FOOTER/Line2/1", "HEADER/Line1/1"}))
+        ' export the layout to a script and import it back under another name
+        Dim Script = IO.Path.Combine(IO.Path.GetTempPath(), K & ".sql")
+        PickBill(K & "G19") : FileName(Script)
+        G.CMIExportto.PerformClick()
+        Assert.That(IO.File.ReadAllText(Script), Does.Contain("#NBName#").And.Contains("#Billfor#"))
+        NewBill(K & "G19I", Kind) : FileName(Script)
+        G.CMIImportfrom.PerformClick()
+        Dim Imported As Integer = Val(General_Class.SingleObject("Select ID From GUI_Page_Settings Where BillName=@N", "@N", K & "G19I"))
+        Assert.That(LinesOf(Imported), Iz.EqualTo(LinesOf(ID)))
+        Assert.That(Dialogs.Seen.Where(Function(x) x.Contains("rror")), Iz.Empty)
+    End Sub
+
+    ' ---- rules ----
+    <Test>
+    Public Sub Rule_AmountInWords_WholeRupeesIndianStyle_DigitsForTextBills()
+        Assert.That(CyneRen.My.MyProject.Forms.GUI_Voucher.NumberToWord("123.75", ""), Iz.EqualTo("One Hundred Twenty Three"))
+        Assert.That(General_Class.NumToWord(1234567, ""), Iz.EqualTo("Twelve Lakh Thirty Four Thousand Five Hundred Sixty Seven"))
+        Assert.That(General_Class.NumToWord(21, "TAMIL"), Iz.EqualTo("இருபத்து ஒன்று"))
+        Using Fresh As New CUI_Voucher
+            Assert.That(Fresh.NumToWord("10.5"), Iz.EqualTo("One Zero . Five "))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub Rule_TextPage_FieldsByWidthAndAlignmentInsideMargins_BorderLine_RowsPaddedToThePage()
+        Dialogs.Reset()
+        Design_Cui(K & "C20")
+        Dim Lines = General_Class.Set_Print_CUIReportInfo(K & "C20", VNo, True).Replace(vbCrLf, vbLf).TrimEnd(vbLf).Split(vbLf)
+        Dim Expected As New List(Of String) From {Space(40), "  " & New String("="c, 37) & " ",
+            ("  " & VNo.PadRight(12) & "1234.50".PadLeft(14)).PadRight(40),
+            ("  " & Oil.PadRight(20) & "234.25".PadLeft(12)).PadRight(40), ("  " & Oil.PadRight(20) & "1000.25".PadLeft(12)).PadRight(40)}
+        Expected.AddRange(Enumerable.Repeat(Space(40), 13 + 1))
+        Assert.That(Lines, Iz.EqualTo(Expected))
+    End Sub
+
+    <Test>
+    Public Sub Rule_StandardBill_PagesOfPaperRows_FirstAndLastLines_BodilessBillOnePage()
+        Dialogs.Reset()
+        Dim ID = Design_Gui(K & "G21", 1)
+        Exec("Update GUI_Field_Settings Set Prefix='TAMIL' Where Bill_ID=@B And Numbertoword=1", "@B", ID)
+        Dim Before = Pdfs()
+        CyneRen.My.MyProject.Forms.GUI_Voucher.PRINT(VNo, ID, "PRINT")
+        Dim Pages = Printed(Before)
+        Assert.That(Pages.Length, Iz.EqualTo(2))
+        StringAssert.Contains("BILL " & VNo, Pages(0))
+        StringAssert.DoesNotContain("BILL ", Pages(1))
+        Assert.That({Pages(0).Contains("234.25"), Pages(1).Contains("1000.25")}, Iz.EqualTo({True, True}))
+        StringAssert.DoesNotContain("TAMIL", Pages(1))
+        Exec("Delete From GUI_Field_Settings Where Line_ID In (Select ID From GUI_Line_Settings Where Bill_ID=@B And LineHead='BODY')", "@B", ID)
+        Exec("Delete From GUI_Line_Settings Where Bill_ID=@B And LineHead='BODY'", "@B", ID)
+        Before = Pdfs()
+        CyneRen.My.MyProject.Forms.GUI_Voucher.PRINT(VNo, ID, "PRINT")
+        Assert.That(Printed(Before).Length, Iz.EqualTo(1))
+    End Sub
+
+    <Test>
+    Public Sub Rule_DefaultLayoutPerKind_GraphicalFirstThenCharacter_UnsetOnTheSettingsScreen()
+        Dialogs.Reset()
+        Dim DefKind = K & "DEF"
+        Design_Gui(K & "G22", 10, DefKind)
+        Design_Cui(K & "C22", DefKind)
+        Dim Before = Pdfs()
+        General_Class.Set_PrintInfo(DefKind, VNo, False)
+        StringAssert.Contains("BILL " & VNo, Printed(Before)(0))
+        Main().BL_GUI_SETTINGS.PerformClick()
+        Dim SG = CyneRen.My.MyProject.Forms.frmSET_GUI_BILL
+        Click(SG.BTN_DEFAULT_BILL)
+        Dim Layout = SG.AC.Elements.Cast(Of DevExpress.XtraBars.Navigation.AccordionControlElement).Single(Function(x) x.Text = DefKind.ToUpper).Elements(0)
+        Assert.That(Layout.Text, Iz.EqualTo(K & "G22(Default)"))
+        InputText(VNo)
+        SG.AC.PerformClick(Layout)
+        Yes()
+        Click(SG.UnSET_All_Bill)
+        Assert.That(General_Class.SingleObject("Select SetDefault From GUI_Page_Settings Where BillName=@N", "@N", K & "G22"), Iz.False)
+        Before = Pdfs()
+        General_Class.Set_PrintInfo(DefKind, VNo, True)
+        StringAssert.Contains(New String("="c, 37), Printed(Before)(0))
+        Exec("Update CUI_Page_Settings Set SetDefault=0 Where BillName=@N", "@N", K & "C22")
+        Before = Pdfs()
+        General_Class.Set_PrintInfo(DefKind, VNo, False)
+        Threading.Thread.Sleep(2000)
+        Assert.That({Dialogs.Seen.Last(), Pdfs().Except(Before).Count.ToString}, Iz.EqualTo({"CyneRen OK ", "0"}))
     End Sub
 
 End Class
