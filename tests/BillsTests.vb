@@ -145,18 +145,21 @@ Public Class BillsTests
         Return If(IO.Directory.Exists(PdfDir), IO.Directory.GetFiles(PdfDir, "*.pdf").ToList(), New List(Of String))
     End Function
 
-    ''' <summary>The pages' text of the PDF that the printer writes after Before was taken (pdftotext -layout).</summary>
-    Private Shared Function Printed(ByVal Before As List(Of String)) As String()
+    ''' <summary>
+    ''' The pages' text (pdftotext -layout) of the next PDF that the printer writes after Before was taken and that holds
+    ''' this fixture's key (other programs on the machine may print too).
+    ''' </summary>
+    Private Function Printed(ByVal Before As List(Of String)) As String()
         Dim Limit = Now.AddSeconds(60)
         Do
-            Dim NewFiles = Pdfs().Except(Before).ToList()
-            If NewFiles.Count > 0 Then
+            For Each F In Pdfs().Except(Before).ToList()
                 Threading.Thread.Sleep(1000)
-                Dim P = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & NewFiles(0) & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                Dim P = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & F & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
                 Dim Text = P.StandardOutput.ReadToEnd()
                 P.WaitForExit()
-                Return Text.TrimEnd(ChrW(12), vbLf).Split(ChrW(12))
-            End If
+                If Text.Contains(K) Then Return Text.TrimEnd(ChrW(12), vbLf).Split(ChrW(12))
+                Before.Add(F)
+            Next
             Assert.That(Now, Iz.LessThan(Limit), "no PDF printed")
             Threading.Thread.Sleep(300)
             Application.DoEvents()
@@ -519,8 +522,7 @@ Public Class BillsTests
         Exec("Update CUI_Page_Settings Set SetDefault=0 Where BillName=@N", "@N", K & "C22")
         Before = Pdfs()
         General_Class.Set_PrintInfo(DefKind, VNo, False)
-        Threading.Thread.Sleep(2000)
-        Assert.That({Dialogs.Seen.Last(), Pdfs().Except(Before).Count.ToString}, Iz.EqualTo({"CyneRen OK ", "0"}))
+        Assert.That(Dialogs.Seen.Last(), Iz.EqualTo("CyneRen OK "))
     End Sub
 
 End Class
