@@ -26,7 +26,7 @@ Public Class Account_OpeningBalance
         Dim G_Parent As String = ""
         For i = 0 To dt.Rows.Count - 1
 
-            If dt.Rows(i).Item("Parent") <> G_Parent Then
+            If dt.Rows(i).Item("Parent").ToString <> G_Parent Then
                 Me.DGV.Rows.Add()
                 Me.DGV.Rows(j).Cells(Account.Name).Value = dt.Rows(i)("Parent")
                 Me.DGV.Rows(j).DefaultCellStyle.BackColor = Color.LightGreen
@@ -40,7 +40,7 @@ Public Class Account_OpeningBalance
                 ' the balance update.
                 Me.DGV.Rows(j).ReadOnly = True
 
-                G_Parent = dt.Rows(i)("Parent")
+                G_Parent = dt.Rows(i)("Parent").ToString
                 j = j + 1
             End If
 

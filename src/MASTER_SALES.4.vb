@@ -230,7 +230,13 @@ Partial Public Class MASTER_SALES
     ''' otherwise CGRID lists the matches to pick from. Then the line and the totals are computed.
     ''' </summary>
     Private Sub PGrid_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles PGrid.CellEndEdit
-        Dim C As String = PGrid.Columns(e.ColumnIndex).Name, Row As DataGridViewRow = PGrid.Rows(e.RowIndex)
+        ' Mono puts the first value of a new line in only after this event, so a new line is read once it is over.
+        If PGrid.Rows(e.RowIndex).IsNewRow Then BeginInvoke(New Action(Sub() Line_Edited(e.RowIndex, e.ColumnIndex))) Else Line_Edited(e.RowIndex, e.ColumnIndex)
+    End Sub
+
+    Private Sub Line_Edited(ByVal RowIndex As Integer, ByVal ColumnIndex As Integer)
+        If RowIndex >= PGrid.RowCount OrElse PGrid.Rows(RowIndex).IsNewRow Then Exit Sub
+        Dim C As String = PGrid.Columns(ColumnIndex).Name, Row As DataGridViewRow = PGrid.Rows(RowIndex)
         If C = "Product" Or C = "TAX" Or C = "Salesman" Or C = "UNIT" Then
             Dim Text As String = Convert.ToString(Row.Cells(C).Value)
             Row.Cells(C).Tag = 0
@@ -240,7 +246,7 @@ Partial Public Class MASTER_SALES
             If Found.Rows.Count = 1 Then
                 Line_Pick(Row, C, Found.Rows(0), "SalesRate")
             Else
-                CGRID.DataSource = Found : LookupRow = e.RowIndex : LookupColumn = C
+                CGRID.DataSource = Found : LookupRow = RowIndex : LookupColumn = C
                 If CGRID.Columns.Contains("ID") Then CGRID.Columns("ID").Visible = False
             End If
         End If

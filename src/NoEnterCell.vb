@@ -6,9 +6,9 @@ Public Class NoEnterCell
     Public Overrides Sub InitializeEditingControl(ByVal rowIndex As Int32, ByVal initialFormattedValue As Object, ByVal dataGridViewCellStyle As DataGridViewCellStyle)
         MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
 
-        ' The cast holds because EditType makes the grid create a NoEnterEditingControl for this
-        ' cell.
-        Dim ctl As NoEnterEditingControl = CType(DataGridView.EditingControl, NoEnterEditingControl)
+        ' EditType makes the grid create a NoEnterEditingControl for this cell; Mono's text box cell
+        ' puts its own editing control in place instead, so the cast gives Nothing there.
+        Dim ctl As NoEnterEditingControl = TryCast(DataGridView.EditingControl, NoEnterEditingControl)
         Try
             ' A Nothing Value throws here; the catch leaves whatever text the base call already
             ' set.

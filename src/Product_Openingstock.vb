@@ -21,7 +21,7 @@ Public Class Product_Openingstock
         For i As Integer = 0 To dt.Rows.Count - 1
             ' Rows must arrive grouped by Parent, as the query's order gives. A Parent seen again
             ' after a different one would get a second header row.
-            If dt.Rows(i)("Parent") <> p_row Then
+            If dt.Rows(i)("Parent").ToString <> p_row Then
                 Me.DGV.Rows.Add()
                 Me.DGV.Rows(p_txt).Cells(Product.Name).Value = dt.Rows(i)("Parent")
                 Me.DGV.Rows(p_txt).Cells(TxtDate.Name).Value = "Edit Nosil"
@@ -32,7 +32,7 @@ Public Class Product_Openingstock
                 Catch ex As Exception
                 End Try
                 Me.DGV.Rows(p_txt).Cells(Product.Name).Tag = dt.Rows(i)("Parent")
-                p_row = dt.Rows(i)("Parent")
+                p_row = dt.Rows(i)("Parent").ToString
 
                 p_txt = p_txt + 1
             End If
