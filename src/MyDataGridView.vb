@@ -30,4 +30,12 @@ Public Class MyDataGridView
             Return MyBase.ProcessDialogKey(keyData)
         End If
     End Function
+
+    ' Under Mono a row cloned from RowTemplate shares its DefaultCellStyle object: give each new row its own copy.
+    Protected Overrides Sub OnRowsAdded(e As DataGridViewRowsAddedEventArgs)
+        For i = e.RowIndex To e.RowIndex + e.RowCount - 1
+            If Rows(i).HasDefaultCellStyle Then Rows(i).DefaultCellStyle = New DataGridViewCellStyle(Rows(i).DefaultCellStyle)
+        Next
+        MyBase.OnRowsAdded(e)
+    End Sub
 End Class

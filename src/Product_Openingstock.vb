@@ -47,7 +47,7 @@ Public Class Product_Openingstock
             Me.DGV.Rows(p_txt).Cells(PurchaseRate.Name).Value = dt.Rows(i)("PurchaseRate")
             ' Net value is quantity times rate rounded to two places, e.g. 12.5 x 98.40 = 1230.00.
             ' Val turns blank or non-numeric text into 0.
-            Me.DGV.Rows(p_txt).Cells(NetValue.Name).Value = Math.Round(Val(dt.Rows(i)("Qty")) * Val(dt.Rows(i)("PurchaseRate")), 2)
+            Me.DGV.Rows(p_txt).Cells(NetValue.Name).Value = Math.Round(Val(dt.Rows(i)("Qty")) * Val(dt.Rows(i)("PurchaseRate").ToString), 2)
 
             p_txt = p_txt + 1
         Next

@@ -26,6 +26,7 @@ Public Module SalesData
         General_Class.Cmd_Execute("Delete From Master_Product Where Name Like @K", "@K", Key & "%")
         General_Class.Cmd_Execute("Delete From Master_Unit Where Name Like @K", "@K", Key & "%")
         General_Class.Cmd_Execute("Delete From USER_RIGHTS Where USERTYPE Like @K", "@K", Key & "%")
+        General_Class.Cmd_Execute("Delete From GridAdjustment Where GridName Like @K", "@K", Key & "%")
     End Sub
 
     ''' <summary>Opens a screen as the main window does (the main window shown first).</summary>
@@ -121,11 +122,39 @@ Public Class VoucherTests
         Return CyneRen.My.MyProject.Forms.MASTER_SALES
     End Function
 
+    Private Function OpenPurchase() As MASTER_PURCHASE
+        CyneRen.My.MyProject.Forms.MAINFORM.Show()
+        Dialogs.Reset()
+        CyneRen.My.MyProject.Forms.MAINFORM.PI_PURCHASEINVOICE.PerformClick()
+        Return CyneRen.My.MyProject.Forms.MASTER_PURCHASE
+    End Function
+
+    ''' <summary>A sales voucher for the test customer with the given lines (product, quantity), not yet saved.</summary>
+    Private Function SalesVoucher(ParamArray Lines() As String) As MASTER_SALES
+        Dim F = OpenSales()
+        F.TAccount.Text = Key & "CUSTOMER"
+        Ui.Enter(F.TAccount)
+        For i = 0 To Lines.Length - 1 Step 2
+            Ui.Type(F.PGrid, i \ 2, "Product", Key & Lines(i))
+            Ui.Type(F.PGrid, i \ 2, "Quantity", Lines(i + 1))
+        Next
+        Return F
+    End Function
+
+    Private Function Saved(F As Form) As String
+        Dim VNo = Label(F, "TInvoice")
+        Ui.Click(Member(F, "BTNSave"))
+        Return VNo
+    End Function
+
+    Private Function Count(Table As String, VNo As String) As Integer
+        Return General_Class.SingleInteger("Select Count(*) From " & Table & " Where VNo='" & VNo & "'", False)
+    End Function
+
     <Test>
     Public Sub J08_SalesVoucher_SavedFoundChangedAndDeleted()
         Dim F = OpenSales()
         Dim VNo = F.TInvoice.Text
-        Assert.That(VNo, Does.StartWith("SA"))
         F.TAccount.Text = Key & "CUSTOMER"
         Ui.Enter(F.TAccount)
         Assert.That(F.TAccount.Tag, Iz.EqualTo(Customer))
@@ -136,7 +165,7 @@ Public Class VoucherTests
         Assert.That(F.PGrid.Rows(0).Cells("NetAmount").Value, Iz.EqualTo("189.00"))
         Ui.Click(F.BTNSave)
         Assert.That(General_Class.SingleString("Select Account From Sales_Header Where VNo='" & VNo & "'"), Iz.EqualTo(Customer.ToString))
-        Assert.That(General_Class.SingleInteger("Select Count(*) From Sales_Body Where VNo='" & VNo & "'", False), Iz.EqualTo(2))
+        Assert.That(Count("Sales_Body", VNo), Iz.EqualTo(2))
         Assert.That(F.TInvoice.Text, Iz.Not.EqualTo(VNo))
 
         Dialogs.Answer(Search(VNo))
@@ -148,14 +177,218 @@ Public Class VoucherTests
         Ui.Type(F.PGrid, 1, "Quantity", "3")
         Ui.Click(F.BTNSave)
         Assert.That(General_Class.SingleDecimal("Select Quantity From Sales_Body Where VNo='" & VNo & "' And Product=" & P2), Iz.EqualTo(3D))
+        Assert.That(General_Class.SingleDecimal("Select NetAmount From Sales_Header Where VNo='" & VNo & "'"), Iz.EqualTo(347.29D))
 
         Dialogs.Answer(Search(VNo))
         Ui.Click(F.BTNSearch)
         Dialogs.Answer(Password("admin"))
         Dialogs.Answer(Sub(d) d.DialogResult = DialogResult.Yes)
         Ui.Click(F.BTNDELETE)
-        Assert.That(General_Class.SingleInteger("Select Count(*) From Sales_Header Where VNo='" & VNo & "'", False), Iz.EqualTo(0))
-        Assert.That(General_Class.SingleInteger("Select Count(*) From Sales_Body Where VNo='" & VNo & "'", False), Iz.EqualTo(0))
+        Assert.That(Count("Sales_Header", VNo) + Count("Sales_Body", VNo), Iz.EqualTo(0))
+    End Sub
+
+    <Test>
+    Public Sub J09_PurchaseVoucher_LookupPickSavedFoundAndDeleted()
+        Dim F = OpenPurchase()
+        F.TVNo.Text = "O'NEIL/7"
+        F.TAccount.Text = Key & "SUPPLIER"
+        Ui.Enter(F.TAccount)
+        Ui.Type(F.PGrid, 0, "Product", Key)
+        Dim Oil = F.CGRID.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("Name").Value.ToString = Key & "OIL")
+        F.CGRID.CurrentCell = Oil.Cells("Name")
+        Ui.Raise(F.CGRID, "OnCellDoubleClick", New DataGridViewCellEventArgs(Oil.Cells("Name").ColumnIndex, Oil.Index))
+        Assert.That(F.PGrid.Rows(0).Cells("Product").Tag, Iz.EqualTo(P2))
+        Ui.Type(F.PGrid, 0, "Quantity", "4")
+        Ui.Type(F.PGrid, 1, "Product", Key & "PETROL")
+        Dim VNo = Saved(F)
+        Dim H = General_Class.Get_Datatable("Select RefVNo,Account,NetAmount,InvoiceValue,RoundedPaise,TotalItems From Purchase_Header Where VNo=@V", "@V", VNo).Rows(0)
+        Assert.That(H.ItemArray, Iz.EqualTo({"O'NEIL/7", Supplier, 263.55D, 264D, 0.45D, 2}))
+
+        Dialogs.Answer(Search(VNo))
+        Ui.Click(F.BTNSearch)
+        Assert.That(F.TVNo.Text, Iz.EqualTo("O'NEIL/7"))
+        Assert.That(F.PGrid.Rows(0).Cells("NetAmount").Value, Iz.EqualTo("169.05"))
+        Dialogs.Answer(Password("admin"))
+        Dialogs.Answer(Sub(d) d.DialogResult = DialogResult.Yes)
+        Ui.Click(F.BTNDELETE)
+        Assert.That(Count("Purchase_Header", VNo) + Count("Purchase_Body", VNo), Iz.EqualTo(0))
+    End Sub
+
+    <Test>
+    Public Sub Lines_GrossDiscountTaxNet_AndTotals()
+        Dim F = SalesVoucher("PETROL", "3", "OIL", "4")
+        Ui.Type(F.PGrid, 0, "Discount", "15.40")
+        Dim R = F.PGrid.Rows(0)
+        Assert.That({R.Cells("Gross").Value, R.Cells("TAXAmount").Value, R.Cells("NetAmount").Value, R.Cells("Inclrate").Value}, Iz.EqualTo({"300.00", "14.23", "298.83", "99.61"}))
+        Assert.That(F.PGrid.Rows(1).Cells("NetAmount").Value, Iz.EqualTo("211.05"))
+        Assert.That({Label(F, "LQuantity"), Label(F, "LTaxable"), Label(F, "LTax"), Label(F, "LNetamount")}, Iz.EqualTo({"7", "485.60", "24.28", "509.88"}))
+    End Sub
+
+    <Test>
+    Public Sub Save_RoundsTheInvoiceValue_CountsTheLines_AndNumbersTheNext()
+        Dim F = SalesVoucher("PETROL", "1", "OIL", "1")
+        Dim VNo = Saved(F)
+        Dim H = General_Class.Get_Datatable("Select NetAmount,InvoiceValue,RoundedPaise,TotalItems From Sales_Header Where VNo=@V", "@V", VNo).Rows(0)
+        Assert.That(H.ItemArray, Iz.EqualTo({157.76D, 158D, 0.24D, 2}))
+        Assert.That(F.TInvoice.Text, Iz.EqualTo("SA" & (Val(VNo.Substring(2)) + 1)))
+    End Sub
+
+    <Test>
+    Public Sub Modes_ViewLocksTheVoucher_EditOpensIt_NewHidesDeleteAndReprint()
+        Dim F = SalesVoucher("PETROL", "1")
+        Assert.That(F.BTNDELETE.Visible Or F.BTNReprint.Visible, Iz.False)
+        Dim VNo = Saved(F)
+        Dialogs.Answer(Search(VNo))
+        Ui.Click(F.BTNSearch)
+        Assert.That(F.BTNDELETE.Visible And F.BTNReprint.Visible And Not F.BTNSave.Visible, Iz.True)
+        F.PGrid.CurrentCell = F.PGrid.Rows(0).Cells("Quantity")
+        Assert.That(F.PGrid.BeginEdit(True), Iz.False)
+        Ui.Click(F.BTNSave)
+        Assert.That(General_Class.SingleInteger("Select Status From Sales_Header Where VNo='" & VNo & "'", False), Iz.EqualTo(1))
+        F.ENABLE("EDIT")
+        Assert.That(F.PGrid.BeginEdit(True), Iz.True)
+        F.PGrid.CancelEdit() : F.PGrid.EndEdit()
+        Ui.Click(F.BTNNew)
+        Assert.That(F.BTNDELETE.Visible Or F.BTNReprint.Visible Or F.PGrid.RowCount > 1, Iz.False)
+    End Sub
+
+    <Test>
+    Public Sub Delete_RefusedWithoutTheAdminPassword()
+        Dim F = SalesVoucher("OIL", "1")
+        Dim VNo = Saved(F)
+        Dialogs.Answer(Search(VNo))
+        Ui.Click(F.BTNSearch)
+        Dialogs.Answer(Password("wrong"))
+        Ui.Click(F.BTNDELETE)
+        Assert.That(Count("Sales_Header", VNo), Iz.EqualTo(1))
+    End Sub
+
+    <Test>
+    Public Sub GridTemplate_SavedAdjustedAndApplied()
+        Dim F = OpenSales()
+        F.SalesType_Text = Key & "GRID"
+        F.UpdateTemplateToolStripMenuItem.PerformClick()
+        Assert.That(General_Class.SingleInteger("Select Count(*) From GridAdjustment Where GridName='" & Key & "GRID'", False), Iz.EqualTo(F.PGrid.ColumnCount))
+        Dialogs.Answer(Sub(d)
+                           Dim R = CType(d, Rep_Gridadjust)
+                           R.DGV.Rows.Cast(Of DataGridViewRow).Single(Function(x) x.Cells("Field").Value = "BALANCE").Cells("Visiblity").Value = "False"
+                           Ui.Click(R.OK_Button)
+                       End Sub)
+        F.GridAdjustToolStripMenuItem.PerformClick()
+        Assert.That(F.BALANCE.Visible, Iz.False)
+        Assert.That(F.Quantity.Visible, Iz.True)
+    End Sub
+
+End Class
+
+''' <summary>J10: the search dialog, as the screens open it.</summary>
+<TestFixture, Apartment(Threading.ApartmentState.STA)>
+Public Class SearchDialogTests
+
+    <TearDown>
+    Public Sub Cleanup()
+        SalesData.Clean()
+    End Sub
+
+    <Test>
+    Public Sub J10_Unit_TypingFilters_DownMoves_OkReturnsThePick()
+        General_Class.Cmd_Execute("Insert Into Master_Unit(Name,Qty,Description) Values(@A,1,''),(@B,12,'')", "@A", Key & "A", "@B", Key & "B")
+        Dim F As New frmSEARCHDIALOG With {.Tag = "UNIT"}
+        F.Show()
+        F.SEARCHTXT.Text = Key
+        Assert.That(F.DGV.Rows.Count, Iz.EqualTo(2))
+        Ui.Raise(F.SEARCHTXT, "OnKeyDown", New KeyEventArgs(Keys.Down))
+        Ui.Raise(F.SEARCHTXT, "OnKeyUp", New KeyEventArgs(Keys.Down))
+        Assert.That(F.SEARCHTXT.Text, Iz.EqualTo(Key & "B"))
+        Ui.Click(F.BTN_OK)
+        Assert.That(F.DialogResult, Iz.EqualTo(DialogResult.OK))
+        Assert.That(F.SEARCHTXT.Tag, Iz.EqualTo(General_Class.SingleInteger("Select ID From Master_Unit Where Name='" & Key & "B'", False)))
+    End Sub
+
+    <Test>
+    Public Sub UserRights_ListsTheUserTypes()
+        Dialogs.Reset()
+        General_Class.Cmd_Execute("Insert Into USER_RIGHTS(USERTYPE) Values(@K)", "@K", Key & "CASHIER")
+        Dim F As New frmSEARCHDIALOG With {.Tag = "USERRIGHTS", .SearchValue = Key}
+        F.Show()
+        Assert.That(F.DGV.Rows.Count, Iz.EqualTo(1))
+        Assert.That(Dialogs.Seen, Iz.Empty)
+        F.Close()
+    End Sub
+
+End Class
+
+''' <summary>J11 to J13: the month accounts sheet, opening balances and stock, the account entry screen.</summary>
+<TestFixture, Apartment(Threading.ApartmentState.STA)>
+Public Class AccountScreensTests
+
+    <TearDown>
+    Public Sub Cleanup()
+        For Each F In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is Main_Purchase Or TypeOf x Is Account_OpeningBalance Or TypeOf x Is Product_Openingstock Or TypeOf x Is MASTER_Accountentry_NEW).ToList()
+            F.Close()
+        Next
+        SalesData.Clean()
+    End Sub
+
+    Private Function Line(G As DataGridView, Column As String, Name As String) As DataGridViewRow
+        Return G.Rows.Cast(Of DataGridViewRow).Single(Function(r) Convert.ToString(r.Cells(Column).Value) = Key & Name)
+    End Function
+
+    <Test>
+    Public Sub J11_MonthAccounts_CategoryAndDateFillTheSheet_EditsInsertThenUpdate()
+        Dim Party = NewAccount("PARTY", 14, "PARTIES")
+        Dim F = CType(Open("Main_Purchase"), Main_Purchase)
+        Dialogs.Answer(Sub(d)
+                           CType(d, frm_MA_Account_Entry).Parenttxt.SelectedItem = "PARTY LEDGER"
+                           d.DialogResult = DialogResult.OK
+                       End Sub)
+        Ui.Click(F.BTN_TYPE)
+        Dim R = Line(F.GV, "Particular", "PARTY")
+        Assert.That(R.Tag, Iz.EqualTo(0))
+        Ui.Type(F.GV, R.Index, "Debit", "1500")
+        Dim Saved = "Select Count(*) From Month_Accounts Where Account=" & Party & " And Type='PARTY LEDGER' And Date='" & F.LDate.Tag & "'"
+        Assert.That(General_Class.SingleInteger(Saved & " And Debit=1500", False), Iz.EqualTo(1))
+        Assert.That(R.Tag, Iz.Not.EqualTo(0))
+        Ui.Type(F.GV, R.Index, "Credit", "200")
+        Assert.That(General_Class.SingleInteger(Saved & " And Debit=1500 And Credit=200", False), Iz.EqualTo(1))
+        Assert.That(General_Class.SingleInteger(Saved, False), Iz.EqualTo(1))
+
+        Dialogs.Answer(Sub(d)
+                           CType(d, DATESEARCH).MCalender.SetDate(#1/2/2020#)
+                           d.DialogResult = DialogResult.OK
+                       End Sub)
+        Ui.Click(F.LDate)
+        Assert.That(F.LDate.Tag, Iz.EqualTo("2020-01-02"))
+        Assert.That(Line(F.GV, "Particular", "PARTY").Tag, Iz.EqualTo(0))
+    End Sub
+
+    <Test>
+    Public Sub J12_OpeningBalanceAndOpeningStock_EditsSaved()
+        Dim Debtor = NewAccount("DEBTOR", 3, "SUNDRY DEBTORS")
+        Dim Item = NewProduct("STOCK", 100D, 0)
+        Dialogs.Reset()
+        Dialogs.Answer(Sub(d) d.DialogResult = DialogResult.OK)
+        Dim A = CType(Open("Account_OpeningBalance"), Account_OpeningBalance)
+        Assert.That(A.MPName.Text, Iz.EqualTo("SUNDRY DEBTORS"))
+        Ui.Type(A.DGV, Line(A.DGV, "Account", "DEBTOR").Index, "Debit", "750")
+        Assert.That(General_Class.SingleDecimal("Select Debit_OLD From Master_Account Where ID=" & Debtor), Iz.EqualTo(750D))
+
+        Dim P = CType(Open("Product_Openingstock"), Product_Openingstock)
+        Dim R = Line(P.DGV, "Product", "STOCK")
+        Assert.That(R.Cells("PurchaseRate").Value, Iz.EqualTo(90D))
+        Ui.Type(P.DGV, R.Index, "Openingstock", "12.5")
+        Assert.That(R.Cells("NetValue").Value, Iz.EqualTo(1125D))
+        Assert.That(General_Class.SingleDecimal("Select OpeningStock From Master_Product Where ID=" & Item), Iz.EqualTo(12.5D))
+    End Sub
+
+    <Test>
+    Public Sub J13_AccountEntry_OpensFromTheRibbonWithItsGridAndLabels()
+        Dialogs.Reset()
+        CyneRen.My.MyProject.Forms.MAINFORM.Show()
+        CyneRen.My.MyProject.Forms.MAINFORM.AC_ACCOUNTSENTRY.PerformClick()
+        Dim F = CyneRen.My.MyProject.Forms.MASTER_Accountentry_NEW
+        Assert.That(F.Visible And F.GridControl1.Visible, Iz.True)
+        Assert.That(F.LAccount.Text, Iz.EqualTo("CASH IN HAND"))
     End Sub
 
 End Class
