@@ -2,6 +2,7 @@
 ' and the data reader that gives result columns back the names in the case the T-SQL wrote them.
 Imports Npgsql
 Imports NpgsqlTypes
+Imports System.Text.RegularExpressions
 
 Public NotInheritable Class StandInCommand
     Inherits DbCommand
@@ -107,8 +108,36 @@ Public NotInheritable Class StandInCommand
         Try
             Return f()
         Catch ex As Exception
+            If Retyped(ex) Then Return Run(f)
             ex.Data("StandInSql") = Inner.CommandText
             Throw
+        End Try
+    End Function
+
+    ' A set operation whose branches PostgreSQL could not match (a bare NULL or '' against a date or a
+    ' number) is given T-SQL's column types and run again.
+    Private Function Retyped(ex As Exception) As Boolean
+        Dim pg = TryCast(ex, PostgresException)
+        If pg Is Nothing OrElse Array.IndexOf({"42804", "22P02", "22007"}, pg.SqlState) < 0 OrElse
+           Not Regex.IsMatch(Inner.CommandText, "\b(UNION|EXCEPT|INTERSECT)\b", RegexOptions.IgnoreCase) Then Return False
+        Dim sql = TSql.Retype(Inner.CommandText, AddressOf Describe)
+        If sql = Inner.CommandText Then Return False
+        Inner.CommandText = sql
+        Return True
+    End Function
+
+    ' A query's result columns (name, and type or Nothing for a string), or Nothing when it does not prepare.
+    Private Function Describe(sql As String) As List(Of (Name As String, Type As String))
+        Try
+            Using c As New NpgsqlCommand(sql, Inner.Connection, Inner.Transaction)
+                For Each p As NpgsqlParameter In Inner.Parameters : c.Parameters.Add(p.Clone()) : Next
+                Using r = c.ExecuteReader(CommandBehavior.SchemaOnly)
+                    Return Enumerable.Range(0, r.FieldCount).Select(
+                        Function(i) (r.GetName(i), If(r.GetFieldType(i) Is GetType(String), Nothing, r.GetDataTypeName(i)))).ToList()
+                End Using
+            End Using
+        Catch
+            Return Nothing
         End Try
     End Function
 

@@ -19,6 +19,7 @@ Friend Class Node
     Public Kind As TK
     Public Text As String
     Public Kids As List(Of Node)
+    Public At, Past As Integer ' where the node stands in the parsed text (a group with its parentheses)
 
     Public Sub New(kind As TK, text As String, Optional kids As List(Of Node) = Nothing)
         Me.Kind = kind : Me.Text = text : Me.Kids = kids
@@ -67,10 +68,10 @@ Friend Class TSql
     '---------------------------------------------------------------- tokenizer
 
     Public Shared Function Parse(sql As String) As List(Of Node)
-        Dim stack As New Stack(Of List(Of Node)), cur As New List(Of Node)
+        Dim stack As New Stack(Of List(Of Node)), opens As New Stack(Of Integer), cur As New List(Of Node)
         Dim i = 0, n = sql.Length
         While i < n
-            Dim c = sql(i), nx = If(i + 1 < n, sql(i + 1), ControlChars.NullChar)
+            Dim c = sql(i), nx = If(i + 1 < n, sql(i + 1), ControlChars.NullChar), start = i
             If Char.IsWhiteSpace(c) Then
                 i += 1
             ElseIf c = "-"c AndAlso nx = "-"c Then
@@ -103,9 +104,9 @@ Friend Class TSql
                 cur.Add(New Node(If(c = "@"c, TK.Var, TK.Word), sql.Substring(i, j - i)))
                 i = j
             ElseIf c = "("c Then
-                stack.Push(cur) : cur = New List(Of Node) : i += 1
+                stack.Push(cur) : opens.Push(i) : cur = New List(Of Node) : i += 1
             ElseIf c = ")"c AndAlso stack.Count > 0 Then
-                Dim g = New Node(TK.Group, "", cur)
+                Dim g = New Node(TK.Group, "", cur) With {.At = opens.Pop(), .Past = i + 1}
                 cur = stack.Pop() : cur.Add(g) : i += 1
             Else
                 Dim two = If(i + 1 < n, sql.Substring(i, 2), "")
@@ -115,9 +116,10 @@ Friend Class TSql
                     cur.Add(New Node(TK.Punct, c.ToString())) : i += 1
                 End If
             End If
+            If cur.Count > 0 AndAlso cur(cur.Count - 1).Past = 0 Then cur(cur.Count - 1).At = start : cur(cur.Count - 1).Past = i
         End While
         While stack.Count > 0
-            Dim g = New Node(TK.Group, "", cur)
+            Dim g = New Node(TK.Group, "", cur) With {.At = opens.Pop(), .Past = n}
             cur = stack.Pop() : cur.Add(g)
         End While
         Return cur
@@ -158,7 +160,7 @@ Friend Class TSql
         If k < top.Count AndAlso top(k).IsWord("DISTINCT", "ALL") Then k += 1
         If k < top.Count AndAlso top(k).IsWord("TOP") Then k += 2
         If k < top.Count AndAlso top(k).IsWord("PERCENT") Then k += 1
-        Dim f = top.FindIndex(k, Function(x) x.IsWord("FROM", "INTO", "WHERE", "UNION", "GROUP", "ORDER", "HAVING"))
+        Dim f = top.FindIndex(k, Function(x) x.IsWord("FROM", "INTO", "WHERE", "UNION", "EXCEPT", "INTERSECT", "GROUP", "ORDER", "HAVING"))
         Dim res As New List(Of String)
         For Each item In Args(top.GetRange(k, If(f < 0, top.Count, f) - k))
             If item.Count = 0 OrElse item(item.Count - 1).Text = "*" Then Return Nothing
@@ -177,6 +179,89 @@ Friend Class TSql
             For Each k In nd.Kids : Collect(k, a, b) : Next
         End If
     End Sub
+
+    '---------------------------------------------------------------- set operations
+
+    ''' <summary>T-SQL types each column of a UNION, EXCEPT or INTERSECT from all its branches: a string
+    ''' (a bare NULL or '' too, which PostgreSQL types text in a derived table) takes the other branches'
+    ''' type, '' as 0 or 1900-01-01. Casts such columns in the PostgreSQL text, innermost set operation
+    ''' first; describe gives a branch's columns (name, type; Nothing for a string) or Nothing.</summary>
+    Public Shared Function Retype(sql As String, describe As Func(Of String, List(Of (Name As String, Type As String)))) As String
+        For round = 1 To 20
+            Dim edits = SetOpEdits(Parse(sql), sql, describe)
+            If edits Is Nothing Then Exit For
+            For Each e In edits.OrderByDescending(Function(x) x.At)
+                sql = sql.Substring(0, e.At) & e.Text & sql.Substring(e.Past)
+            Next
+        Next
+        Return sql
+    End Function
+
+    Private Shared Function SetOpEdits(nodes As List(Of Node), sql As String, describe As Func(Of String, List(Of (Name As String, Type As String)))) As List(Of (At As Integer, Past As Integer, Text As String))
+        For Each g In nodes.Where(Function(x) x.Kind = TK.Group)
+            Dim inner = SetOpEdits(g.Kids, sql, describe)
+            If inner IsNot Nothing Then Return inner
+        Next
+        For Each st In Args(nodes, ";")
+            Dim spans = Branches(st)
+            If spans.Count < 2 Then Continue For
+            Dim cols = spans.Select(Function(b) describe(sql.Substring(b.At, b.Past - b.At))).ToList()
+            If cols.Exists(Function(c) c Is Nothing OrElse c.Count <> cols(0).Count) Then Continue For
+            Dim target = Enumerable.Range(0, cols(0).Count).Select(Function(j) Widest(cols.Select(Function(c) c(j).Type))).ToList()
+            Dim edits As New List(Of (At As Integer, Past As Integer, Text As String))
+            For k = 0 To spans.Count - 1
+                Dim c = cols(k), cast = Function(j As Integer) c(j).Type Is Nothing AndAlso target(j) IsNot Nothing
+                If Not Enumerable.Range(0, c.Count).Any(cast) Then Continue For
+                Dim items = Enumerable.Range(0, c.Count).Select(
+                    Function(j) If(cast(j), "CAST(dbo.tsql_blank(CAST(tsql_c" & j & " AS text), " & Blank(target(j)) & ") AS " & target(j) & ")", "tsql_c" & j) &
+                                " AS """ & c(j).Name.Replace("""", """""") & """")
+                edits.Add((spans(k).At, spans(k).Past, "SELECT " & String.Join(", ", items) & " FROM (" &
+                    sql.Substring(spans(k).At, spans(k).Past - spans(k).At) & ") tsql_u(" &
+                    String.Join(", ", Enumerable.Range(0, c.Count).Select(Function(j) "tsql_c" & j)) & ")"))
+            Next
+            If edits.Count > 0 Then Return edits
+        Next
+        Return Nothing
+    End Function
+
+    ' The text spans of a statement's set operation branches: the first from its SELECT (or parenthesised
+    ' query), the last up to a trailing ORDER BY, LIMIT or OFFSET.
+    Private Shared Function Branches(stmt As List(Of Node)) As List(Of (At As Integer, Past As Integer))
+        Dim segs As New List(Of List(Of Node)) From {New List(Of Node)}
+        For k = 0 To stmt.Count - 1
+            If stmt(k).IsWord("UNION", "EXCEPT", "INTERSECT") Then
+                segs.Add(New List(Of Node))
+                If k + 1 < stmt.Count AndAlso stmt(k + 1).IsWord("ALL", "DISTINCT") Then k += 1
+            Else
+                segs(segs.Count - 1).Add(stmt(k))
+            End If
+        Next
+        Dim first = segs(0).FindIndex(Function(x) x.IsWord("SELECT"))
+        If first < 0 AndAlso segs(0).Count > 0 AndAlso segs(0).Last().Kind = TK.Group Then first = segs(0).Count - 1
+        Dim tail = segs.Last().FindIndex(Function(x) x.IsWord("ORDER", "LIMIT", "OFFSET"))
+        If tail >= 0 Then segs.Last().RemoveRange(tail, segs.Last().Count - tail)
+        If segs.Count < 2 OrElse first < 0 Then Return New List(Of (At As Integer, Past As Integer))
+        segs(0).RemoveRange(0, first)
+        If segs.Exists(Function(sg) sg.Count = 0) Then Return New List(Of (At As Integer, Past As Integer))
+        Return segs.Select(Function(sg) (sg(0).At, sg.Last().Past)).ToList()
+    End Function
+
+    ' The type a column takes when some branches give a string and others another type (Nothing when
+    ' none needs a cast): the one T-SQL ranks highest.
+    Private Shared Function Widest(types As IEnumerable(Of String)) As String
+        If Not types.Contains(Nothing) Then Return Nothing
+        Dim order = {"timestamp with time zone", "timestamp without time zone", "date", "double precision", "real",
+                     "numeric", "money", "bigint", "integer", "smallint", "boolean"}
+        Dim rank = Function(t As String) Array.IndexOf(order, t.Split("("c)(0))
+        Return types.Where(Function(t) t IsNot Nothing).OrderBy(Function(t) If(rank(t) < 0, order.Length, rank(t))).FirstOrDefault()
+    End Function
+
+    ' What '' becomes in a type, as T-SQL converts it.
+    Private Shared Function Blank(type As String) As String
+        If type.StartsWith("timestamp") OrElse type = "date" Then Return "'1900-01-01'"
+        If Regex.IsMatch(type, "^(smallint|integer|bigint|numeric|real|double precision|money|boolean)") Then Return "'0'"
+        Return "NULL"
+    End Function
 
     '---------------------------------------------------------------- statements
 
@@ -374,10 +459,10 @@ Friend Class TSql
 
     '---------------------------------------------------------------- expressions
 
-    Private Shared Function Args(kids As List(Of Node)) As List(Of List(Of Node))
+    Private Shared Function Args(kids As List(Of Node), Optional sep As String = ",") As List(Of List(Of Node))
         Dim res As New List(Of List(Of Node)), cur As New List(Of Node)
         For Each k In kids
-            If k.Kind = TK.Punct AndAlso k.Text = "," Then res.Add(cur) : cur = New List(Of Node) Else cur.Add(k)
+            If k.Kind = TK.Punct AndAlso k.Text = sep Then res.Add(cur) : cur = New List(Of Node) Else cur.Add(k)
         Next
         res.Add(cur)
         Return res

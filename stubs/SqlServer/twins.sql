@@ -236,3 +236,6 @@ CREATE OR REPLACE VIEW dbo.tsql_columns AS
     LEFT JOIN dbo.tsql_names nm ON nm.lname = a.attname
    WHERE a.attnum > 0 AND NOT a.attisdropped;
 GRANT SELECT ON dbo.tsql_tables, dbo.tsql_views, dbo.tsql_columns TO PUBLIC;
+
+-- A string given the type of a UNION's other branches: '' (or blanks) becomes $2 ('0', '1900-01-01'), as T-SQL converts it.
+CREATE OR REPLACE FUNCTION dbo.tsql_blank(text, text) RETURNS text LANGUAGE sql IMMUTABLE AS $$SELECT CASE WHEN btrim($1) = '' THEN $2 ELSE $1 END$$;
