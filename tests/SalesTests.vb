@@ -27,6 +27,10 @@ Public Module SalesData
         General_Class.Cmd_Execute("Delete From Master_Unit Where Name Like @K", "@K", Key & "%")
         General_Class.Cmd_Execute("Delete From USER_RIGHTS Where USERTYPE Like @K", "@K", Key & "%")
         General_Class.Cmd_Execute("Delete From GridAdjustment Where GridName Like @K", "@K", Key & "%")
+        For Each Part In {"Field", "Line"}
+            General_Class.Cmd_Execute("Delete From GUI_" & Part & "_Settings Where Bill_ID In (Select ID From GUI_Page_Settings Where BillName Like @K)", "@K", Key & "%")
+        Next
+        General_Class.Cmd_Execute("Delete From GUI_Page_Settings Where BillName Like @K", "@K", Key & "%")
     End Sub
 
     ''' <summary>Opens a screen as the main window does (the main window shown first).</summary>
@@ -261,6 +265,55 @@ Public Class VoucherTests
         Dialogs.Answer(Password("wrong"))
         Ui.Click(F.BTNDELETE)
         Assert.That(Count("Sales_Header", VNo), Iz.EqualTo(1))
+    End Sub
+
+    ''' <summary>A graphical bill, the default of its kind: one line with "BILL " and the voucher number, printing to the PDF printer.</summary>
+    Private Sub Bill(Kind As String)
+        General_Class.Cmd_Execute("Insert Into GUI_Page_Settings(BillFor,BillName,ShapeX,ShapeY,ShapeX1,ShapeY1,BackType,BackColor,Border,BorderColor,BorderStyle,BorderWidth,Zoom,MAll,MLeft,MRight,MTop,MBottom,SetDefault,PaperType,PaperRows,Height,Width,PrinterName,Tables,BaseTable,BaseField,Shape,PaperName,Condition) Values(@K,@K,0,0,0,0,'None',-1,0,-16777216,'0.Solid',1,'0.5',-1,25,25,25,25,1,'Standard',10,600,800,'PDF','Sales_Body+Sales_Header','Sales_Body','VNo','','','')", "@K", Kind)
+        Dim B = General_Class.SingleInteger("Select ID From GUI_Page_Settings Where BillName='" & Kind & "'", False)
+        Dim Empty = "Find1,Replace1,Find2,Replace2,RemoveChar,FormulaExpression,Sort,Functions,Table1,Field1,Show1,Table2,Field2,Show2,Table3,Field3,Show3,Table4,Field4,Show4,Condition,DateFormat,Suffix"
+        General_Class.Cmd_Execute("Insert Into GUI_Line_Settings(Bill_ID,LineHead,LineName,Visible,Shape,ShapeX,ShapeY,ShapeX1,ShapeY1,BackType,BackColor,Border,BorderColor,BorderStyle,BorderWidth,Width,Height,OnPage,Condition) Values(@B,'HEADER','Line1',1,'None',0,0,0,0,'None',-1,0,-16777216,'0.Solid',1,750,20,'All','')", "@B", B)
+        General_Class.Cmd_Execute("Insert Into GUI_Field_Settings(Bill_ID,Line_ID,FieldName,FieldType,Visible,Shape,ShapeX,ShapeY,ShapeX1,ShapeY1,BackType,BackColor,Border,BorderColor,BorderStyle,BorderWidth,Height,Width,Direction,Horizantal,Vertical,DataType,DecimalPlace,Numbertoword,WordWrap,FontColor,FontName,Formula,FormulaType,PageTotal,OnPage,BaseTable,BaseField,Prefix," & Empty & ") " &
+            "Values(@B,(Select Max(ID) From GUI_Line_Settings Where Bill_ID=@B),'Field1','Table',1,'None',0,0,0,0,'None',-1,0,-1,'0.Solid',1,20,750,'None','0.Left','1.Middle','Text',0,0,0,-16777216,'DejaVu Sans,12,0',0,'Text',0,'All','Sales_Header','VNo','BILL '," & String.Join(",", Empty.Split(","c).Select(Function(x) "''")) & ")", "@B", B)
+    End Sub
+
+    ''' <summary>The text of the next PDF the printer writes.</summary>
+    Private Function Printed(Act As Action) As String
+        Dim Dir = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim Before = If(IO.Directory.Exists(Dir), IO.Directory.GetFiles(Dir), {})
+        Act()
+        For i = 1 To 200
+            Dim NewPdf = If(IO.Directory.Exists(Dir), IO.Directory.GetFiles(Dir), {}).Except(Before).FirstOrDefault()
+            If NewPdf IsNot Nothing Then
+                Threading.Thread.Sleep(1000)
+                Dim P = Process.Start(New ProcessStartInfo("pdftotext", """" & NewPdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                Return P.StandardOutput.ReadToEnd()
+            End If
+            Threading.Thread.Sleep(300) : Application.DoEvents()
+        Next
+        Return "no PDF printed"
+    End Function
+
+    <Test>
+    Public Sub Print_SavesAndPrintsThroughTheDefaultBill_ReprintPrintsThePickedVoucher()
+        Dim F = OpenSales()
+        F.SalesType_Text = Key & "BILL"
+        Bill(Key & "BILL")
+        Ui.Click(F.BTNNew)
+        Dim First = F.TInvoice.Text
+        F.TAccount.Text = Key & "CUSTOMER"
+        Ui.Enter(F.TAccount)
+        Ui.Type(F.PGrid, 0, "Product", Key & "PETROL")
+        Assert.That(Printed(Sub() Ui.Click(Member(F, "BTNPrint"))), Does.Contain("BILL " & First))
+        Assert.That(Count("Sales_Header", First), Iz.EqualTo(1))
+        F.TAccount.Text = Key & "CUSTOMER"
+        Ui.Enter(F.TAccount)
+        Ui.Type(F.PGrid, 0, "Product", Key & "OIL")
+        Dim Second = Saved(F)
+        Dialogs.Answer(Search(Second))
+        Ui.Click(F.BTNSearch)
+        Dialogs.Answer(Search(First))
+        Assert.That(Printed(Sub() Ui.Click(F.BTNReprint)), Does.Contain("BILL " & First))
     End Sub
 
     <Test>
