@@ -27,6 +27,7 @@ Partial Public Class MASTER_PURCHASE
         LShift.Tag = MAINFORM.Shift_ID
         LManager.Tag = SingleInteger("Select Manager From Shift_Register Where ID=" & Val(MAINFORM.Shift_ID), False)
         TInvoice.Text = InvoiceID(SalesType_Text, TABLE & "_Header", Val(MAINFORM.Username.Tag), "", 0, TDate.AccessibleDescription)
+        Totals()
         ENABLE("NEW")
     End Sub
 
@@ -47,6 +48,7 @@ Partial Public Class MASTER_PURCHASE
         BTNDELETE.Visible = Saved : BTNReprint.Visible = Saved
         BTNSave.Visible = (Mode <> "VIEW") : BTNPrint.Visible = (Mode <> "VIEW")
         HPnl.Enabled = (Mode <> "VIEW")
+        If Mode = "VIEW" Then PGrid.Focus() 'the header is closed, so the keys (Ctrl+E ...) go through the lines
         LStatus.Text = Mode
     End Sub
 

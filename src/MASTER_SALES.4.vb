@@ -27,6 +27,7 @@ Partial Public Class MASTER_SALES
             LManager.Tag = Val(Shift.Rows(0)("Manager").ToString) : LManager.Text = Shift.Rows(0)("ManagerName").ToString
         End If
         TInvoice.Text = InvoiceID(SalesType_Text, TABLE & "_Header", Val(MAINFORM.Username.Tag), "", 0, TDate.AccessibleDescription)
+        Totals()
         ENABLE("NEW")
     End Sub
 
@@ -58,6 +59,7 @@ Partial Public Class MASTER_SALES
         BTNDELETE.Visible = Saved : BTNReprint.Visible = Saved
         BTNSave.Visible = (Mode <> "VIEW") : BTNPrint.Visible = (Mode <> "VIEW")
         HPnl.Enabled = (Mode <> "VIEW")
+        If Mode = "VIEW" Then PGrid.Focus() 'the header is closed, so the keys (Ctrl+E ...) go through the lines
         LStatus.Text = Mode
     End Sub
 

@@ -26,6 +26,7 @@ Partial Class frmMonthCalender
         '
         'MCalender
         '
+        Me.MCalender.Font = New System.Drawing.Font("Tahoma", 8.0!) 'Mono draws the days of an 8.25 font month calendar blank
         Me.MCalender.Location = New System.Drawing.Point(9, 9)
         Me.MCalender.MaxSelectionCount = 1
         Me.MCalender.Name = "MCalender"
