@@ -167,7 +167,10 @@ Public Class VoucherTests
         Ui.Type(F.PGrid, 0, "DiscountRate", "10")
         Ui.Type(F.PGrid, 1, "Product", Key & "OIL")
         Assert.That(F.PGrid.Rows(0).Cells("NetAmount").Value, Iz.EqualTo("189.00"))
+        CyneRen.My.MyProject.Forms.MAINFORM.GENERAL_OPTIONS_1("SMS") = 1
         Ui.Click(F.BTNSave)
+        CyneRen.My.MyProject.Forms.MAINFORM.GENERAL_OPTIONS_1.Remove("SMS")
+        Assert.That(Sms.Gateway.Received.Last(), Does.StartWith("98765" & vbTab).And.Contains("Sales " & VNo & " insert 242.00"))
         Assert.That(General_Class.SingleString("Select Account From Sales_Header Where VNo='" & VNo & "'"), Iz.EqualTo(Customer.ToString))
         Assert.That(Count("Sales_Body", VNo), Iz.EqualTo(2))
         Assert.That(F.TInvoice.Text, Iz.Not.EqualTo(VNo))
