@@ -22,11 +22,11 @@ Public Class HomeTests
 
     <TearDown>
     Public Sub Clean()
-        For Each T In {"Sales_Body Where VNo Like @K", "Sales_Header Where VNo Like @K", "Cash_Body Where VNo Like @K", "Cash_Header Where VNo Like @K", "Master_Product Where Parent Like @K", "Master_Account Where Name Like @K"}
+        For Each T In {"Sales_Body Where VNo Like @K", "Sales_Header Where VNo Like @K", "Cash_Body Where VNo Like @K", "Cash_Header Where VNo Like @K", "Master_Product Where Parent Like @K", "Master_Account Where Name Like @K", "Master_Unit Where Name Like @K"}
             General_Class.Cmd_Execute("Delete From " & T, "@K", Key & "%")
         Next
         'The options this fixture saves go back to what they were
-        For Each Name In {"TEXTILES", "UNSET_SALES_DELETE", "CHK_UNSET_SALES_DELETE", "Shiftclose"}
+        For Each Name In {"DEFAULT_UNIT", "UNSET_SALES_DELETE", "CHK_UNSET_SALES_DELETE", "Shiftclose"}
             General_Class.Cmd_Execute("Delete From General_Settings Where Description=@D", "@D", Name)
             For Each R As DataRow In Saved.Select("Description='" & Name & "'")
                 General_Class.Cmd_Execute("Insert Into General_Settings(Description,Value1,Value2,Value3,Value4) Values(@D,@V1,@V2,@V3,@V4)", "@D", Name, "@V1", R(1), "@V2", R(2), "@V3", R(3), "@V4", R(4))
@@ -60,22 +60,28 @@ Public Class HomeTests
     End Function
 
     <Test>
-    Public Sub J03_Options_ASavedOptionIsStoredCachedAndShownAgain()
+    Public Sub J03_Options_TheUnitPickedWithF5IsStoredCachedAndShownAgain()
+        General_Class.Cmd_Execute("Insert Into Master_Unit(Name,Qty,Description) Values(@N,1,'')", "@N", Key & "U")
+        Dim Unit = General_Class.SingleInteger("Select ID From Master_Unit Where Name='" & Key & "U'", False)
         Main().BarButtonItem3.PerformClick()
         Dim Options = CyneRen.My.MyProject.Forms.GENERALOPTION
         Assert.That(Options.Parent, Iz.SameAs(Main().MainPanel))
-        Options.TABCONTROL.SelectedTab = Options.TabPage2
-        Options.CHK_TEXTILES.Checked = Not Options.CHK_TEXTILES.Checked
-        Dim Wanted = If(Options.CHK_TEXTILES.Checked, "1", "0")
-        Options.BTN_TEXTILES.PerformClick()
-        Assert.That(Dialogs.Seen.Count, Iz.EqualTo(1)) '"Stored Successfully"
-        Assert.That(General_Class.SingleString("Select Value1 From General_Settings Where Description='TEXTILES'"), Iz.EqualTo(Wanted))
-        Assert.That(Main().GENERAL_OPTIONS_1("TEXTILES"), Iz.EqualTo(Wanted))
+        Assert.That(Options.TXT_TOPSEARCH.Text, Iz.EqualTo(General_Class.SingleString("Select Value1 From General_Settings Where Description='TOPSEARCH'")))
+        Options.TABCONTROL.SelectedTab = Options.PRODUCTTAB
+        Dialogs.Answer(Sub(F)
+                           CType(F, frmSEARCHDIALOG).SEARCHTXT.Text = Key & "U"
+                           Ui.Click(CType(F, frmSEARCHDIALOG).BTN_OK)
+                       End Sub)
+        Ui.Raise(Options.TXT_DEFAULT_UNIT, "OnKeyDown", New KeyEventArgs(Keys.F5))
+        Assert.That(Options.TXT_DEFAULT_UNIT.Text, Iz.EqualTo(Key & "U"))
+        Options.BTN_DEFAULT_UNIT.PerformClick()
+        Assert.That(Dialogs.Seen.Count, Iz.EqualTo(2)) 'the search and "Stored Successfully"
+        Assert.That(General_Class.SingleString("Select Value1 From General_Settings Where Description='DEFAULT_UNIT'"), Iz.EqualTo(CStr(Unit)))
+        Assert.That(Main().GENERAL_OPTIONS_1("DEFAULT_UNIT"), Iz.EqualTo(CStr(Unit)))
         Options.Close()
         Using Again As New GENERALOPTION
             Again.Show()
-            Assert.That(Again.CHK_TEXTILES.Checked, Iz.EqualTo(Wanted = "1"))
-            Assert.That(Again.TXT_TOPSEARCH.Text, Iz.EqualTo(General_Class.SingleString("Select Value1 From General_Settings Where Description='TOPSEARCH'")))
+            Assert.That(Again.TXT_DEFAULT_UNIT.Text, Iz.EqualTo(Key & "U"))
         End Using
     End Sub
 
@@ -117,6 +123,20 @@ Public Class HomeTests
         Dim Mine = CType(Board.GridControl1.DataSource, DataTable).Select("Groupname='" & Key & "'", "Name")
         Assert.That(Mine.Select(Function(R) CDec(R("Amount"))), Iz.EqualTo({10D, 30D}))
         Board.Close()
+    End Sub
+
+    <Test>
+    Public Sub J06_MessageBox_TheSalesInputBoxReturnsTheTypedAnswer()
+        Dialogs.Answer(Sub(F)
+                           CType(F, Message_Box).TxtBOX.Text = Key
+                           Ui.Raise(CType(F, Message_Box).TxtBOX, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                       End Sub)
+        Dialogs.Answer(Sub(F) Ui.Click(CType(F, Message_Box).Cancel))
+        Using Sales As New MASTER_SALES
+            Assert.That(Sales.INPUT_BOX("OK", "Enter VNO", "Enter Manual Bill Number! "), Iz.EqualTo(Key))
+            Assert.That(Sales.INPUT_BOX("CANCEL", "Enter VNO", "Enter Manual Bill Number! "), Iz.EqualTo(""))
+        End Using
+        Assert.That(Dialogs.Seen(0), Does.Contain("Enter Manual Bill Number!"))
     End Sub
 
     <Test>
