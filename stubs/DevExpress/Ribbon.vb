@@ -145,7 +145,7 @@ Namespace DevExpress.XtraBars.Ribbon
                 For Each group In page.Groups.Where(Function(g) g.Visible)
                     Dim box As New GroupBox With {.Text = group.Text, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink}
                     'Three items a column, as many columns as the group needs
-                    Dim buttons As New TableLayoutPanel With {.Dock = DockStyle.Fill, .AutoSize = True, .RowCount = 3, .ColumnCount = Math.Max(1, (group.ItemLinks.Count + 2) \ 3)}
+                    Dim buttons As New TableLayoutPanel With {.Location = New Point(3, 16), .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .RowCount = 3, .ColumnCount = Math.Max(1, (group.ItemLinks.Count + 2) \ 3)}
                     For i = 0 To group.ItemLinks.Count - 1
                         buttons.Controls.Add(BarItemControls.Create(group.ItemLinks(i), Nothing), i \ 3, i Mod 3)
                     Next
