@@ -417,7 +417,7 @@ Public Class BunkTests
     ''' <summary>Answers the staff search with the salesman and the nozzle list with this test's two nozzles.</summary>
     Private Sub AssignNozzles(ByVal Click As Action)
         Dialogs.Answer(Sub(f)
-                           Dim Search As Object = f
+                           Dim Search = DirectCast(f, frmSEARCHDIALOG)
                            Search.SEARCHTXT.Text = Uniq & " SALESMAN" : Search.SEARCHTXT.Tag = Salesman
                            f.DialogResult = DialogResult.OK
                        End Sub)
