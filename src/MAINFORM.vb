@@ -100,12 +100,28 @@ Partial Public Class MAINFORM
         Next
         'The bunk's commands stand in a group that no ribbon page holds: show it on the first page
         RBN_BACKUP.Groups.Insert(0, CellsRibbonPageGroup3)
+        CellsRibbonPageGroup3.ItemLinks.Add(PI_PURCHASEINVOICE)
+        CellsRibbonPageGroup3.ItemLinks.Add(BarButtonItem31)
+        CellsRibbonPageGroup3.ItemLinks.Add(PR_OPENING_STOCK)
+        'The reports, defined on their items, stand in no group: show them in the bunk's group
+        Report_Definitions()
+        CellsRibbonPageGroup3.ItemLinks.Add(AC_ACCOUNTLEDGER)
+        CellsRibbonPageGroup3.ItemLinks.Add(AC_GROUP_LEDGER)
+        CellsRibbonPageGroup3.ItemLinks.Add(PR_STOCK_LEDGER)
+        CellsRibbonPageGroup3.ItemLinks.Add(Punkdashboard)
+        CellsRibbonPageGroup3.ItemLinks.Add(Dashboard)
+        CellsRibbonPageGroup3.ItemLinks.Add(BarButtonItem3)
+        Bill_Items()
+        'The home tiles stand in the main panel, under any screen opened later
+        Open_Screen("frmHome")
         Dim Args = My.Application.CommandLineArgs
         If Args.Count > 0 AndAlso GetType(MAINFORM).Assembly.GetType("CyneRen." & Args(0), False, True) IsNot Nothing Then Open_Screen(Args(0), Args.Skip(1).ToArray())
     End Sub
 
     ''' <summary>Opens a screen (its default instance) by form name inside the main window, set up as the screen expects from its opener.</summary>
     Public Function Open_Screen(ByVal FormName As String, ByVal ParamArray Args() As String) As Form
+        'A report viewer is made afresh for each report: its Load runs the report it is given
+        If FormName.ToUpper Like "MASTER_REPORT*" Then CallByName(My.Forms, FormName, CallType.Set, New Object() {Nothing})
         Select Case FormName.ToUpper
             Case "FRMSHIFTREGISTER"
                 'A dialog: the shift it opens becomes the current shift
@@ -118,6 +134,23 @@ Partial Public Class MAINFORM
                 Return General_Class.Vehicle_Service(Val(Args.FirstOrDefault()))
         End Select
         Dim Frm As Form = CallByName(My.Forms, FormName, CallType.Get)
+        Select Case FormName.ToUpper
+            Case "MASTER_SALES"
+                With DirectCast(Frm, MASTER_SALES)
+                    .TABLE = "Sales" : .SalesType_Text = "Sales" : .Tag = 1
+                    .SalesType_Tag = General_Class.SingleInteger("Select ID From Master_Account Where Name='SALES ACCOUNT'", False)
+                End With
+            Case "MASTER_PURCHASE"
+                With DirectCast(Frm, MASTER_PURCHASE)
+                    .TABLE = "Purchase" : .SalesType_Text = "Purchase" : .Tag = 2
+                    .SalesType_Tag = General_Class.SingleInteger("Select ID From Master_Account Where Name='PURCHASE ACCOUNT'", False)
+                End With
+            Case "MASTER_REPORT", "MASTER_REPORT2"
+                Set_Report(Frm, If(Args.Length > 0, Args(0), AC_ACCOUNTLEDGER.Name))
+            Case "FRMLEDGER"
+                CType(Frm, frmLedger).RefName = If(Args.Length > 0, Args(0), General_Class.Report_Lookup({"", "ACCOUNT", ""}))
+        End Select
+        Frm.IsMdiContainer = False 'a form drawn as an MDI container (Dashboard) stands in the panel as a plain form
         Frm.TopLevel = False
         Frm.Dock = DockStyle.Fill
         MainPanel.Controls.Add(Frm)
@@ -125,6 +158,33 @@ Partial Public Class MAINFORM
         Frm.BringToFront()
         Return Frm
     End Function
+
+    ''' <summary>The sales and purchase screens: the vouchers, opening balances and stock, the account entry.</summary>
+    Private Sub Sales_ItemClick(sender As Object, e As ItemClickEventArgs) Handles SI_SALES_INVOICE.ItemClick, PI_PURCHASEINVOICE.ItemClick, BarButtonItem31.ItemClick, PR_OPENING_STOCK.ItemClick, AC_ACCOUNTSENTRY.ItemClick
+        Select Case e.Item.Name
+            Case "SI_SALES_INVOICE" : Open_Screen("MASTER_SALES")
+            Case "PI_PURCHASEINVOICE" : Open_Screen("MASTER_PURCHASE")
+            Case "BarButtonItem31" : Open_Screen("Account_OpeningBalance")
+            Case "PR_OPENING_STOCK" : Open_Screen("Product_Openingstock")
+            Case "AC_ACCOUNTSENTRY" : Open_Screen("MASTER_Accountentry_NEW")
+        End Select
+    End Sub
+
+    Private Sub Report_ItemClick(sender As Object, e As ItemClickEventArgs) Handles AC_ACCOUNTLEDGER.ItemClick, AC_GROUP_LEDGER.ItemClick, PR_STOCK_LEDGER.ItemClick
+        Open_Screen("MASTER_REPORT", e.Item.Name)
+    End Sub
+
+    Private Sub Punkdashboard_ItemClick(sender As Object, e As ItemClickEventArgs) Handles Punkdashboard.ItemClick
+        Open_Screen("frmHome")
+    End Sub
+
+    Private Sub Dashboard_ItemClick(sender As Object, e As ItemClickEventArgs) Handles Dashboard.ItemClick
+        Open_Screen("Dashboard")
+    End Sub
+
+    Private Sub BarButtonItem3_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem3.ItemClick
+        Open_Screen("GENERALOPTION")
+    End Sub
 
     Private Sub SI_PUMB_CLOSING_ItemClick(sender As Object, e As ItemClickEventArgs) Handles SI_PUMB_CLOSING.ItemClick, BarButtonItem1.ItemClick
         Open_Screen("Shitclosing")
