@@ -12,7 +12,6 @@ Public Class BunkTests
     Private Main As MAINFORM
     Private ReadOnly Messages As New List(Of String)
     Private Uniq As String
-    Private Accounts, Products, Tanks, Shifts As List(Of Integer)
     Private Days As List(Of Date)
     Private Manager, Salesman, Petrol, Diesel, Tank As Integer
 
@@ -21,53 +20,48 @@ Public Class BunkTests
         Dialogs.Reset() : Messages.Clear()
         Main = CyneRen.My.MyProject.Forms.MAINFORM
         Main.Show()
-        Uniq = "BK" & Guid.NewGuid().ToString("N").Substring(0, 8)
-        Accounts = New List(Of Integer) : Products = New List(Of Integer) : Tanks = New List(Of Integer)
-        Shifts = New List(Of Integer) : Days = New List(Of Date)
+        ' The rows of a run that was stopped before its TearDown (named BK + the time made) go after 30 minutes
+        For Each R As DataRow In Table("Select Name From Master_Account Where Name Like 'BK% MANAGER'").Rows
+            Dim Made As Date
+            Dim Stale = CStr(R(0)).Split(" "c)(0)
+            If Not Date.TryParseExact(Stale.Substring(2, Math.Min(8, Stale.Length - 2)), "MMddHHmm", Nothing, Globalization.DateTimeStyles.None, Made) OrElse Math.Abs((Date.Now - Made).TotalMinutes) > 30 Then Clean(Stale)
+        Next
+        Uniq = "BK" & Date.Now.ToString("MMddHHmm") & Guid.NewGuid().ToString("N").Substring(0, 4)
+        Days = New List(Of Date)
         Manager = Account(Uniq & " MANAGER", "staff", "Manager")
         Salesman = Account(Uniq & " SALESMAN", "staff", "Salesman")
         Tank = Insert("Insert Into Tank_Master(Name,Capacity,OILType,Description) Values(@N,@C,'PETROL',@N); Select Max(ID) From Tank_Master Where Name=@N", "@N", Uniq, "@C", Uniq & "KL")
-        Tanks.Add(Tank)
         Petrol = Account("petrol " & Uniq, "NOSIL", "", 6, "PETROL", Tank)
         Diesel = Account("diesel " & Uniq, "NOSIL", "", 6, "DIESEL", Tank)
-        For Each P In {"petrol", "diesel"}
-            Products.Add(Insert("Insert Into Master_Product(Name,Parent,IsGroup,Salesrate) Values(@N,@N,0,@R); Select Max(ID) From Master_Product Where Name=@N", "@N", P, "@R", If(P = "petrol", 100.5D, 90.25D)))
-        Next
+        Exec("Insert Into Master_Product(Name,ShortName,Parent,IsGroup,Salesrate) Values('petrol',@U,'petrol',0,100.5),('diesel',@U,'diesel',0,90.25)", "@U", Uniq)
     End Sub
 
     <TearDown>
     Public Sub Remove()
-        For Each F In MainPanelForms()
-            F.Dispose()
-        Next
         With CyneRen.My.MyProject.Forms
             .Shitclosing = Nothing : .Pump_Management = Nothing : .Pumpreading = Nothing : .frmShiftModify = Nothing : .frmShift_Daily_Management_Generate = Nothing
         End With
         Main.GENERAL_OPTIONS_1("DAILY_REPORT") = Scalar("Select Value1 From General_Settings Where Description='DAILY_REPORT'")
-        For Each ID In Accounts
-            Exec("Delete From Pumpreading_body Where Pumpname=@ID Or Salesman=@ID", "@ID", ID)
-            Exec("Delete From Shiftamount_Body Where Salesman=@ID", "@ID", ID)
-            Exec("Delete From Shiftclose_Header Where Salesman=@ID", "@ID", ID)
-            Exec("Delete From Vehicleserviceinfo Where Tid In (Select ID From Vehicleservice Where Vehicle=@ID)", "@ID", ID)
-            Exec("Delete From Vehicleservice Where Vehicle=@ID", "@ID", ID)
-            Exec("Delete From Master_Account Where ID=@ID", "@ID", ID)
-        Next
-        For Each ID In Shifts
-            Exec("Delete From Shift_Register Where ID=@ID", "@ID", ID)
-        Next
-        For Each ID In Products
-            Exec("Delete From Master_Product Where ID=@ID", "@ID", ID)
-        Next
-        For Each ID In Tanks
-            Exec("Delete From Tank_Reading Where TankName=@ID", "@ID", ID)
-            Exec("Delete From Tank_Master Where ID=@ID", "@ID", ID)
-        Next
-        Exec("Delete From Tank_Measurement Where tankname=@T", "@T", Uniq & "KL")
+        Clean(Uniq)
         For Each D In Days
             Exec("Delete From Pumpreading_Body Where Date=@D", "@D", D)
             Exec("Delete From Bunk_Stock Where Date=@D", "@D", D)
         Next
         Main.Shift_ID = General_Class.SingleInteger("Select ID From Shift_Register Where Status='OPEN'", False)
+    End Sub
+
+    ''' <summary>Removes every row a test named U made: its accounts and what hangs on them, its shifts, products and tank.</summary>
+    Private Sub Clean(ByVal U As String)
+        For Each R As DataRow In Table("Select ID From Master_Account Where Name Like @U", "@U", "%" & U & "%").Rows
+            For Each Statement As String In {"Delete From Pumpreading_body Where Pumpname=@ID Or Salesman=@ID", "Delete From Shiftamount_Body Where Salesman=@ID", "Delete From Shiftclose_Header Where Salesman=@ID",
+                             "Delete From Shift_Register Where Manager=@ID", "Delete From Vehicleserviceinfo Where Tid In (Select ID From Vehicleservice Where Vehicle=@ID)", "Delete From Vehicleservice Where Vehicle=@ID", "Delete From Master_Account Where ID=@ID"}
+                Exec(Statement, "@ID", R(0))
+            Next
+        Next
+        For Each Statement As String In {"Delete From Shift_Register Where Name Like @U + '%'", "Delete From Master_Product Where ShortName=@U", "Delete From Tank_Reading Where TankName In (Select ID From Tank_Master Where Name=@U)",
+                         "Delete From Tank_Master Where Name=@U", "Delete From Tank_Measurement Where tankname=@U + 'KL'"}
+            Exec(Statement, "@U", U)
+        Next
     End Sub
 
     ' ---- J23 ----
@@ -241,7 +235,6 @@ Public Class BunkTests
     <Test>
     Public Sub J27_ShiftDailyManagementReport_ShowsTheCurrentShiftsCollection()
         Dim Shift = Insert("Insert Into Shift_Register(Name,Date,Shift,Manager,Status) Values(@N,@D,'DAY',@M,'CLOSED'); Select Max(ID) From Shift_Register Where Name=@N", "@N", Uniq, "@D", Date.Today, "@M", Manager)
-        Shifts.Add(Shift)
         Exec("Insert Into Shiftclose_Header(StartTime,Salesman,Manager,Shift,Status,Petrol,Amount,Cash,Variance) Values(@T,@S,@M,@Sh,'CLOSED',20,2010,2000,-10)", "@T", Date.Now, "@S", Salesman, "@M", Manager, "@Sh", Shift)
         Main.Shift_ID = Shift
         Dim G = DirectCast(Main.Open_Screen("frmShift_Daily_Management_Generate"), frmShift_Daily_Management_Generate)
@@ -394,14 +387,12 @@ Public Class BunkTests
                        End Sub)
         Dim Frm = Main.Open_Screen("frmShiftregister")
         Dim ID = CInt(Scalar("Select ID From Shift_Register Where Name=@N And Status='OPEN'", "@N", Frm.Text))
-        Shifts.Add(ID)
         Return ID
     End Function
 
     Private Function ShiftRow(ByVal Status As String) As Integer
         If Status = "OPEN" Then Assume.That(Scalar("Select Count(*) From Shift_Register Where Status='OPEN'"), Iz.EqualTo(0), "another shift is open")
         Dim ID = Insert("Insert Into Shift_Register(Name,Date,Shift,Manager,Status) Values(@N,@D,'DAY',@M,@S); Select Max(ID) From Shift_Register Where Name=@N", "@N", Uniq & Status, "@D", Date.Today, "@M", Manager, "@S", Status)
-        Shifts.Add(ID)
         Return ID
     End Function
 
@@ -460,7 +451,6 @@ Public Class BunkTests
     Private Function Account(ByVal Name As String, ByVal Root As String, ByVal Profession As String, Optional ByVal Type As Integer = 0, Optional ByVal Parent As String = "", Optional ByVal TankID As Integer = 0) As Integer
         Dim ID = Insert("Insert Into Master_Account(ID,Name,ROOT,Profession,AccountType,Parent,Tank,IsGroup) Select IsNull(Max(ID),0)+1,@N,@R,@P,@T,@Pa,@Tk,0 From Master_Account; Select ID From Master_Account Where Name=@N",
                         "@N", Name, "@R", Root, "@P", Profession, "@T", Type, "@Pa", Parent, "@Tk", TankID)
-        Accounts.Add(ID)
         Return ID
     End Function
 
@@ -488,10 +478,6 @@ Public Class BunkTests
     Private Sub Raise(ByVal Target As Object, ByVal Method As String, ByVal Args As EventArgs)
         Target.GetType().GetMethod(Method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {Args.GetType()}, Nothing).Invoke(Target, {Args})
     End Sub
-
-    Private Function MainPanelForms() As List(Of Form)
-        Return Main.MainPanel.Controls.OfType(Of Form).ToList()
-    End Function
 
     Private Function Insert(ByVal Sql As String, ByVal ParamArray Values() As Object) As Integer
         Return CInt(General_Class.SingleObject(Sql, Values))
