@@ -27,6 +27,7 @@ Partial Public Class MASTER_SALES
             LManager.Tag = Val(Shift.Rows(0)("Manager").ToString) : LManager.Text = Shift.Rows(0)("ManagerName").ToString
         End If
         TInvoice.Text = InvoiceID(SalesType_Text, TABLE & "_Header", Val(MAINFORM.Username.Tag), "", 0, TDate.AccessibleDescription)
+        Totals()
         ENABLE("NEW")
     End Sub
 
@@ -58,6 +59,7 @@ Partial Public Class MASTER_SALES
         BTNDELETE.Visible = Saved : BTNReprint.Visible = Saved
         BTNSave.Visible = (Mode <> "VIEW") : BTNPrint.Visible = (Mode <> "VIEW")
         HPnl.Enabled = (Mode <> "VIEW")
+        If Mode = "VIEW" Then PGrid.Focus() 'the header is closed, so the keys (Ctrl+E ...) go through the lines
         LStatus.Text = Mode
     End Sub
 
@@ -230,7 +232,13 @@ Partial Public Class MASTER_SALES
     ''' otherwise CGRID lists the matches to pick from. Then the line and the totals are computed.
     ''' </summary>
     Private Sub PGrid_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles PGrid.CellEndEdit
-        Dim C As String = PGrid.Columns(e.ColumnIndex).Name, Row As DataGridViewRow = PGrid.Rows(e.RowIndex)
+        ' Mono puts the first value of a new line in only after this event, so a new line is read once it is over.
+        If PGrid.Rows(e.RowIndex).IsNewRow Then BeginInvoke(New Action(Sub() Line_Edited(e.RowIndex, e.ColumnIndex))) Else Line_Edited(e.RowIndex, e.ColumnIndex)
+    End Sub
+
+    Private Sub Line_Edited(ByVal RowIndex As Integer, ByVal ColumnIndex As Integer)
+        If RowIndex >= PGrid.RowCount OrElse PGrid.Rows(RowIndex).IsNewRow Then Exit Sub
+        Dim C As String = PGrid.Columns(ColumnIndex).Name, Row As DataGridViewRow = PGrid.Rows(RowIndex)
         If C = "Product" Or C = "TAX" Or C = "Salesman" Or C = "UNIT" Then
             Dim Text As String = Convert.ToString(Row.Cells(C).Value)
             Row.Cells(C).Tag = 0
@@ -240,7 +248,7 @@ Partial Public Class MASTER_SALES
             If Found.Rows.Count = 1 Then
                 Line_Pick(Row, C, Found.Rows(0), "SalesRate")
             Else
-                CGRID.DataSource = Found : LookupRow = e.RowIndex : LookupColumn = C
+                CGRID.DataSource = Found : LookupRow = RowIndex : LookupColumn = C
                 If CGRID.Columns.Contains("ID") Then CGRID.Columns("ID").Visible = False
             End If
         End If

@@ -21,7 +21,7 @@ Public Class Product_Openingstock
         For i As Integer = 0 To dt.Rows.Count - 1
             ' Rows must arrive grouped by Parent, as the query's order gives. A Parent seen again
             ' after a different one would get a second header row.
-            If dt.Rows(i)("Parent") <> p_row Then
+            If dt.Rows(i)("Parent").ToString <> p_row Then
                 Me.DGV.Rows.Add()
                 Me.DGV.Rows(p_txt).Cells(Product.Name).Value = dt.Rows(i)("Parent")
                 Me.DGV.Rows(p_txt).Cells(TxtDate.Name).Value = "Edit Nosil"
@@ -32,7 +32,7 @@ Public Class Product_Openingstock
                 Catch ex As Exception
                 End Try
                 Me.DGV.Rows(p_txt).Cells(Product.Name).Tag = dt.Rows(i)("Parent")
-                p_row = dt.Rows(i)("Parent")
+                p_row = dt.Rows(i)("Parent").ToString
 
                 p_txt = p_txt + 1
             End If
@@ -47,7 +47,7 @@ Public Class Product_Openingstock
             Me.DGV.Rows(p_txt).Cells(PurchaseRate.Name).Value = dt.Rows(i)("PurchaseRate")
             ' Net value is quantity times rate rounded to two places, e.g. 12.5 x 98.40 = 1230.00.
             ' Val turns blank or non-numeric text into 0.
-            Me.DGV.Rows(p_txt).Cells(NetValue.Name).Value = Math.Round(Val(dt.Rows(i)("Qty")) * Val(dt.Rows(i)("PurchaseRate")), 2)
+            Me.DGV.Rows(p_txt).Cells(NetValue.Name).Value = Math.Round(Val(dt.Rows(i)("Qty")) * Val(dt.Rows(i)("PurchaseRate").ToString), 2)
 
             p_txt = p_txt + 1
         Next
