@@ -841,11 +841,10 @@ Public Class ClsTableList
                 End If
             End If
         End If
-        ' The single returned value is always GUI_Voucher._PTableList, also when the CUI branch
-        ' was taken above.
+        ' The single returned value is the edited voucher's joined list.
         Dim Arr As ArrayList
         Arr = New ArrayList()
-        Arr.Add(GUI_Voucher._PTableList)
+        Arr.Add(If(Context.Instance.ToString.ToUpper.Contains("CUI"), CUI_Voucher._PTableList, GUI_Voucher._PTableList))
         Return New StandardValuesCollection(Arr)
     End Function
 
