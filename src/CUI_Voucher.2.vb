@@ -373,8 +373,9 @@ Partial Public Class CUI_Voucher
                 General_Class.Cmd_Execute("Update CUI_Line_Settings Set LineName='" & linenameminus1 & "' Where ID='" & Linecurrentid & "'")
                 If TreeView.SelectedNode.Parent.Text.ToLower.Contains("header") Or TreeView.SelectedNode.Parent.Text.ToLower.Contains("footer") Or TreeView.SelectedNode.Parent.Text.ToLower.Contains("body") Then
                     Dim Section As TreeNode = TreeView.SelectedNode.Parent
-                    Section.Nodes.Clear() : TreeView.SelectedNode = Section
-                    If Section.Nodes.Count = 0 Then Call LoadLineTree(Section.Text)
+                    ' The section is selected before its lines go, so no removed line gets selected and loaded.
+                    TreeView.SelectedNode = Section : Section.Nodes.Clear()
+                    Call LoadLineTree(Section.Text)
                 End If
 
             End If
@@ -393,8 +394,9 @@ Partial Public Class CUI_Voucher
                 General_Class.Cmd_Execute("Update CUI_Line_Settings Set LineName='" & linenameplus1 & "' Where ID='" & Linecurrentid & "'")
                 If TreeView.SelectedNode.Parent.Text.ToLower.Contains("header") Or TreeView.SelectedNode.Parent.Text.ToLower.Contains("footer") Or TreeView.SelectedNode.Parent.Text.ToLower.Contains("body") Then
                     Dim Section As TreeNode = TreeView.SelectedNode.Parent
-                    Section.Nodes.Clear() : TreeView.SelectedNode = Section
-                    If Section.Nodes.Count = 0 Then Call LoadLineTree(Section.Text)
+                    ' The section is selected before its lines go, so no removed line gets selected and loaded.
+                    TreeView.SelectedNode = Section : Section.Nodes.Clear()
+                    Call LoadLineTree(Section.Text)
                 End If
 
             End If

@@ -290,7 +290,11 @@ Partial Public Class CUI_Voucher
     End Sub
 
     Sub UPDateField(ByVal ID As Integer)
-        If Cur_Field.Contains("FIELDNAME") AndAlso Val(General_Class.SingleObject("Select Count(*) From CUI_Field_Settings Where Bill_ID=@Bill And Line_ID=@Line And FieldName=@Name", "@Bill", Val(_PBillID), "@Line", Val(_LLineID), "@Name", _FFieldName)) >= 1 Then Exit Sub
+        If Cur_Field.Contains("FIELDNAME") AndAlso Val(General_Class.SingleObject("Select Count(*) From CUI_Field_Settings Where Bill_ID=@Bill And Line_ID=@Line And FieldName=@Name", "@Bill", Val(_PBillID), "@Line", Val(_LLineID), "@Name", _FFieldName)) >= 1 Then
+            ' A refused rename keeps the stored name, in the grid too.
+            _FFieldName = General_Class.SingleObject("Select FieldName From CUI_Field_Settings Where ID=@ID", "@ID", ID).ToString
+            Exit Sub
+        End If
         General_Class.Cmd_Execute("Update CUI_Field_Settings Set FieldName=@FieldName,FieldType=@FieldType,Visible=@Visible,Border=@Border,BorderStyle=@BorderStyle,Height=@Height,Width=@Width,Horizantal=@Horizantal," &
             "DataType=@DataType,DecimalPlace=@DecimalPlace,Numbertoword=@Numbertoword,DateFormat=@DateFormat,Prefix=@Prefix,Suffix=@Suffix,Find1=@Find1,Replace1=@Replace1,Find2=@Find2,Replace2=@Replace2,RemoveChar=@RemoveChar," &
             "Formula=@Formula,FormulaType=@FormulaType,FormulaExpression=@FormulaExpression,Sort=@Sort,Functions=@Functions,PageTotal=@PageTotal,OnPage=@OnPage,BaseTable=@BaseTable,BaseField=@BaseField," &

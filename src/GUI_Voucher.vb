@@ -228,6 +228,8 @@ Partial Public Class GUI_Voucher
     Sub UPDateField(ID As Integer)
         If Cur_Field.Contains("FIELDNAME") Then
             If SingleInteger("Select COUNT(*) From GUI_Field_Settings Where  Bill_ID='" & SqlText(_PBillID) & "' And Line_ID='" & SqlText(_LLineID) & "' And Fieldname ='" & SqlText(_FFieldName) & "'", False) >= 1 Then
+                ' A refused rename keeps the stored name, in the grid too.
+                _FFieldName = SingleObject("Select FieldName From GUI_Field_Settings Where ID=@ID", "@ID", ID).ToString
                 Exit Sub
             End If
         End If

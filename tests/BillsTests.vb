@@ -292,6 +292,13 @@ Public Class BillsTests
         Assert.That(Fields.Rows.Cast(Of DataRow).Select(Function(r) String.Join("/", r.ItemArray)), Iz.EqualTo({
             "HEADER/Field1/750/Sales_Header/VNo///Text/BILL ", "BODY/Field1/400/Sales_Body/Product/Master_Product/Name/Text/",
             "BODY/Field2/350/Sales_Body/NetAmount///Number/", "FOOTER/Field1/750/Sales_Header/NetAmount///Number/Rupees "}))
+        ' a rename to a name the line has is refused: the grid shows the stored name, the next edit keeps it
+        Dim G = Gui()
+        Pick(G.TreeView, "BODY", "Line1", "Field1")
+        Edit(G.PropertyGrid1, "F07_FieldName", "Field2")
+        Assert.That(G.PropertyGrid1.SelectedGridItem.Value, Iz.EqualTo("Field1"))
+        Edit(G.PropertyGrid1, "F25_Prefix", "Rs ")
+        Assert.That(Rows("Select FieldName,Prefix From GUI_Field_Settings Where Line_ID=@L Order By ID", "@L", G.TreeView.SelectedNode.Parent.Tag), Iz.EqualTo({"Field1/Rs ", "Field2/"}))
         Assert.That(Dialogs.Seen.Where(Function(x) x.Contains("rror")), Iz.Empty)
     End Sub
 
@@ -335,6 +342,29 @@ Public Class BillsTests
         Assert.That(Fields.Rows.Cast(Of DataRow).Select(Function(r) String.Join("/", r.ItemArray)), Iz.EqualTo({
             "Line2/Field1/12/0.Left/Sales_Header/VNo///Text", "Line2/Field2/14/2.Right/Sales_Header/NetAmount///Number",
             "Line1/Field1/20/0.Left/Sales_Body/Product/Master_Product/Name/Text", "Line1/Field2/12/2.Right/Sales_Body/NetAmount///Number"}))
+        ' a rename to a name the line has is refused: the grid shows the stored name, the next edit keeps it
+        Dim C = Cui()
+        Pick(C.TreeView, "BODY", "Line1", "Field1")
+        Edit(C.PropertyGrid1, "F07_FieldName", "Field2")
+        Assert.That(C.PropertyGrid1.SelectedGridItem.Value, Iz.EqualTo("Field1"))
+        Edit(C.PropertyGrid1, "F25_Prefix", "Rs ")
+        Assert.That(Rows("Select FieldName,Prefix From CUI_Field_Settings Where Line_ID=@L Order By ID", "@L", C.TreeView.SelectedNode.Parent.Tag), Iz.EqualTo({"Field1/Rs ", "Field2/"}))
+        ' the header lines moved down and up on the opened bill: rows swapped, tree and preview in the new order
+        Dim Order = Function() Rows("Select LineName From CUI_Line_Settings Where Bill_ID=@B And LineHead='HEADER' Order By ID", "@B", ID)
+        Dim Shown = Function() C.TreeView.Nodes(0).Nodes("HEADER").Nodes.Cast(Of TreeNode).Select(Function(n) n.Tag & "/" & n.Text)
+        Pick(C.TreeView) : PickBill(K & "C16")
+        C.CMIOpenbill.PerformClick()
+        Pick(C.TreeView, "HEADER") : Pick(C.TreeView, "HEADER", "Line1")
+        C.CMILMovedown.PerformClick()
+        Assert.That(Order(), Iz.EqualTo({"Line2", "Line1"}))
+        Assert.That(Shown(), Iz.EqualTo(Rows("Select ID,LineName From CUI_Line_Settings Where Bill_ID=@B And LineHead='HEADER' Order By LineName", "@B", ID)))
+        C.TVNo.Text = VNo
+        Click(C.Preview)
+        StringAssert.Contains(VNo, C.PRINTTEXT.Text.Replace(vbCrLf, vbLf).Split(vbLf)(1))
+        Pick(C.TreeView, "HEADER", "Line2")
+        C.CMILMoveup.PerformClick()
+        Assert.That(Order(), Iz.EqualTo({"Line1", "Line2"}))
+        Assert.That(Shown(), Iz.EqualTo(Rows("Select ID,LineName From CUI_Line_Settings Where Bill_ID=@B And LineHead='HEADER' Order By LineName", "@B", ID)))
         Assert.That(Dialogs.Seen.Where(Function(x) x.Contains("rror")), Iz.Empty)
     End Sub
 
