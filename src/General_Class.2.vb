@@ -4,9 +4,11 @@ Partial Public Module General_Class
     ''' <summary>
     ''' The next voucher number of a type in its header table: the type's first two letters and one more than
     ''' the highest number of that prefix (SA1, SA2 ... for Sales). The user, account and date do not split
-    ''' the series; Manual "a" asks for the automatic number too.
+    ''' the series. With MANUAL_VOUCHER = 1 a sales voucher takes the number typed on it: "" (the number on the
+    ''' screen stands) unless Manual is "a", which asks for the automatic number.
     ''' </summary>
     Public Function InvoiceID(ByVal VType As String, ByVal Table As String, ByVal UserID As Integer, ByVal Prefix As String, ByVal AccountID As Integer, ByVal Manual As String) As String
+        If Manual <> "a" AndAlso Table.ToUpper = "SALES_HEADER" AndAlso Val(MAINFORM.GENERAL_OPTIONS_1("MANUAL_VOUCHER")) = 1 Then Return ""
         If Prefix = "" Then Prefix = Left(VType, 2).ToUpper
         Return Get_NextVNumber(Table, "VNo", Prefix, "")
     End Function

@@ -23,6 +23,8 @@ Partial Public Class MASTER_PURCHASE
         For I = 0 To ab.Rows.Count - 1
             Try
                 PGrid.Columns(ab.Rows(I)(0)).Width = Val(ab.Rows(I)(1))
+                ' .NET's filling grid turns the Width set into the column's fill weight; Mono's shares the width out equally again.
+                If Type.GetType("Mono.Runtime") IsNot Nothing Then PGrid.Columns(ab.Rows(I)(0)).FillWeight = PGrid.Columns(ab.Rows(I)(0)).Width
                 PGrid.Columns(ab.Rows(I)(0)).Visible = ab.Rows(I)(2)
                 PGrid.Columns(ab.Rows(I)(0)).HeaderText = ab.Rows(I)(3)
                 PGrid.Columns(ab.Rows(I)(0)).DisplayIndex = Val(ab.Rows(I)(4))

@@ -101,6 +101,8 @@ Partial Public Class MASTER_SALES
             If Not PGrid.Columns.Contains(R(0).ToString) Then Continue For
             With PGrid.Columns(R(0).ToString)
                 .Width = Val(R(1).ToString) : .Visible = (R(2).ToString = "True") : .HeaderText = R(3).ToString
+                ' .NET's filling grid turns the Width set into the column's fill weight; Mono's shares the width out equally again.
+                If Type.GetType("Mono.Runtime") IsNot Nothing Then .FillWeight = .Width
                 .DisplayIndex = Math.Min(Val(R(4).ToString), PGrid.ColumnCount - 1) : .SortMode = DataGridViewColumnSortMode.NotSortable
             End With
         Next
@@ -296,19 +298,29 @@ Partial Public Class MASTER_SALES
         If sender Is TVehicle AndAlso Val(TVehicle.Tag) = 0 AndAlso TVehicle.Text <> "" Then Account_Pick(TVehicle, "VEHICLE", False)
     End Sub
 
+    ''' <summary>The customer or vehicle box whose Enter opens the search dialog once the key is up (its release would take the dialog's first row).</summary>
+    Private PickOnKeyUp As Object = Nothing
+
     ''' <summary>Enter moves on: customer and vehicle (each picked from the accounts), narration, the lines.</summary>
     Private Sub Header_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles TAccount.KeyDown, TVehicle.KeyDown, TTowardsvno.KeyDown
         If e.KeyCode <> Keys.Enter Then Exit Sub
         e.SuppressKeyPress = True
         If sender Is TAccount Then
-            If Val(TAccount.Tag) = 0 AndAlso Not Account_Pick(TAccount, "ACCOUNT", True) Then Exit Sub
+            If Val(TAccount.Tag) = 0 AndAlso Not Account_Pick(TAccount, "ACCOUNT", False) Then PickOnKeyUp = TAccount : Exit Sub
             TVehicle.Focus()
         ElseIf sender Is TVehicle Then
-            If Val(TVehicle.Tag) = 0 AndAlso TVehicle.Text <> "" AndAlso Not Account_Pick(TVehicle, "VEHICLE", True) Then Exit Sub
+            If Val(TVehicle.Tag) = 0 AndAlso TVehicle.Text <> "" AndAlso Not Account_Pick(TVehicle, "VEHICLE", False) Then PickOnKeyUp = TVehicle : Exit Sub
             TTowardsvno.Focus()
         Else
             PGrid.Focus() : PGrid.CurrentCell = PGrid.Rows(PGrid.RowCount - 1).Cells("Product")
         End If
+    End Sub
+
+    ''' <summary>Enter released on a customer or vehicle that no account name matches: picked in the search dialog, then Enter moves on.</summary>
+    Private Sub Header_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs) Handles TAccount.KeyUp, TVehicle.KeyUp
+        If e.KeyCode <> Keys.Enter OrElse sender IsNot PickOnKeyUp Then Exit Sub
+        PickOnKeyUp = Nothing
+        If Account_Pick(sender, If(sender Is TAccount, "ACCOUNT", "VEHICLE"), True) Then Header_KeyDown(sender, New KeyEventArgs(Keys.Enter))
     End Sub
 
     ''' <summary>Typing changes the customer or vehicle, so the account picked before no longer holds.</summary>

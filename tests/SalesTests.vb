@@ -65,12 +65,36 @@ Public Module Ui
         Application.DoEvents()
     End Sub
 
+    ''' <summary>The control of C that has the focus, Nothing when none has.</summary>
+    Public Function Focused(C As Control) As Control
+        If C.Focused Then Return C
+        Return C.Controls.Cast(Of Control).Select(Function(x) Focused(x)).FirstOrDefault(Function(x) x IsNot Nothing)
+    End Function
+
+    ''' <summary>
+    ''' Presses and releases keys as the user does (Pending holds each key twice: down, then up), each going to the
+    ''' control that has the focus at that moment, until F closes: a dialog that a key opens takes the next ones.
+    ''' </summary>
+    Public Sub Strike(F As Form, Pending As Queue(Of Keys))
+        While Pending.Count > 0 AndAlso F.Visible AndAlso F.DialogResult = DialogResult.None
+            Raise(Focused(F), If(Pending.Count Mod 2 = 0, "OnKeyDown", "OnKeyUp"), New KeyEventArgs(Pending.Dequeue()))
+        End While
+    End Sub
+
     ''' <summary>Answers the search dialog: types Text and takes the first row with OK.</summary>
     Public Function Search(Text As String) As Action(Of Form)
         Return Sub(d)
                    Dim S = CType(d, frmSEARCHDIALOG)
                    S.SEARCHTXT.Text = Text
                    Click(S.BTN_OK)
+               End Sub
+    End Function
+
+    ''' <summary>Answers an input box (Message_Box): types Text and takes it with OK.</summary>
+    Public Function Typing(Text As String) As Action(Of Form)
+        Return Sub(d)
+                   CType(d, Message_Box).TxtBOX.Text = Text
+                   d.DialogResult = DialogResult.OK
                End Sub
     End Function
 
@@ -158,9 +182,17 @@ Public Class VoucherTests
     <Test>
     Public Sub J08_SalesVoucher_SavedFoundChangedAndDeleted()
         Dim F = OpenSales()
-        Dim VNo = F.TInvoice.Text
-        F.TAccount.Text = Key & "CUSTOMER"
-        Ui.Enter(F.TAccount)
+        Dim NextVNo = F.TInvoice.Text, VNo = Key & "M1"
+        CyneRen.My.MyProject.Forms.MAINFORM.GENERAL_OPTIONS_1("MANUAL_VOUCHER") = 1
+        Ui.Click(F.BTNNew)
+        Dialogs.Answer(Typing(VNo))
+        Ui.Click(F.TInvoice)
+        NewAccount("CUSTODIAN", 3, "SUNDRY DEBTORS")
+        F.TAccount.Text = Key & "CUST"
+        F.TAccount.Focus()
+        Dim Typed As New Queue(Of Keys)({Keys.Enter, Keys.Enter, Keys.Down, Keys.Down, Keys.Enter, Keys.Enter})
+        Dialogs.Answer(Sub(d) Strike(d, Typed))
+        Strike(F, Typed)
         Assert.That(F.TAccount.Tag, Iz.EqualTo(Customer))
         Ui.Type(F.PGrid, 0, "Product", Key & "PETROL")
         Ui.Type(F.PGrid, 0, "Quantity", "2")
@@ -173,7 +205,10 @@ Public Class VoucherTests
         Assert.That(Sms.Gateway.Received.Last(), Does.StartWith("98765" & vbTab).And.Contains("Sales " & VNo & " insert 242.00"))
         Assert.That(General_Class.SingleString("Select Account From Sales_Header Where VNo='" & VNo & "'"), Iz.EqualTo(Customer.ToString))
         Assert.That(Count("Sales_Body", VNo), Iz.EqualTo(2))
-        Assert.That(F.TInvoice.Text, Iz.Not.EqualTo(VNo))
+        Dialogs.Answer(Typing("a"))
+        Ui.Click(F.TInvoice)
+        Assert.That(F.TInvoice.Text, Iz.EqualTo(NextVNo))
+        CyneRen.My.MyProject.Forms.MAINFORM.GENERAL_OPTIONS_1.Remove("MANUAL_VOUCHER")
 
         Dialogs.Answer(Search(VNo))
         Ui.Click(F.BTNSearch)
@@ -328,11 +363,20 @@ Public Class VoucherTests
         Dialogs.Answer(Sub(d)
                            Dim R = CType(d, Rep_Gridadjust)
                            R.DGV.Rows.Cast(Of DataGridViewRow).Single(Function(x) x.Cells("Field").Value = "BALANCE").Cells("Visiblity").Value = "False"
+                           R.DGV.Rows.Cast(Of DataGridViewRow).Single(Function(x) x.Cells("Field").Value = "Product").Cells("Width").Value = "150"
                            Ui.Click(R.OK_Button)
                        End Sub)
         F.GridAdjustToolStripMenuItem.PerformClick()
         Assert.That(F.BALANCE.Visible, Iz.False)
         Assert.That(F.Quantity.Visible, Iz.True)
+        Dim Ratio = 150 / General_Class.SingleInteger("Select Width From GridAdjustment Where GridName='" & Key & "GRID' And Field='Quantity'", False)
+        F.Width -= 1 'resized, the grid shares its width out among the filling columns again
+        Assert.That(F.Product.Width / F.Quantity.Width, Iz.EqualTo(Ratio).Within(0.1))
+        Dim P = OpenPurchase()
+        P.SalesType_Text = Key & "GRID"
+        P.Template()
+        P.Width -= 1
+        Assert.That(P.Product.Width / P.Quantity.Width, Iz.EqualTo(Ratio).Within(0.1))
     End Sub
 
 End Class
