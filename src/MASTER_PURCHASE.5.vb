@@ -134,8 +134,11 @@ Partial Public Class MASTER_PURCHASE
             If Found.Rows.Count = 1 Then
                 Line_Pick(Row, C, Found.Rows(0), "Purchaserate")
             Else
-                CGRID.DataSource = Found : LookupRow = RowIndex : LookupColumn = C
-                If CGRID.Columns.Contains("ID") Then CGRID.Columns("ID").Visible = False
+                ' Listed once the next cell is entered, whose CellEnter clears CGRID.
+                BeginInvoke(New Action(Sub()
+                                           CGRID.DataSource = Found : LookupRow = RowIndex : LookupColumn = C
+                                           If CGRID.Columns.Contains("ID") Then CGRID.Columns("ID").Visible = False
+                                       End Sub))
             End If
         End If
         Line_Amounts(Row, "Purchaserate")
@@ -186,6 +189,9 @@ Partial Public Class MASTER_PURCHASE
         If sender Is TAccount AndAlso Val(TAccount.Tag) = 0 AndAlso TAccount.Text <> "" Then Account_Pick(TAccount, "ACCOUNT", False)
     End Sub
 
+    ''' <summary>Set when Enter on the supplier opens the search dialog once the key is up (its release would take the dialog's first row).</summary>
+    Dim PickOnKeyUp As Boolean = False
+
     ''' <summary>Enter moves on: bill number to supplier (picked from the accounts), to vehicle, to the lines.</summary>
     Private Sub Header_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles TAccount.KeyDown, TVNo.KeyDown, TTowardsvno.KeyDown
         If e.KeyCode <> Keys.Enter Then Exit Sub
@@ -193,11 +199,19 @@ Partial Public Class MASTER_PURCHASE
         If sender Is TVNo Then
             TAccount.Focus()
         ElseIf sender Is TAccount Then
-            If Val(TAccount.Tag) = 0 AndAlso Not Account_Pick(TAccount, "ACCOUNT", True) Then Exit Sub
+            PickOnKeyUp = (Val(TAccount.Tag) = 0 AndAlso Not Account_Pick(TAccount, "ACCOUNT", False))
+            If PickOnKeyUp Then Exit Sub
             TTowardsvno.Focus()
         Else
             PGrid.Focus() : PGrid.CurrentCell = PGrid.Rows(PGrid.RowCount - 1).Cells("Product")
         End If
+    End Sub
+
+    ''' <summary>Enter released on a supplier that no account name matches: picked in the search dialog, then Enter moves on.</summary>
+    Private Sub TAccount_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs) Handles TAccount.KeyUp
+        If e.KeyCode <> Keys.Enter OrElse Not PickOnKeyUp Then Exit Sub
+        PickOnKeyUp = False
+        If Account_Pick(TAccount, "ACCOUNT", True) Then TTowardsvno.Focus()
     End Sub
 
     ''' <summary>Typing changes the supplier, so the account picked before no longer holds.</summary>

@@ -233,13 +233,26 @@ Public Class VoucherTests
     Public Sub J09_PurchaseVoucher_LookupPickSavedFoundAndDeleted()
         Dim F = OpenPurchase()
         F.TVNo.Text = "O'NEIL/7"
-        F.TAccount.Text = Key & "SUPPLIER"
-        Ui.Enter(F.TAccount)
+        NewAccount("SUPPLIANT", 4, "SUNDRY CREDITORS")
+        F.TAccount.Text = Key & "SUPPL"
+        F.TAccount.Focus()
+        Dim Typed As New Queue(Of Keys)({Keys.Enter, Keys.Enter, Keys.Down, Keys.Down, Keys.Enter, Keys.Enter})
+        Dialogs.Answer(Sub(d) Strike(d, Typed))
+        Strike(F, Typed)
+        Assert.That(F.TAccount.Tag, Iz.EqualTo(Supplier))
         Ui.Type(F.PGrid, 0, "Product", Key)
         Dim Oil = F.CGRID.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("Name").Value.ToString = Key & "OIL")
         F.CGRID.CurrentCell = Oil.Cells("Name")
         Ui.Raise(F.CGRID, "OnCellDoubleClick", New DataGridViewCellEventArgs(Oil.Cells("Name").ColumnIndex, Oil.Index))
         Assert.That(F.PGrid.Rows(0).Cells("Product").Tag, Iz.EqualTo(P2))
+        Dim Gst9 = NewAccount("GST9", 50, "TAXES")
+        F.PGrid.CurrentCell = F.PGrid.Rows(0).Cells("TAX")
+        F.PGrid.BeginEdit(True) : F.PGrid.EditingControl.Text = Key & "GS"
+        F.PGrid.CurrentCell = F.PGrid.Rows(0).Cells("TAXAmount") 'Tab
+        Application.DoEvents()
+        F.PGrid.Focus()
+        Strike(F, New Queue(Of Keys)({Keys.F4, Keys.F4, Keys.Down, Keys.Down, Keys.Enter, Keys.Enter}))
+        Assert.That(F.PGrid.Rows(0).Cells("TAX").Tag, Iz.EqualTo(Gst9))
         Ui.Type(F.PGrid, 0, "Quantity", "4")
         Ui.Type(F.PGrid, 1, "Product", Key & "PETROL")
         Dim VNo = Saved(F)
