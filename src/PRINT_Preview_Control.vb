@@ -30,8 +30,14 @@ Public Class PRINT_Preview_Control
         Print_BTN_Click(sender, e, "PRINT", Button2.Text)
     End Sub
 
+    ''' <summary>A print under Mono draws its pages through MonoPrintController, put back on the document after each preview.</summary>
     Private Sub Document_BeginPrint(sender As Object, e As PrintEventArgs) Handles Document.BeginPrint
         NextRow = 0
+        MonoPrintController.Use(Document)
+    End Sub
+
+    Private Sub Document_EndPrint(sender As Object, e As PrintEventArgs) Handles Document.EndPrint
+        MonoPrintController.Use(Document, True)
     End Sub
 
     Private Sub Document_PrintPage(sender As Object, e As PrintPageEventArgs) Handles Document.PrintPage

@@ -167,6 +167,7 @@ Public Class ReportsTests
         Assert.That(P.DGV, Iz.SameAs(A.DGV))
         Assert.That(P.Button2.Text, Iz.EqualTo("DAILY REPORT : 10/02/2030"))
         Assert.That(P.Preview.Document, Iz.SameAs(P.Document))
+        Assert.That(Printed(Oil, Sub() P.Button1.PerformClick()), Does.Match("SALES +" & Oil & " +8\.00 +800\.00").And.Match("SALES +TOTAL +8\.00 +800\.00"))
 
         Dim M = CType(Main().Open_Screen("MA_Generate"), MA_Generate)
         Pick(New Date(2030, 2, 3))

@@ -38,3 +38,27 @@ Public Module Dialogs
     End Sub
 
 End Module
+
+''' <summary>The PDFs of the printer stand-in ("PDF", in ~/PDF) read back as text.</summary>
+Public Module Printouts
+
+    ''' <summary>The text (pdftotext -layout) of the first PDF written after Act starts that holds Key (other jobs may print too).</summary>
+    Public Function Printed(ByVal Key As String, ByVal Act As Action) As String
+        Dim Dir = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim Before = IO.Directory.GetFiles(Dir).ToList()
+        Act()
+        Dim Limit = Now.AddSeconds(60)
+        Do While Now < Limit
+            For Each F In IO.Directory.GetFiles(Dir).Except(Before).ToList()
+                Threading.Thread.Sleep(1000)
+                Dim P = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & F & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                Dim Text = P.StandardOutput.ReadToEnd()
+                If Text.Contains(Key) Then Return Text
+                Before.Add(F)
+            Next
+            Threading.Thread.Sleep(300) : Application.DoEvents()
+        Loop
+        Return "no PDF printed"
+    End Function
+
+End Module
