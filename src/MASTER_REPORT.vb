@@ -283,8 +283,9 @@ Public Class MASTER_REPORT
 
             Dim Rep_Dia As New Rep_Dialog
             Rep_Dia.Dia_String = str
-            ' Only "Option" pre-fills the dialog. On first load it opens with its own defaults.
-            If Obj = "Option" Then
+            ' Only "Option" after an OK pre-fills the dialog. On first load, and after a cancelled
+            ' first dialog, it opens with its own defaults.
+            If Obj = "Option" And fromDate <> "" Then
                 Rep_Dia.Tfromdate.Value = fromDate
                 Rep_Dia.Ttodate.Value = Todate
                 Rep_Dia.Ttextname1.Text = textname1

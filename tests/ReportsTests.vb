@@ -86,9 +86,11 @@ Public Class ReportsTests
     <Test>
     Public Sub J19_AccountLedger_FromTheRibbon_RowsTotalsRunningBalance_PreviewAndExport()
         Dialogs.Reset()
-        AnswerDialog(Cust)
+        Dialogs.Answer(Sub(f) CType(f, Rep_Dialog).DialogResult = DialogResult.Cancel)
         Main().AC_ACCOUNTLEDGER.PerformClick()
         Dim R = CyneRen.My.MyProject.Forms.MASTER_REPORT
+        AnswerDialog(Cust)
+        R.BTN_Option.PerformClick()
         Dim V = R.GridView1
         Assert.That(Rows(V, 2), Iz.EqualTo({"OPENING BALANCE", "PURCHASE", "SALES", "TOTAL"}))
         Assert.That(Rows(V, 0), Iz.EqualTo({"", K & "P1", K & "S2", ""}))
