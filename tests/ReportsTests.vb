@@ -86,9 +86,11 @@ Public Class ReportsTests
     <Test>
     Public Sub J19_AccountLedger_FromTheRibbon_RowsTotalsRunningBalance_PreviewAndExport()
         Dialogs.Reset()
-        AnswerDialog(Cust)
+        Dialogs.Answer(Sub(f) CType(f, Rep_Dialog).DialogResult = DialogResult.Cancel)
         Main().AC_ACCOUNTLEDGER.PerformClick()
         Dim R = CyneRen.My.MyProject.Forms.MASTER_REPORT
+        AnswerDialog(Cust)
+        R.BTN_Option.PerformClick()
         Dim V = R.GridView1
         Assert.That(Rows(V, 2), Iz.EqualTo({"OPENING BALANCE", "PURCHASE", "SALES", "TOTAL"}))
         Assert.That(Rows(V, 0), Iz.EqualTo({"", K & "P1", K & "S2", ""}))
@@ -167,6 +169,7 @@ Public Class ReportsTests
         Assert.That(P.DGV, Iz.SameAs(A.DGV))
         Assert.That(P.Button2.Text, Iz.EqualTo("DAILY REPORT : 10/02/2030"))
         Assert.That(P.Preview.Document, Iz.SameAs(P.Document))
+        Assert.That(Printed(Oil, Sub() P.Button1.PerformClick()), Does.Match("SALES +" & Oil & " +8\.00 +800\.00").And.Match("SALES +TOTAL +8\.00 +800\.00"))
 
         Dim M = CType(Main().Open_Screen("MA_Generate"), MA_Generate)
         Pick(New Date(2030, 2, 3))
