@@ -31,8 +31,8 @@ Public Class BunkTests
         Manager = Account(Uniq & " MANAGER", "staff", "Manager")
         Salesman = Account(Uniq & " SALESMAN", "staff", "Salesman")
         Tank = Insert("Insert Into Tank_Master(Name,Capacity,OILType,Description) Values(@N,@C,'PETROL',@N); Select Max(ID) From Tank_Master Where Name=@N", "@N", Uniq, "@C", Uniq & "KL")
-        Petrol = Account("petrol " & Uniq, "NOSIL", "", 6, "PETROL", Tank)
-        Diesel = Account("diesel " & Uniq, "NOSIL", "", 6, "DIESEL", Tank)
+        Petrol = Account("PETROL " & Uniq, "NOSIL", "", 6, "PETROL", Tank)
+        Diesel = Account("DIESEL " & Uniq, "NOSIL", "", 6, "DIESEL", Tank)
         Exec("Insert Into Master_Product(Name,ShortName,Parent,IsGroup,Salesrate) Values('petrol',@U,'petrol',0,100.5),('diesel',@U,'diesel',0,90.25)", "@U", Uniq)
     End Sub
 
@@ -187,7 +187,7 @@ Public Class BunkTests
         Dim Report = P.REP_Panel.Controls.OfType(Of Pump_Management_Generate).Single()
         Report.BTN_Showdata.PerformClick()
         Dim Grid = Report.CPanel.Controls.OfType(Of Pump_Read_Analysis).Single().DGV
-        Assert.That(Grid.Rows.Cast(Of DataGridViewRow).Count(Function(r) Convert.ToString(r.Cells("Pump").Value) = "petrol " & Uniq), Iz.EqualTo(1))
+        Assert.That(Grid.Rows.Cast(Of DataGridViewRow).Count(Function(r) Convert.ToString(r.Cells("Pump").Value) = "PETROL " & Uniq), Iz.EqualTo(1))
         Assert.That(CyneRen.My.MySettings.Default.Daily_DGV, Iz.SameAs(Grid))
     End Sub
 
@@ -363,6 +363,7 @@ Public Class BunkTests
         AssignNozzles(Sub() P.BTNAddNosil.PerformClick())
         Dim PR As Integer = Scalar("Select ID From Pumpreading_body Where HID=@H And Pumpname=@P And Shift=@Sh And Manager=@M And Salesrate=@R", "@H", HID, "@P", Petrol, "@Sh", Shift, "@M", Manager, "@R", Rate("petrol"))
         Assert.That(RowOf(P.Dgv, PR), Iz.GreaterThanOrEqualTo(0))
+        Assert.That(Scalar("Select Salesrate From Pumpreading_body Where HID=@H And Pumpname=@P", "@H", HID, "@P", Diesel), Iz.EqualTo(Rate("diesel")))
         Exec("Update Pumpreading_body Set Opening=100,Closing=150 Where ID=@ID", "@ID", PR)
         AnswerDate(Date.Today.AddHours(9))
         P.BTNCloseall.PerformClick()

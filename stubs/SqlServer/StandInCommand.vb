@@ -97,12 +97,30 @@ Public NotInheritable Class StandInCommand
             End Using
         End If
         Inner.CommandText = sql
-        ' Text values go untyped, as literals do, so that PostgreSQL reads them as the column's type.
+        ' Text values go untyped, as literals do, so that PostgreSQL reads them as the column's type; one that it
+        ' reads as text goes as citext, so that it compares without case as SQL Server's parameters do.
         For Each p As NpgsqlParameter In Inner.Parameters
             If TypeOf p.Value Is String AndAlso p.DbType = DbType.String Then p.NpgsqlDbType = NpgsqlDbType.Unknown
         Next
+        If sql.Trim() <> "" Then Citext()
         Return sql.Trim() <> ""
     End Function
+
+    ' A statement that PostgreSQL cannot describe keeps its values untyped: its error (or the retry below) comes when it runs.
+    Private Sub Citext()
+        If Not Inner.Parameters.Any(Function(p) p.NpgsqlDbType = NpgsqlDbType.Unknown) Then Return
+        Using c As New NpgsqlCommand(Inner.CommandText, Inner.Connection, Inner.Transaction)
+            Try
+                NpgsqlCommandBuilder.DeriveParameters(c)
+            Catch ex As PostgresException
+                Return
+            End Try
+            For Each d As NpgsqlParameter In c.Parameters
+                Dim p = Inner.Parameters(d.ParameterName)
+                If p.NpgsqlDbType = NpgsqlDbType.Unknown AndAlso d.NpgsqlDbType = NpgsqlDbType.Text Then p.NpgsqlDbType = NpgsqlDbType.Citext
+            Next
+        End Using
+    End Sub
 
     Private Function Run(Of T)(f As Func(Of T)) As T
         Try
