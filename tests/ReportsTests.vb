@@ -117,6 +117,8 @@ Public Class ReportsTests
         Assert.That(R.Ptextname1.Visible And R.PQuick.Visible And Not R.Ptextname2.Visible, Iz.True)
         Assert.That(R.Ltextname1.Text, Iz.EqualTo("Product"))
         R.Tfromdate.Value = From : R.Ttodate.Value = Till : R.Ttextname1.Text = Oil
+        Ui.Enter(R.Ttextname1.MaskBox)
+        Assert.That(R.ActiveControl, Iz.SameAs(R.BTN_textname1))
         R.OK_BUTTON.PerformClick()
         Dim V = R.GridView1
         Assert.That(Rows(V, 2), Iz.EqualTo({"OPENING STOCK", "PURCHASE", "SALES"}))

@@ -112,7 +112,8 @@ Namespace DevExpress.XtraEditors
     Public Class TextEdit
         Inherits BaseEdit
 
-        Protected ReadOnly Box As New TextBox With {.Dock = DockStyle.Fill}
+        ''' <summary>The inner box; no tab stop of its own, so that the control after the editor comes next, not the box.</summary>
+        Protected ReadOnly Box As New TextBox With {.Dock = DockStyle.Fill, .TabStop = False}
         ''' <summary>The drop-down list that list editors show instead of the box (see UseDropDown).</summary>
         Protected DropDownList As ComboBox
         ''' <summary>True while the editor itself puts the value on screen.</summary>
@@ -451,6 +452,13 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
+            ' Mono's Label draws no text in a box shorter than one line of its font; DevExpress draws it, clipped at the box.
+            If ClientSize.Height < Font.Height Then
+                Dim bit = CInt(Math.Log(TextAlign, 2))
+                Using brush As New SolidBrush(ForeColor), format As New StringFormat(StringFormatFlags.NoWrap) With {.Alignment = CType(bit Mod 4, StringAlignment), .LineAlignment = CType(bit \ 4, StringAlignment)}
+                    e.Graphics.DrawString(Text, Font, brush, ClientRectangle, format)
+                End Using
+            End If
             If Not LineVisible Then Return
             Using pen As New Pen(If(LineColor.IsEmpty, SystemColors.ControlDark, LineColor))
                 Dim r = ClientRectangle
