@@ -98,13 +98,13 @@ Partial Public Class MASTER_REPORT2
         Dim Pick As String = General_Class.Report_Lookup(Box.Tag)
         If Pick IsNot Nothing Then Box.Text = Pick
     End Sub
-    ''' <summary>F5 opens the field's lookup, Enter moves to the next field.</summary>
+    ''' <summary>F5 opens the field's lookup, Enter moves to the next field (past the field's lookup button).</summary>
     Private Sub Ttextname_KeyDown(sender As Object, e As KeyEventArgs) Handles Ttextname1.KeyDown, Ttextname2.KeyDown, Ttextname3.KeyDown, Ttextname4.KeyDown, Ttextname5.KeyDown, Ttextname6.KeyDown, Ttextname7.KeyDown, Ttextname8.KeyDown, Ttextname9.KeyDown
         Dim Key As String = sender.Name.ToString.Substring(1)
         If e.KeyCode = Keys.F5 Then
             BTN_textname_Click(List("P" & Key).Controls("BTN_" & Key), e)
         ElseIf e.KeyCode = Keys.Enter Then
-            SelectNextControl(sender, True, True, True, True)
+            SelectNextControl(List("P" & Key).Controls("BTN_" & Key), True, True, True, True)
             e.SuppressKeyPress = True
         End If
     End Sub

@@ -120,7 +120,7 @@ Public Class ReportsTests
         Assert.That(R.Ltextname1.Text, Iz.EqualTo("Product"))
         R.Tfromdate.Value = From : R.Ttodate.Value = Till : R.Ttextname1.Text = Oil
         Ui.Enter(R.Ttextname1.MaskBox)
-        Assert.That(R.ActiveControl, Iz.SameAs(R.BTN_textname1))
+        Assert.That(R.ActiveControl, Iz.SameAs(R.companyname.MaskBox))
         R.OK_BUTTON.PerformClick()
         Dim V = R.GridView1
         Assert.That(Rows(V, 2), Iz.EqualTo({"OPENING STOCK", "PURCHASE", "SALES"}))
