@@ -99,7 +99,10 @@ Namespace DevExpress.XtraGrid
             AddHandler Table.EditingControlShowing, AddressOf EditorShowing
             AddHandler Table.KeyDown, Sub(s, e) View?.RaiseKeyDown(e)
             AddHandler Table.DataError, Sub(s, e) e.ThrowException = False
-            AddHandler Table.ColumnWidthChanged, Sub() Footer.Invalidate()
+            AddHandler Table.ColumnWidthChanged, Sub()
+                                                     Footer.Invalidate()
+                                                     If Table.Capture Then View?.KeepWidths() 'dragged by the user
+                                                 End Sub
             AddHandler Table.Scroll, Sub() Footer.Invalidate()
             AddHandler Table.Paint, Sub() If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf AfterPaint))
             AddHandler Table.RowPostPaint, Sub(s, e) View?.PaintGroupCaption(e)
@@ -222,6 +225,11 @@ Namespace DevExpress.XtraGrid.Columns
         End Sub
 
         Friend View As GridView
+        Friend ReadOnly Property SetWidth As Integer
+            Get
+                Return _width
+            End Get
+        End Property
         Public Property Name As String = ""
         Public Property UnboundType As DevExpress.Data.UnboundColumnType
         Public Property UnboundExpression As String = ""
@@ -283,9 +291,10 @@ Namespace DevExpress.XtraGrid.Columns
             End Set
         End Property
 
+        ''' <summary>The width the column has on screen (the one set while it is not shown).</summary>
         Public Property Width As Integer
             Get
-                Return _width
+                Return VisibleWidth
             End Get
             Set(value As Integer)
                 _width = Math.Max(1, value)
@@ -884,7 +893,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     Dim visible = visibleColumns.Contains(column)
                     If shown.Visible <> visible Then shown.Visible = visible
                     If shown.HeaderText <> column.GetCaption() Then shown.HeaderText = column.GetCaption()
-                    Dim weight = CSng(Math.Min(column.Width, 1000))
+                    Dim weight = CSng(Math.Min(column.SetWidth, 1000))
                     If shown.FillWeight <> weight Then shown.FillWeight = weight
                     Dim locked = Not column.OptionsColumn.AllowEdit OrElse column.OptionsColumn.ReadOnly
                     If editable AndAlso shown.ReadOnly <> locked Then shown.ReadOnly = locked
@@ -947,6 +956,18 @@ Namespace DevExpress.XtraGrid.Views.Grid
             For Each row In _rows.Table.Rows.Cast(Of DataRow)().Where(Function(r) r.RowState = DataRowState.Added AndAlso r IsNot current AndAlso r.ItemArray.All(Function(v) TypeOf v Is DBNull)).ToList()
                 row.Delete()
             Next
+        End Sub
+
+        'A column dragged wider or narrower keeps its width: the shown columns take their widths on screen as their own
+        '(Mono's DataGridView fills the columns by their FillWeight again at once).
+        Friend Sub KeepWidths()
+            If _syncing Then Return
+            _syncing = True
+            For Each column In ShownColumns()
+                column.Width = GridColumnOf(column).Width
+            Next
+            _syncing = False
+            ApplySettings()
         End Sub
 
         Friend Sub RaiseKeyDown(e As KeyEventArgs)

@@ -106,7 +106,16 @@ Namespace DevExpress.XtraPrinting
 
         Private Function Preview() As PrintPreviewDialog
             CreateDocument()
-            Return New PrintPreviewDialog With {.Document = PrintDocument, .Width = 1000, .Height = 750, .StartPosition = FormStartPosition.CenterScreen}
+            Dim dialog As New PrintPreviewDialog With {.Document = PrintDocument, .Width = 1000, .Height = 750, .StartPosition = FormStartPosition.CenterScreen}
+            'Mono's Print button (the first of its tool bar) does nothing: here it prints the document.
+            For Each bar In dialog.Controls.OfType(Of ToolBar)()
+                AddHandler bar.ButtonClick, Sub(s, e)
+                                                If bar.Buttons.IndexOf(e.Button) <> 0 Then Return
+                                                PrintDocument.PrintController = New StandardPrintController 'the preview leaves its own on the document
+                                                PrintDocument.Print()
+                                            End Sub
+            Next
+            Return dialog
         End Function
 
         ' The file exports write the grid's rows as plain text (see GridControl).
@@ -161,9 +170,24 @@ Namespace DevExpress.XtraPrinting
             _page = 0
         End Sub
 
+        'Mono's preview draws every page on an upright sheet: a landscape page is given the sheet turned instead.
+        Protected Overrides Sub OnQueryPageSettings(e As QueryPageSettingsEventArgs)
+            MyBase.OnQueryPageSettings(e)
+            If Not e.PageSettings.Landscape OrElse Not PrintController.IsPreview OrElse Type.GetType("Mono.Runtime") Is Nothing Then Return
+            Dim paper = e.PageSettings.PaperSize
+            e.PageSettings.PaperSize = New PaperSize(paper.PaperName, paper.Height, paper.Width)
+            e.PageSettings.Landscape = False
+        End Sub
+
         Protected Overrides Sub OnPrintPage(e As PrintPageEventArgs)
             MyBase.OnPrintPage(e)
             Dim g = e.Graphics
+            'Mono's libgdiplus puts text on a printer page as if its hundredths of an inch were points: the page is drawn
+            'in points scaled to hundredths of an inch, where text and lines agree (the text comes out at 72 % of its size).
+            If Not PrintController.IsPreview AndAlso Type.GetType("Mono.Runtime") IsNot Nothing Then
+                g.PageUnit = GraphicsUnit.Point
+                g.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
+            End If
             Dim area = e.MarginBounds
             Dim rowFont = If(_view?.Appearance.Row.Font, Control.DefaultFont)
             Dim boldFont As New Font(rowFont, FontStyle.Bold)
