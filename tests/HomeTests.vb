@@ -170,10 +170,19 @@ Public Class HomeTests
         Assert.That(CType(F3.LookUpEdit1.Properties.DataSource, DataTable).Rows.Count, Iz.EqualTo(Accounts))
         Assert.That(F3.Account.ColumnEdit, Iz.SameAs(F3.AGrid))
         Assert.That(F3.GridView1.RowCount, Iz.EqualTo(1))
-        F3.GridView1.SelectRow(0)
+        'Two rows typed, the second in the new item row, then Tab and back to the first: both stay, each showing its account's name
         Dim Table = F3.GridControl1.Controls.OfType(Of DataGridView).Single()
+        Table.Focus()
+        Type(Table, 0, "Debit", "100") : Type(Table, 0, "Account", "CASH IN HAND") : Type(Table, 1, "Account", "SALES ACCOUNT")
+        Assert.That(Table.Rows(1).Cells("Account").FormattedValue, Iz.EqualTo("SALES ACCOUNT"))
+        Table.GetType().GetMethod("ProcessTabKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Table, {Keys.Tab})
+        Table.CurrentCell = Table.Rows(0).Cells("Debit")
+        Application.DoEvents()
+        Assert.That(F3.GridView1.RowCount, Iz.EqualTo(2))
+        Assert.That({F3.GridView1.GetRowCellValue(0, "Debit"), Table.Rows(0).Cells("Account").FormattedValue, Table.Rows(1).Cells("Account").FormattedValue}, Iz.EqualTo({100, "CASH IN HAND", "SALES ACCOUNT"}))
+        F3.GridView1.SelectRow(0)
         Table.GetType().GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Table, {New KeyEventArgs(Keys.Delete)})
-        Assert.That(F3.GridView1.RowCount, Iz.EqualTo(0))
+        Assert.That(F3.GridView1.RowCount, Iz.EqualTo(1))
         F3.Close()
 
     End Sub

@@ -949,12 +949,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         'Rows the user opened in the new item row and left without a value are dropped, as the new item row does
-        '(Mono's DataGridView adds them to the table as soon as the row is entered).
+        '(Mono's DataGridView adds them to the table as soon as the row is entered). Mono keeps the old address of
+        'the current cell when a row above it goes: the current cell is set again, so Tab and leaving the row find it.
         Private Sub DropEmptyNewRows()
             If _rows Is Nothing OrElse Table.IsDisposed Then Return
             Dim current = TryCast(Table.CurrentRow?.DataBoundItem, DataRowView)?.Row
             For Each row In _rows.Table.Rows.Cast(Of DataRow)().Where(Function(r) r.RowState = DataRowState.Added AndAlso r IsNot current AndAlso r.ItemArray.All(Function(v) TypeOf v Is DBNull)).ToList()
                 row.Delete()
+                Table.CurrentCell = Table.CurrentCell
             Next
         End Sub
 
@@ -994,17 +996,18 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
             If IsBound(column) Then
                 If Not Equals(rowView(column.FieldName), value) Then rowView(column.FieldName) = value
+                If Not rowView.IsNew Then rowView.EndEdit() 'Mono's DataGridView may cancel a row's open edit when the new item row is entered
             Else
                 _unbound(UnboundKey(rowView.Row, column)) = value
             End If
             RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(If(rowView.IsNew, GridControl.NewItemRowHandle, rowIndex), column, value))
         End Sub
 
-        'Unbound cells show the view's value; lookup cells show the DisplayMember of the picked row.
+        'Unbound cells show the view's value; lookup cells (the new item row's too) show the DisplayMember of the picked row.
         Friend Sub FormatCell(e As DataGridViewCellFormattingEventArgs)
-            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse Not IsValidRowHandle(e.RowIndex) Then Return
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
             Dim column = CType(Table.Columns(e.ColumnIndex).Tag, GridColumn)
-            If Not IsBound(column) Then e.Value = GetRowCellValue(e.RowIndex, column)
+            If Not IsBound(column) AndAlso IsValidRowHandle(e.RowIndex) Then e.Value = GetRowCellValue(e.RowIndex, column)
             If TypeOf column.ColumnEdit Is RepositoryItemLookUpEditBase Then
                 e.Value = DisplayText(column, e.Value)
                 e.FormattingApplied = True
