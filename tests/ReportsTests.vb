@@ -36,7 +36,7 @@ Public Class ReportsTests
             General_Class.Cmd_Execute("Delete From " & T & " Where VNo Like @K", "@K", K & "%")
         Next
         General_Class.Cmd_Execute("Delete From Month_Accounts Where Type Like @K", "@K", K & "%")
-        General_Class.Cmd_Execute("Delete From GridAdjustment Where GridName Like @K", "@K", K & "%")
+        General_Class.Cmd_Execute("Delete From GridAdjustment Where GridName Like @K Or GridName='AC_ACCOUNTLEDGER'", "@K", K & "%")
         General_Class.Cmd_Execute("Delete From Master_Account Where Name Like @K", "@K", K & "%")
         General_Class.Cmd_Execute("Delete From Master_Product Where Name Like @K", "@K", K & "%")
     End Sub
@@ -96,11 +96,24 @@ Public Class ReportsTests
         Assert.That(Val(Cell(V, 3, 4)), Iz.EqualTo(1300)) : Assert.That(Val(Cell(V, 3, 5)), Iz.EqualTo(300))
         Assert.That(R.Reportbutton.Caption, Iz.EqualTo(Cust & " Ledger from 01/02/2030 To 28/02/2030"))
 
+        'The VNo column dragged wider and the layout saved: the report run again shows it at that width
+        Dim Grid = All(R.DGV).OfType(Of DataGridView).Single()
+        Dim Was = Grid.Columns(0).Width
+        Grid.Capture = True : Grid.Columns(0).Width = Was + 100 : Grid.Capture = False
+        Application.DoEvents()
+        Dim Dragged = Grid.Columns(0).Width
+        Assert.That(Dragged, Iz.GreaterThan(Was + 20))
+        R.Rep_GridUpdate.PerformClick()
+        AnswerDialog(Cust)
+        R.BTN_Option.PerformClick()
+        Application.DoEvents()
+        Assert.That(Grid.Columns(0).Width, Iz.EqualTo(Dragged).Within(2))
+
         R.BTN_Print.PerformClick()
         Application.DoEvents()
         Dim Preview = Application.OpenForms.OfType(Of PrintPreviewDialog).Last()
         Assert.That(Preview.Document, Iz.Not.Null)
-        Preview.Close()
+        Assert.That(PrintFromPreview(Preview), Does.Contain(K & "P1").And.Contain(K & "S2").And.Contain("TOTAL"))
 
         Dim File = IO.Path.Combine(IO.Path.GetTempPath(), K & "ledger")
         AnswerSave(File)
@@ -108,7 +121,37 @@ Public Class ReportsTests
         Dim Text = IO.File.ReadAllText(File & ".txt")
         Assert.That(Text, Does.Contain(K & "S2").And.Contain("TOTAL").And.Contain("OPENING BALANCE"))
         IO.File.Delete(File & ".txt")
+
+        'The stock ledger's landscape page, previewed and printed with its last column (the running stock)
+        AnswerDialog(Oil)
+        Main().PR_STOCK_LEDGER.PerformClick()
+        CyneRen.My.MyProject.Forms.MASTER_REPORT.BTN_Print.PerformClick()
+        Application.DoEvents()
+        Preview = Application.OpenForms.OfType(Of PrintPreviewDialog).Last()
+        Dim Pages As New Drawing.Printing.PreviewPrintController
+        Preview.Document.PrintController = Pages
+        Preview.Document.Print()
+        Assert.That(Pages.GetPreviewPageInfo()(0).Image.Width, Iz.GreaterThan(Pages.GetPreviewPageInfo()(0).Image.Height))
+        Assert.That(PrintFromPreview(Preview).Split(CChar(vbLf)).First(Function(L) L.Contains(K & "S2")).Trim(), Does.EndWith(" 107"))
     End Sub
+
+    ''' <summary>Clicks Print in the preview (the first button of its tool bar), closes it and gives the printed PDF's text (pdftotext -layout).</summary>
+    Private Function PrintFromPreview(ByVal Preview As PrintPreviewDialog) As String
+        Dim Dir = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim Before = IO.Directory.GetFiles(Dir, "*.pdf")
+        Dim Bar = All(Preview).OfType(Of ToolBar).Single()
+        GetType(ToolBar).GetMethod("OnButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Bar, {New ToolBarButtonClickEventArgs(Bar.Buttons(0))})
+        Preview.Close()
+        For Wait = 1 To 60 'other programs on the machine may print too: the PDF is the one with this fixture's key
+            Threading.Thread.Sleep(1000)
+            For Each F In IO.Directory.GetFiles(Dir, "*.pdf").Except(Before)
+                Dim P = Process.Start(New ProcessStartInfo("pdftotext", "-layout " & F & " -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                Dim Text = P.StandardOutput.ReadToEnd()
+                If Text.Contains(K) Then Return Text
+            Next
+        Next
+        Return ""
+    End Function
 
     <Test>
     Public Sub J20_StockLedger_InThePanelViewer_QuickDatesAndCompanyPicker()
