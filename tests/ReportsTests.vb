@@ -99,7 +99,7 @@ Public Class ReportsTests
         'The VNo column dragged wider and the layout saved: the report run again shows it at that width
         Dim Grid = All(R.DGV).OfType(Of DataGridView).Single()
         Dim Was = Grid.Columns(0).Width
-        Grid.Capture = True : Grid.Columns(0).Width = Was + 100 : Grid.Capture = False
+        Grid.Capture = True : Grid.Columns(0).Width = Was + 100 : Grid.Capture = False 'as a drag: the width changes while the grid holds the mouse
         Application.DoEvents()
         Dim Dragged = Grid.Columns(0).Width
         Assert.That(Dragged, Iz.GreaterThan(Was + 20))
