@@ -225,6 +225,7 @@ Namespace DevExpress.XtraGrid.Columns
         End Sub
 
         Friend View As GridView
+        ''' <summary>The width set, which the shown column fills by.</summary>
         Friend ReadOnly Property SetWidth As Integer
             Get
                 Return _width
