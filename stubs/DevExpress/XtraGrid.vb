@@ -99,7 +99,10 @@ Namespace DevExpress.XtraGrid
             AddHandler Table.EditingControlShowing, AddressOf EditorShowing
             AddHandler Table.KeyDown, Sub(s, e) View?.RaiseKeyDown(e)
             AddHandler Table.DataError, Sub(s, e) e.ThrowException = False
-            AddHandler Table.ColumnWidthChanged, Sub() Footer.Invalidate()
+            AddHandler Table.ColumnWidthChanged, Sub()
+                                                     Footer.Invalidate()
+                                                     If Table.Capture Then View?.KeepWidths() 'dragged by the user
+                                                 End Sub
             AddHandler Table.Scroll, Sub() Footer.Invalidate()
             AddHandler Table.Paint, Sub() If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf AfterPaint))
             AddHandler Table.RowPostPaint, Sub(s, e) View?.PaintGroupCaption(e)
@@ -222,6 +225,12 @@ Namespace DevExpress.XtraGrid.Columns
         End Sub
 
         Friend View As GridView
+        ''' <summary>The width set, which the shown column fills by.</summary>
+        Friend ReadOnly Property SetWidth As Integer
+            Get
+                Return _width
+            End Get
+        End Property
         Public Property Name As String = ""
         Public Property UnboundType As DevExpress.Data.UnboundColumnType
         Public Property UnboundExpression As String = ""
@@ -283,9 +292,10 @@ Namespace DevExpress.XtraGrid.Columns
             End Set
         End Property
 
+        ''' <summary>The width the column has on screen (the one set while it is not shown).</summary>
         Public Property Width As Integer
             Get
-                Return _width
+                Return VisibleWidth
             End Get
             Set(value As Integer)
                 _width = Math.Max(1, value)
@@ -884,7 +894,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     Dim visible = visibleColumns.Contains(column)
                     If shown.Visible <> visible Then shown.Visible = visible
                     If shown.HeaderText <> column.GetCaption() Then shown.HeaderText = column.GetCaption()
-                    Dim weight = CSng(Math.Min(column.Width, 1000))
+                    Dim weight = CSng(Math.Min(column.SetWidth, 1000))
                     If shown.FillWeight <> weight Then shown.FillWeight = weight
                     Dim locked = Not column.OptionsColumn.AllowEdit OrElse column.OptionsColumn.ReadOnly
                     If editable AndAlso shown.ReadOnly <> locked Then shown.ReadOnly = locked
@@ -940,13 +950,27 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         'Rows the user opened in the new item row and left without a value are dropped, as the new item row does
-        '(Mono's DataGridView adds them to the table as soon as the row is entered).
+        '(Mono's DataGridView adds them to the table as soon as the row is entered). Mono keeps the old address of
+        'the current cell when a row above it goes: the current cell is set again, so Tab and leaving the row find it.
         Private Sub DropEmptyNewRows()
             If _rows Is Nothing OrElse Table.IsDisposed Then Return
             Dim current = TryCast(Table.CurrentRow?.DataBoundItem, DataRowView)?.Row
             For Each row In _rows.Table.Rows.Cast(Of DataRow)().Where(Function(r) r.RowState = DataRowState.Added AndAlso r IsNot current AndAlso r.ItemArray.All(Function(v) TypeOf v Is DBNull)).ToList()
                 row.Delete()
+                Table.CurrentCell = Table.CurrentCell
             Next
+        End Sub
+
+        'A column dragged wider or narrower keeps its width: the shown columns take their widths on screen as their own
+        '(Mono's DataGridView fills the columns by their FillWeight again at once).
+        Friend Sub KeepWidths()
+            If _syncing Then Return
+            _syncing = True
+            For Each column In ShownColumns()
+                column.Width = GridColumnOf(column).Width
+            Next
+            _syncing = False
+            ApplySettings()
         End Sub
 
         Friend Sub RaiseKeyDown(e As KeyEventArgs)
@@ -973,17 +997,18 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
             If IsBound(column) Then
                 If Not Equals(rowView(column.FieldName), value) Then rowView(column.FieldName) = value
+                If Not rowView.IsNew Then rowView.EndEdit() 'Mono's DataGridView may cancel a row's open edit when the new item row is entered
             Else
                 _unbound(UnboundKey(rowView.Row, column)) = value
             End If
             RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(If(rowView.IsNew, GridControl.NewItemRowHandle, rowIndex), column, value))
         End Sub
 
-        'Unbound cells show the view's value; lookup cells show the DisplayMember of the picked row.
+        'Unbound cells show the view's value; lookup cells (the new item row's too) show the DisplayMember of the picked row.
         Friend Sub FormatCell(e As DataGridViewCellFormattingEventArgs)
-            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse Not IsValidRowHandle(e.RowIndex) Then Return
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
             Dim column = CType(Table.Columns(e.ColumnIndex).Tag, GridColumn)
-            If Not IsBound(column) Then e.Value = GetRowCellValue(e.RowIndex, column)
+            If Not IsBound(column) AndAlso IsValidRowHandle(e.RowIndex) Then e.Value = GetRowCellValue(e.RowIndex, column)
             If TypeOf column.ColumnEdit Is RepositoryItemLookUpEditBase Then
                 e.Value = DisplayText(column, e.Value)
                 e.FormattingApplied = True
