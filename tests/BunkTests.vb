@@ -149,7 +149,7 @@ Public Class BunkTests
         Assert.That(Mine.Sum(Function(r) CDec(r.Cells("Sales").Value)), Iz.EqualTo(Sales))
         Report.BTN_Print.PerformClick()
         Dim Printout = Printed(Uniq, Sub() Report.CPanel.Controls.OfType(Of PRINT_Preview_Control).Single().Button1.PerformClick())
-        Assert.That(Printout, Does.Match("petrol " & Uniq & ".* " & Format(Math.Round(98.5D * Rate("petrol"), 2), "0.00") & " CLOSE").And.Match("diesel " & Uniq & ".* " & Format(Math.Round(60D * Rate("diesel"), 2), "0.00") & " CLOSE"))
+        Assert.That(Printout, Does.Match("PETROL .* " & Format(Math.Round(98.5D * Rate("petrol"), 2), "0.00") & " CLOSE").And.Match("DIESEL .* " & Format(Math.Round(60D * Rate("diesel"), 2), "0.00") & " CLOSE"))
         Assert.That(Printout, Does.Match("Total .* " & Grid.Rows(Grid.RowCount - 1).Cells("Sales").FormattedValue & "\s"))
     End Sub
 
