@@ -453,8 +453,8 @@ Partial Public Class GUI_Voucher
                     Cmd_Execute("Update GUI_Line_Settings Set LineName='" & NextNodeTextName & "' Where ID='" & SelectedNodeLineID & "'")
                     If TreeView.SelectedNode.Parent.Text.ToLower.Contains("header") Or TreeView.SelectedNode.Parent.Text.ToLower.Contains("footer") Or TreeView.SelectedNode.Parent.Text.ToLower.Contains("body") Then
                         Dim Section As TreeNode = TreeView.SelectedNode.Parent
-                        Section.Nodes.Clear()
                         TreeView.SelectedNode = Section
+                        Section.Nodes.Clear()
                         If Section.Nodes.Count = 0 Then LoadLineTree(Section.Text)
                     End If
                 End If

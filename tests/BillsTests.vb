@@ -465,6 +465,12 @@ Public Class BillsTests
         Assert.That(LinesOf(ID), Has.Member("FOOTER/Line1/2"))
         Assert.That(G.TreeView.Nodes(0).Nodes("FOOTER").Nodes.Cast(Of TreeNode).Select(Function(n) n.Text), Iz.EqualTo({"Line1", "Line2"}))
         Pick(G.TreeView, "FOOTER", "Line1")
+        G.CMILMovedown.PerformClick()
+        Assert.That(LinesOf(ID), Has.Member("FOOTER/Line2/2"))
+        Assert.That(G.TreeView.Nodes(0).Nodes("FOOTER").Nodes.Cast(Of TreeNode).Select(Function(n) n.Text), Iz.EqualTo({"Line1", "Line2"}))
+        Pick(G.TreeView, "FOOTER", "Line2")
+        G.CMILMoveup.PerformClick()
+        Pick(G.TreeView, "FOOTER", "Line1")
         For Each F In {"Field1", "Field2"}
             Pick(G.TreeView, "FOOTER", "Line1", F) : Yes()
             G.CMIDeletefield.PerformClick()
