@@ -1,5 +1,5 @@
 ''' <summary>
-''' An analysis view of the bunk's daily report screens (Pump_Management_Generate, frmShift_Daily_Generate,
+''' An analysis view of the daily report screens (Daily_Generate, MA_Generate, Pump_Management_Generate, frmShift_Daily_Generate,
 ''' frmShift_Daily_Management_Generate): a title over a read-only grid of one day's or one shift's rows. Loaddate fills
 ''' it for Datevalue and hands the grid to the report preview (My.Settings.Daily_DGV and Daily_ReportTitle).
 ''' </summary>

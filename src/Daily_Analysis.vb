@@ -4,13 +4,9 @@
 ''' The grid and its title are left in My.Settings.Daily_DGV and Daily_ReportTitle for the host's preview.
 ''' </summary>
 Public Class Daily_Analysis
-    Public Datevalue As String = ""
+    Inherits Bunk_Analysis
 
-    Private Sub Daily_Analysis_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Loaddate()
-    End Sub
-
-    Public Sub Loaddate()
+    Public Overrides Sub Loaddate()
         Dim Day As Date = If(IsDate(Datevalue), CDate(Datevalue), Date.Today)
         Dim Dt As DataTable = General_Class.Get_Datatable("Select Type,Particulars,Quantity,Amount From (" &
             " Select 1 As Sort,'METER SALES' As Type,A.Name As Particulars,Sum(P.Balance) As Quantity,Sum(P.Balance*P.Salesrate) As Amount From Pumpreading_Body P Join Master_Account A On A.ID=P.Pumpname Where P.Date=@Date Group By A.Name" &

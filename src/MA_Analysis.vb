@@ -3,13 +3,9 @@
 ''' category and account, each category closed by a TOTAL row; grid and title go to the host's preview.
 ''' </summary>
 Public Class MA_Analysis
-    Public Datevalue As String = ""
+    Inherits Bunk_Analysis
 
-    Private Sub MA_Analysis_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Loaddate()
-    End Sub
-
-    Public Sub Loaddate()
+    Public Overrides Sub Loaddate()
         Dim Day As Date = If(IsDate(Datevalue), CDate(Datevalue), Date.Today)
         Dim First As New Date(Day.Year, Day.Month, 1)
         Dim Dt As DataTable = General_Class.Get_Datatable("Select M.Type,A.Name As Particulars,Sum(M.Debit) As Debit,Sum(M.Credit) As Credit From Month_Accounts M Join Master_Account A On A.ID=M.Account" &
