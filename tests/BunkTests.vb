@@ -26,7 +26,7 @@ Public Class BunkTests
             Dim Stale = CStr(R(0)).Split(" "c)(0)
             If Not Date.TryParseExact(Stale.Substring(2, Math.Min(8, Stale.Length - 2)), "MMddHHmm", Nothing, Globalization.DateTimeStyles.None, Made) OrElse Math.Abs((Date.Now - Made).TotalMinutes) > 30 Then Clean(Stale)
         Next
-        Uniq = "BK" & Date.Now.ToString("MMddHHmm") & Guid.NewGuid().ToString("N").Substring(0, 4)
+        Uniq = "BK" & Date.Now.ToString("MMddHHmm") & Guid.NewGuid().ToString("N").Substring(0, 4).ToUpper ' upper case: a printed "ff" comes back from the PDF as one ligature
         Days = New List(Of Date)
         Manager = Account(Uniq & " MANAGER", "staff", "Manager")
         Salesman = Account(Uniq & " SALESMAN", "staff", "Salesman")

@@ -25,15 +25,23 @@ Public Module Dialogs
         Return Ctrl.Text & " " & String.Join(" ", Ctrl.Controls.Cast(Of Control).Select(Function(C) AllText(C)))
     End Function
 
+    ''' <summary>The dialogs whose answer is under way (it may open another dialog, answered in its turn).</summary>
+    Private ReadOnly Answering As New HashSet(Of Form)
+
+    ''' <summary>Each new dialog is answered after the tick, as a timer does not tick again while its Tick runs.</summary>
     Private Sub Watch_Tick(sender As Object, e As EventArgs) Handles Watch.Tick
-        For Each F In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+        For Each F In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible AndAlso Not Answering.Contains(x)).ToList()
             Seen.Add(AllText(F))
-            If Answers.Count > 0 Then
-                Answers.Dequeue()(F)
-            Else
-                F.DialogResult = DialogResult.OK
-            End If
-            If F.Visible Then F.Close()
+            Dim Handler As Action(Of Form) = If(Answers.Count > 0, Answers.Dequeue(), Sub(x) x.DialogResult = DialogResult.OK)
+            Answering.Add(F)
+            F.BeginInvoke(Sub()
+                              Try
+                                  Handler(F)
+                                  If F.Visible Then F.Close()
+                              Finally
+                                  Answering.Remove(F)
+                              End Try
+                          End Sub)
         Next
     End Sub
 
