@@ -114,6 +114,15 @@ Public Class BillsTests
                        End Sub)
     End Sub
 
+    ''' <summary>Field1 of the body's Line1 renamed to Field2, a name the line has: the grid shows Field1 again and a prefix edit keeps it.</summary>
+    Private Shared Sub RenameRefused(ByVal Tree As TreeView, ByVal Grid As PropertyGrid, ByVal Kind As String)
+        Pick(Tree, "BODY", "Line1", "Field1")
+        Edit(Grid, "F07_FieldName", "Field2")
+        Assert.That(Grid.SelectedGridItem.Value, Iz.EqualTo("Field1"))
+        Edit(Grid, "F25_Prefix", "Rs ")
+        Assert.That(Rows("Select FieldName,Prefix From " & Kind & "_Field_Settings Where Line_ID=@L Order By ID", "@L", Tree.SelectedNode.Parent.Tag), Iz.EqualTo({"Field1/Rs ", "Field2/"}))
+    End Sub
+
     Private Shared Sub Yes()
         Dialogs.Answer(Sub(f) f.DialogResult = DialogResult.Yes)
     End Sub
@@ -294,11 +303,7 @@ Public Class BillsTests
             "BODY/Field2/350/Sales_Body/NetAmount///Number/", "FOOTER/Field1/750/Sales_Header/NetAmount///Number/Rupees "}))
         ' a rename to a name the line has is refused: the grid shows the stored name, the next edit keeps it
         Dim G = Gui()
-        Pick(G.TreeView, "BODY", "Line1", "Field1")
-        Edit(G.PropertyGrid1, "F07_FieldName", "Field2")
-        Assert.That(G.PropertyGrid1.SelectedGridItem.Value, Iz.EqualTo("Field1"))
-        Edit(G.PropertyGrid1, "F25_Prefix", "Rs ")
-        Assert.That(Rows("Select FieldName,Prefix From GUI_Field_Settings Where Line_ID=@L Order By ID", "@L", G.TreeView.SelectedNode.Parent.Tag), Iz.EqualTo({"Field1/Rs ", "Field2/"}))
+        RenameRefused(G.TreeView, G.PropertyGrid1, "GUI")
         Assert.That(Dialogs.Seen.Where(Function(x) x.Contains("rror")), Iz.Empty)
     End Sub
 
@@ -344,11 +349,7 @@ Public Class BillsTests
             "Line1/Field1/20/0.Left/Sales_Body/Product/Master_Product/Name/Text", "Line1/Field2/12/2.Right/Sales_Body/NetAmount///Number"}))
         ' a rename to a name the line has is refused: the grid shows the stored name, the next edit keeps it
         Dim C = Cui()
-        Pick(C.TreeView, "BODY", "Line1", "Field1")
-        Edit(C.PropertyGrid1, "F07_FieldName", "Field2")
-        Assert.That(C.PropertyGrid1.SelectedGridItem.Value, Iz.EqualTo("Field1"))
-        Edit(C.PropertyGrid1, "F25_Prefix", "Rs ")
-        Assert.That(Rows("Select FieldName,Prefix From CUI_Field_Settings Where Line_ID=@L Order By ID", "@L", C.TreeView.SelectedNode.Parent.Tag), Iz.EqualTo({"Field1/Rs ", "Field2/"}))
+        RenameRefused(C.TreeView, C.PropertyGrid1, "CUI")
         ' the header lines moved down and up on the opened bill: rows swapped, tree and preview in the new order
         Dim Order = Function() Rows("Select LineName From CUI_Line_Settings Where Bill_ID=@B And LineHead='HEADER' Order By ID", "@B", ID)
         Dim Shown = Function() C.TreeView.Nodes(0).Nodes("HEADER").Nodes.Cast(Of TreeNode).Select(Function(n) n.Tag & "/" & n.Text)
