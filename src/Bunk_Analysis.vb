@@ -16,6 +16,8 @@ Public Class Bunk_Analysis
         Dock = DockStyle.Fill
         Controls.Add(DGV)
         Controls.Add(LTitle)
+        'Mono sizes the columns of a grid filled while hidden (Loadform hides the view to fill it again) to their headers alone
+        AddHandler DGV.VisibleChanged, Sub() If DGV.Visible Then DGV.AutoResizeColumns()
     End Sub
 
     ''' <summary>Fills the view for Datevalue.</summary>

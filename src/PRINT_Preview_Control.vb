@@ -52,15 +52,21 @@ Public Class PRINT_Preview_Control
             If DGV Is Nothing Then Exit Sub
             Dim Cols = DGV.Columns.Cast(Of DataGridViewColumn).Where(Function(C) C.Visible).OrderBy(Function(C) C.DisplayIndex).ToList()
             Dim Scale As Single = Area.Width / Math.Max(1, Cols.Sum(Function(C) C.Width))
-            Dim Line = Sub(Values As IEnumerable(Of String), F As Font)
+            'Where a value is wider than its column, the table's letters are made smaller until each value fits whole
+            Dim Rows = DGV.Rows.Cast(Of DataGridViewRow).Where(Function(R) Not R.IsNewRow)
+            Dim Fit = Cols.Select(Function(C) (C.Width * Scale - 4) / Rows.Select(Function(R) G.MeasureString(Convert.ToString(R.Cells(C.Index).FormattedValue), Body).Width).Concat({1.0F}).Max()).Concat({1}).Min()
+            If Fit < 1 Then Fit *= 0.9F 'small letters print a little wider than in proportion
+            Dim Line = Sub(Values As IEnumerable(Of String), Size As Font)
                            Dim X As Single = Area.Left
-                           For i = 0 To Cols.Count - 1
-                               Dim Align As New StringFormat With {.Trimming = StringTrimming.EllipsisCharacter, .FormatFlags = StringFormatFlags.NoWrap}
-                               If Cols(i).ValueType IsNot Nothing AndAlso Cols(i).ValueType IsNot GetType(String) Then Align.Alignment = StringAlignment.Far
-                               G.DrawString(Values(i), F, Brushes.Black, New RectangleF(X, Y, Cols(i).Width * Scale - 4, F.Height), Align)
-                               X += Cols(i).Width * Scale
-                           Next
-                           Y += F.Height + 3
+                           Using F As New Font(Size.FontFamily, Size.Size * Fit, Size.Style)
+                               For i = 0 To Cols.Count - 1
+                                   Dim Align As New StringFormat With {.Trimming = StringTrimming.EllipsisCharacter, .FormatFlags = StringFormatFlags.NoWrap}
+                                   If Cols(i).ValueType IsNot Nothing AndAlso Cols(i).ValueType IsNot GetType(String) Then Align.Alignment = StringAlignment.Far
+                                   G.DrawString(Values(i), F, Brushes.Black, New RectangleF(X, Y, Cols(i).Width * Scale - 4, F.Height), Align)
+                                   X += Cols(i).Width * Scale
+                               Next
+                               Y += F.Height + 3
+                           End Using
                        End Sub
             Line(Cols.Select(Function(C) C.HeaderText), Bold)
             G.DrawLine(Pens.Black, Area.Left, Y - 2, Area.Right, Y - 2)

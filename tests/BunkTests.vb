@@ -239,19 +239,23 @@ Public Class BunkTests
     <Test>
     Public Sub J27_ShiftDailyManagementReport_ShowsTheCurrentShiftsCollection()
         Dim Shift = Insert("Insert Into Shift_Register(Name,Date,Shift,Manager,Status) Values(@N,@D,'DAY',@M,'CLOSED'); Select Max(ID) From Shift_Register Where Name=@N", "@N", Uniq, "@D", Date.Today, "@M", Manager)
-        Exec("Insert Into Shiftclose_Header(StartTime,Salesman,Manager,Shift,Status,Petrol,Amount,Cash,Variance) Values(@T,@S,@M,@Sh,'CLOSED',20,2010,2000,-10)", "@T", Date.Now, "@S", Salesman, "@M", Manager, "@Sh", Shift)
+        Exec("Insert Into Shiftclose_Header(StartTime,Salesman,Manager,Shift,Status,Petrol,Amount,Cash,Card,Variance) Values(@T,@S,@M,@Sh,'CLOSED',20,13706.10,10000,3706.10,0),(@T,@S2,@M,@Sh,'CLOSED',0,10250,10100,0,-150)",
+             "@T", Date.Now, "@S", Salesman, "@S2", Account(Uniq & " SALESMAN2", "staff", "Salesman"), "@M", Manager, "@Sh", Shift)
         Main.Shift_ID = Shift
         Dim G = DirectCast(Main.Open_Screen("frmShift_Daily_Management_Generate"), frmShift_Daily_Management_Generate)
         Assert.That(G.Datevalue, Iz.EqualTo(Uniq))
         G.BTN_Showdata.PerformClick()
         Dim Grid = G.CPanel.Controls.OfType(Of frmShift_Daily_Manager_Analysis).Single().DGV
-        Assert.That(Grid.Rows.Count, Iz.EqualTo(2))
-        Assert.That({Grid.Rows(0).Cells("Salesman").Value, Grid.Rows(0).Cells("Manager").Value, Grid.Rows(1).Cells("Shift").Value}, Iz.EqualTo({Uniq & " SALESMAN", Uniq & " MANAGER", "Total"}))
-        Assert.That(CDec(Grid.Rows(1).Cells("Variance").Value), Iz.EqualTo(-10D))
+        Assert.That(Grid.Rows.Count, Iz.EqualTo(3))
+        Assert.That({Grid.Rows(0).Cells("Salesman").Value, Grid.Rows(0).Cells("Manager").Value, Grid.Rows(2).Cells("Shift").Value}, Iz.EqualTo({Uniq & " SALESMAN", Uniq & " MANAGER", "Total"}))
+        Assert.That(CDec(Grid.Rows(2).Cells("Variance").Value), Iz.EqualTo(-150D))
         G.BTN_Print.PerformClick()
         Assert.That(CyneRen.My.MySettings.Default.Daily_DGV, Iz.SameAs(Grid))
         Assert.That(CyneRen.My.MySettings.Default.Daily_ReportTitle, Iz.EqualTo("SHIFT " & Uniq))
         Assert.That(G.CPanel.Controls.Cast(Of Control).Any(Function(c) c.Name = "Print"))
+        ' The portrait page prints each figure whole
+        Dim Printout = Printed(Uniq, Sub() G.CPanel.Controls.OfType(Of PRINT_Preview_Control).Single().Button1.PerformClick())
+        Assert.That(Printout, Does.Match(" 13706\.10 +0 +10000\.00 +3706\.10 ").And.Match("Total .* 23956\.10 .* 20100\.00 +3706\.10 .* -150\.00\s"))
     End Sub
 
     ' ---- J28 ----

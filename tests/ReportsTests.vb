@@ -215,6 +215,12 @@ Public Class ReportsTests
         Assert.That(P.Button2.Text, Iz.EqualTo("DAILY REPORT : 10/02/2030"))
         Assert.That(P.Preview.Document, Iz.SameAs(P.Document))
         Assert.That(Printed(Oil, Sub() P.Button1.PerformClick()), Does.Match("SALES +" & Oil & " +8\.00 +800\.00").And.Match("SALES +TOTAL +8\.00 +800\.00"))
+        'Another date fills the same view again: its wider figures show whole
+        Voucher("Sales", K & "S3", New Date(2030, 3, 10), 1000, 1234.5)
+        H.BTN_Showdata.PerformClick()
+        Pick(New Date(2030, 3, 10))
+        H.tdate.PerformClick()
+        Assert.That(A.DGV.Rows.Cast(Of DataGridViewRow).SelectMany(Function(R) R.Cells.Cast(Of DataGridViewCell)).Where(Function(C) TextRenderer.MeasureText(CStr(C.FormattedValue), A.DGV.Font).Width > C.OwningColumn.Width), Iz.Empty)
 
         Dim M = CType(Main().Open_Screen("MA_Generate"), MA_Generate)
         Pick(New Date(2030, 2, 3))
