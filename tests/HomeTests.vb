@@ -180,9 +180,13 @@ Public Class HomeTests
         Application.DoEvents()
         Assert.That(F3.GridView1.RowCount, Iz.EqualTo(2))
         Assert.That({F3.GridView1.GetRowCellValue(0, "Debit"), Table.Rows(0).Cells("Account").FormattedValue, Table.Rows(1).Cells("Account").FormattedValue}, Iz.EqualTo({100, "CASH IN HAND", "SALES ACCOUNT"}))
-        F3.GridView1.SelectRow(0)
-        Table.GetType().GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Table, {New KeyEventArgs(Keys.Delete)})
-        Assert.That(F3.GridView1.RowCount, Iz.EqualTo(1))
+        'Text that is no account of the lookup's list is not taken
+        Type(Table, 0, "Account", Key & " STAFF")
+        Assert.That(Table.Rows(0).Cells("Account").FormattedValue, Iz.EqualTo("CASH IN HAND"))
+        'A click on the second row's indicator, then Delete: that row goes
+        Raise(Table, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, Table.GetRowDisplayRectangle(1, False).Top + 5, 0))
+        Raise(Table, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+        Assert.That({F3.GridView1.RowCount, Table.Rows(0).Cells("Account").FormattedValue}, Iz.EqualTo({1, "CASH IN HAND"}))
         F3.Close()
 
     End Sub

@@ -95,6 +95,7 @@ Namespace DevExpress.XtraGrid
             AddHandler Table.CellFormatting, Sub(s, e) View?.FormatCell(e)
             AddHandler Table.CellValueChanged, Sub(s, e) View?.CellEdited(e.RowIndex, e.ColumnIndex)
             AddHandler Table.CellBeginEdit, Sub(s, e) View?.BeginCellEdit(e.RowIndex, e.ColumnIndex)
+            AddHandler Table.MouseDown, Sub(s, e) View?.IndicatorDown(Table.HitTest(e.X, e.Y))
             AddHandler Table.CurrentCellChanged, Sub() View?.GridFocusChanged()
             AddHandler Table.EditingControlShowing, AddressOf EditorShowing
             AddHandler Table.KeyDown, Sub(s, e) View?.RaiseKeyDown(e)
@@ -569,6 +570,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private _groupsDirty, _groupsMarked As Boolean
         Private _autoColumns As Boolean
         Private _focused As Integer = GridControl.InvalidRowHandle
+        Private _editing As Object 'the value of the cell whose edit began last
         Private _syncing As Boolean
         Private ReadOnly _unbound As New Dictionary(Of Tuple(Of DataRow, String), Object)
 
@@ -982,6 +984,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim handle = If(Table.Rows(rowIndex).IsNewRow, GridControl.NewItemRowHandle, rowIndex)
             RaiseEvent CustomRowCellEdit(Me, New CustomRowCellEditEventArgs(handle, column, column.ColumnEdit))
             RaiseEvent CustomRowCellEditForEditing(Me, New CustomRowCellEditEventArgs(handle, column, column.ColumnEdit))
+            _editing = Table.Rows(rowIndex).Cells(columnIndex).Value
+        End Sub
+
+        'A click on a row's indicator focuses that row (Mono's DataGridView keeps its current cell where it was).
+        Friend Sub IndicatorDown(hit As DataGridView.HitTestInfo)
+            If hit.Type = DataGridViewHitTestType.RowHeader AndAlso Not Table.Rows(hit.RowIndex).IsNewRow Then FocusedRowHandle = hit.RowIndex
         End Sub
 
         Friend Sub CellEdited(rowIndex As Integer, columnIndex As Integer)
@@ -989,11 +997,15 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim column = CType(Table.Columns(columnIndex).Tag, GridColumn)
             Dim rowView = _rows(rowIndex)
             Dim value = If(IsBound(column), rowView(column.FieldName), Table.Rows(rowIndex).Cells(columnIndex).Value)
-            'Text typed into a lookup cell picks the row whose DisplayMember it is.
+            'Text typed into a lookup cell picks the row whose DisplayMember it is: a lookup takes only an item of its list.
             Dim lookup = TryCast(column.ColumnEdit, RepositoryItemLookUpEditBase)
             If TypeOf value Is String AndAlso lookup?.Rows() IsNot Nothing Then
                 Dim picked = lookup.Rows().Cast(Of Object)().FirstOrDefault(Function(r) String.Equals(Convert.ToString(RepositoryItemLookUpEditBase.FieldValue(r, lookup.DisplayMember)), CStr(value), StringComparison.OrdinalIgnoreCase))
-                If picked IsNot Nothing Then value = RepositoryItemLookUpEditBase.FieldValue(picked, lookup.ValueMember)
+                If picked IsNot Nothing Then
+                    value = RepositoryItemLookUpEditBase.FieldValue(picked, lookup.ValueMember)
+                ElseIf CStr(value) <> "" Then
+                    value = If(_editing, DBNull.Value) 'other text leaves the value the cell had
+                End If
             End If
             If IsBound(column) Then
                 If Not Equals(rowView(column.FieldName), value) Then rowView(column.FieldName) = value
