@@ -1000,9 +1000,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
             'Text typed into a lookup cell picks the row whose DisplayMember it is: a lookup takes only an item of its list.
             Dim lookup = TryCast(column.ColumnEdit, RepositoryItemLookUpEditBase)
             If TypeOf value Is String AndAlso lookup?.Rows() IsNot Nothing Then
-                Dim picked = lookup.Rows().Cast(Of Object)().FirstOrDefault(Function(r) String.Equals(Convert.ToString(RepositoryItemLookUpEditBase.FieldValue(r, lookup.DisplayMember)), CStr(value), StringComparison.OrdinalIgnoreCase))
+                Dim picked = lookup.GetKeyValueByDisplayText(CStr(value))
                 If picked IsNot Nothing Then
-                    value = RepositoryItemLookUpEditBase.FieldValue(picked, lookup.ValueMember)
+                    value = picked
                 ElseIf CStr(value) <> "" Then
                     value = If(_editing, DBNull.Value) 'other text leaves the value the cell had
                 End If
