@@ -170,12 +170,21 @@ Public Class HomeTests
         Assert.That(CType(F3.LookUpEdit1.Properties.DataSource, DataTable).Rows.Count, Iz.EqualTo(Accounts))
         Assert.That(F3.Account.ColumnEdit, Iz.SameAs(F3.AGrid))
         Assert.That(F3.GridView1.RowCount, Iz.EqualTo(1))
-        'Two rows typed, the second in the new item row, then Tab and back to the first: both stay, each showing its account's name
+        'Two rows typed, the second in the new item row, then Tab and back to the first: both stay, each showing its account's name.
+        'The first is typed key by key as its start, which the lookup completes (Form3 swallows Space), and Tab takes it.
         Dim Table = F3.GridControl1.Controls.OfType(Of DataGridView).Single()
+        Dim TabKey = Sub() Table.GetType().GetMethod("ProcessTabKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Table, {Keys.Tab})
         Table.Focus()
-        Type(Table, 0, "Debit", "100") : Type(Table, 0, "Account", "CASH IN HAND") : Type(Table, 1, "Account", "SALES ACCOUNT")
+        Type(Table, 0, "Debit", "100")
+        Table.CurrentCell = Table.Rows(0).Cells("Account") : Table.BeginEdit(True)
+        For Each C In "cash"
+            Table.EditingControl.GetType().GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Table.EditingControl, {Message.Create(Table.EditingControl.Handle, &H102, New IntPtr(AscW(C)), IntPtr.Zero)})
+        Next
+        TabKey()
+        Assert.That(F3.GridView1.GetRowCellValue(0, "Account"), Iz.EqualTo(CStr(General_Class.SingleInteger("Select ID From Master_Account Where Name='CASH IN HAND'", False))))
+        Type(Table, 1, "Account", "SALES ACCOUNT")
         Assert.That(Table.Rows(1).Cells("Account").FormattedValue, Iz.EqualTo("SALES ACCOUNT"))
-        Table.GetType().GetMethod("ProcessTabKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Table, {Keys.Tab})
+        TabKey()
         Table.CurrentCell = Table.Rows(0).Cells("Debit")
         Application.DoEvents()
         Assert.That(F3.GridView1.RowCount, Iz.EqualTo(2))

@@ -160,9 +160,18 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         'An editor of a column with a repository item passes its keys to that item's KeyDown first.
+        'A lookup with AutoComplete completes the typed start with one of its DisplayMembers (the TextBox's Append completion).
         Private Sub EditorShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs)
             RemoveHandler e.Control.KeyDown, AddressOf EditorKeyDown
             AddHandler e.Control.KeyDown, AddressOf EditorKeyDown
+            Dim box = TryCast(e.Control, TextBox)
+            Dim lookup = TryCast(TryCast(Table.Columns(Table.CurrentCell.ColumnIndex).Tag, GridColumn)?.ColumnEdit, RepositoryItemGridLookUpEdit)
+            If box Is Nothing Then Return
+            Dim names = If(lookup IsNot Nothing AndAlso lookup.AutoComplete, lookup.Rows(), Nothing)
+            box.AutoCompleteMode = If(names Is Nothing, AutoCompleteMode.None, AutoCompleteMode.Append)
+            box.AutoCompleteSource = AutoCompleteSource.CustomSource
+            box.AutoCompleteCustomSource.Clear()
+            If names IsNot Nothing Then box.AutoCompleteCustomSource.AddRange(names.Cast(Of Object).Select(Function(r) Convert.ToString(RepositoryItemLookUpEditBase.FieldValue(r, lookup.DisplayMember))).ToArray())
         End Sub
 
         Private Sub EditorKeyDown(sender As Object, e As KeyEventArgs)
