@@ -73,7 +73,7 @@ Public Class Account_OpeningBalance
             Me.DGV.Rows(Me.DGV.CurrentRow.Index).Cells(Credit.Name).Value = General_Class.SingleDecimal("Select Convert(Decimal(15,2),Credit_OLD) from Master_Account  Where ID='" & SAID & "'")
             Me.DGV.Rows(Me.DGV.CurrentRow.Index).Cells(Debit.Name).Value = General_Class.SingleDecimal("Select Convert(Decimal(15,2),Debit_OLD) from Master_Account  Where ID='" & SAID & "'")
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
@@ -84,7 +84,7 @@ Public Class Account_OpeningBalance
     Private Sub ME_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
 
-        Dim p As New frmAccount
+        Using p As New frmAccount
         p.Parenttxt.Items.Insert(0, "SUNDRY DEBTORS")
         p.Parenttxt.Items.Insert(1, "SUNDRY CREDITORS")
 
@@ -136,6 +136,8 @@ Public Class Account_OpeningBalance
             ' Cancelling the dialog also keeps the current grid and type.
             Exit Sub
         End If
+
+        End Using
 
         QUERY = " Select  ID,Name,ShortName,Parent,Phone1 as Phone,City,ISNull(Credit_OLD,0) as Credit_OLD ,ISNull(Debit_OLD,0) as Debit_OLD from Master_Account m Where IsGroup=0 And AccountType='" & A_Type & "' Order By Parent,Name "
 
