@@ -96,7 +96,7 @@ Partial Public Class CUI_Voucher
     End Function
 
     Public Function Draw_FontInfo(ByVal FontName As String) As Font
-        Dim DefaultFont As New Font("Times New Roman", 12, FontStyle.Regular)
+        Dim DefaultFont As Font
         Try
             Dim FontSplit As String() = FontName.ToString.Split(",")
             Dim PStyle As FontStyle = Val(FontSplit(2))
@@ -105,6 +105,7 @@ Partial Public Class CUI_Voucher
             Dim PFont As New Font(PFontName, PSize, PStyle)
             Return PFont
         Catch ex As Exception
+            DefaultFont = New Font("Times New Roman", 12, FontStyle.Regular)
             Return DefaultFont
         End Try
     End Function
@@ -257,7 +258,7 @@ Partial Public Class CUI_Voucher
             Return SingleObject(HeaderTable)
         ElseIf ValueType = "Text" Then
             If Formula = True Then
-                Formulaexpression = Formulaexpression.Replace("#vno#", "'" & Replace(T_VNo, "'", "''") & "'")
+                Formulaexpression = Formulaexpression.Replace("#vno#", "'" & Replace(T_VNo, "'", "''") & "'").Replace("#companyid#", "'" & Val(MAINFORM.CompanyName.Tag) & "'")
                 HeaderTable = SingleString(Formulaexpression)
             Else
                 HeaderTable = HeaderQuery(ID).Replace("#Rep1#", "").Replace("#Rep2#", "")
