@@ -409,6 +409,8 @@ Partial Public Class CUI_Voucher
                 If PRINT_DIALOG.ShowDialog = System.Windows.Forms.DialogResult.OK Then
 
                 End If
+                PRINT_DIALOG.PREVIEWPANEL.Controls.Remove(PRINTTEXT)
+                PRINT_DIALOG.Dispose()
             Else
 
                 ' The printer checks repeat for every page, so a missing printer is reported once
