@@ -53,8 +53,8 @@ Partial Public Class CUI_Voucher
                 Suffix = CStr(DatTable.Rows(TTT).Item("SUFFIX"))
                 ' Prefix and suffix become SQL string literals joined with +. For example, "Rs"
                 ' becomes 'Rs'+ in front of the value.
-                If Prefix <> "" Then Prefix = "'" + Prefix + "'+"
-                If Suffix <> "" Then Suffix = "+'" + Suffix + "'"
+                If Prefix <> "" Then Prefix = "'" + Prefix.Replace("'", "''") + "'+"
+                If Suffix <> "" Then Suffix = "+'" + Suffix.Replace("'", "''") + "'"
 
                 ' A non-numeric NOOFDECIMAL gives Val 0, which makes Decimal (15,0).
                 Decimal_Pl = "Decimal (15," & Val(DatTable.Rows(TTT).Item("NOOFDECIMAL")) & ")"
@@ -65,8 +65,8 @@ Partial Public Class CUI_Voucher
                 CharReplcS2 = DatTable.Rows(TTT).Item("Replace2")
                 ' Each pair becomes the last two REPLACE arguments. For example, Find1 "-" with
                 ' Replace1 "" gives '-',''.
-                CharFindS1 = "'" & CharFindS1 & "','" & CharReplcS1 & "'"
-                CharFindS2 = "'" & CharFindS2 & "','" & CharReplcS2 & "'"
+                CharFindS1 = "'" & CharFindS1.Replace("'", "''") & "','" & CharReplcS1.Replace("'", "''") & "'"
+                CharFindS2 = "'" & CharFindS2.Replace("'", "''") & "','" & CharReplcS2.Replace("'", "''") & "'"
 
                 If Datypes = "DATE" Then
                     Try
@@ -91,10 +91,7 @@ Partial Public Class CUI_Voucher
 
                     If DatTable.Rows(TTT).Item("FORMULA") = True Then
                         If DatTable.Rows(TTT).Item("FORMULATYPE").ToString.ToUpper = "NUMBER" Then
-                            ' The tag number is this row's index. The expansion loop only treats
-                            ' the entry as a formula if that index equals its position in
-                            ' ObjectList. This holds only while every earlier row added exactly
-                            ' one entry, with COLUMNTYPE TEXT, NUMBER or DATE.
+                            ' The tag marks the entry as a number formula for the expansion loop.
                             ObjectList.Add("[NUMBER" & TTT & "]" & DatTable.Rows(TTT).Item("FORMULAEXPRESSION") & " AS " & DatTable.Rows(TTT).Item("HEADERTEXT"))
                             ' SortedList.Add throws on a repeated HEADERTEXT, which ends the whole
                             ' build with Nothing.
@@ -267,10 +264,22 @@ Partial Public Class CUI_Voucher
                     colm = " CONVERT(BIGINT,ROW_NUMBER() OVER(ORDER BY " & Sort & "))" + " " + "AS SNO"
                 Else
                     ' With no sort configured, SNO orders by the first column's expression, the
-                    ' text before its first " AS ". An error leaves colm empty, so no SNO column
-                    ' is produced.
+                    ' text before its first " AS ", with a formula's tag removed and placeholders
+                    ' expanded. An error leaves colm empty, so no SNO column is produced.
                     Try
-                        Dim Ab As String = ObjectList(0).ToString.Replace(" AS ", "%")
+                        Dim Ab As String = ObjectList(0).ToString
+                        If Ab.StartsWith("[NUMBER") OrElse Ab.StartsWith("[TEXT") Then
+                            Dim IsNum As Boolean = Ab.StartsWith("[NUMBER")
+                            Ab = Ab.Substring(Ab.IndexOf("]") + 1)
+                            For cx As Integer = 0 To VLable.Count - 1
+                                If IsNum Then
+                                    Ab = Ab.Replace("(" & cx & ")", " CONVERT(MONEY,ISNULL(" & VLable(cx) & ",0))")
+                                Else
+                                    Ab = Ab.Replace("(" & cx & ")", " CONVERT(NVARCHAR(MAX)," & VLable(cx) & ")")
+                                End If
+                            Next
+                        End If
+                        Ab = Ab.Replace(" AS ", "%")
                         Dim _Abstring() As String = Ab.Split(CChar("%"))
                         Dim FirstValue As String = _Abstring(0)
                         colm = " CONVERT(BIGINT,ROW_NUMBER() OVER(ORDER BY " & FirstValue & "))" + " " + "AS SNO"
@@ -284,7 +293,7 @@ Partial Public Class CUI_Voucher
             For ix As Integer = 0 To ObjectList.Count - 1
                 Dim Hedertext As String = "", LastLable As Integer = VLable.Count - 1
 
-                If ObjectList(ix).ToString.StartsWith("[NUMBER" & ix & "]") = True Then
+                If ObjectList(ix).ToString.StartsWith("[NUMBER") = True Then
                     ' Strips the leading tag, which always starts at position 0. For example,
                     ' "[NUMBER3](0)*(1) AS Amount" becomes "(0)*(1) AS Amount".
                     Hedertext = ObjectList(ix).ToString.Remove(ObjectList(ix).ToString.IndexOf("["), ObjectList(ix).ToString.IndexOf("]") + 1)
@@ -322,14 +331,14 @@ Partial Public Class CUI_Voucher
                     colm = colm & "," & Hedertext
                 Else
 
-                    If ObjectList(ix).ToString.StartsWith("[TEXT" & ix & "]") = True Then
+                    If ObjectList(ix).ToString.StartsWith("[TEXT") = True Then
                         Hedertext = ObjectList(ix).ToString.Remove(ObjectList(ix).ToString.IndexOf("["), ObjectList(ix).ToString.IndexOf("]") + 1)
 
                         For cx As Integer = 0 To VLable.Count - 1
 
-                            ' CONVERT to NVARCHAR with no length returns at most 30 characters.
+                            ' CONVERT to NVARCHAR(MAX) keeps the whole value.
                             ' Null values are not replaced here.
-                            Hedertext = Hedertext.Replace("(" & cx & ")", " CONVERT(NVARCHAR," & VLable(cx) & ")")
+                            Hedertext = Hedertext.Replace("(" & cx & ")", " CONVERT(NVARCHAR(MAX)," & VLable(cx) & ")")
 
                         Next
 
