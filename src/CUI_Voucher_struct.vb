@@ -43,7 +43,10 @@ Partial Public Class CUI_Voucher
                 Result = " " + Result
             Next
         ElseIf MergeType = "Center" Then
-            ' Pads after the text with half the free space, rounded up: 5 free gives 3.
+            ' Pads after the text with half the free space, rounded up: 5 free gives 3. The rest goes before.
+            For k = 0 To SpaceTemp - CInt(Math.Ceiling(SpaceTemp / 2)) - 1
+                Result = " " + Result
+            Next
             SpaceTemp = CInt(Math.Ceiling(SpaceTemp / 2))
             For k = 0 To SpaceTemp - 1 Step 1
                 Result = Result + " "
