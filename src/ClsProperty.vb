@@ -531,7 +531,7 @@ Public Class CUI_Line_Propery
         End Set
     End Property
 
-    <Category("02.Appearance"), DefaultValue(5)> Public Property L07_Visible As Boolean
+    <Category("02.Appearance")> Public Property L07_Visible As Boolean
         Get
             Return CUI_Voucher._LVisible
         End Get
@@ -555,7 +555,7 @@ Public Class CUI_Line_Propery
             CUI_Voucher._LBorderStyle = value
         End Set
     End Property
-    <Category("06.Size"), DefaultValue(5)> Public Property L15_Size() As Size
+    <Category("06.Size")> Public Property L15_Size() As Size
         Get
             Return CUI_Voucher._LSize
         End Get
@@ -611,7 +611,7 @@ Public Class CUI_Line_Propery
             CUI_Voucher._LOnPage = value
         End Set
     End Property
-    <Category("08.Total Field Width"), TypeConverter(GetType(ClsPrintOnPage))> Public Property L16_LineWidth() As String
+    <Category("08.Total Field Width")> Public Property L16_LineWidth() As String
         Get
             Return CUI_Voucher._LTFWidth
         End Get
