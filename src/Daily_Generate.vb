@@ -46,7 +46,7 @@ Public Class Daily_Generate
                             obj.Datevalue = Datevalue
                             obj.Loaddate()
                         Catch ex As Exception
-
+                            MsgBox(ex.Message)
                         End Try
                     End If
                     obj.Show()
@@ -96,7 +96,9 @@ Public Class Daily_Generate
             ' is removed.
             For i As Integer = 0 To CPanel.Controls.Count() - 1
                 If CPanel.Controls(i).Name = "Print" Then
+                    Dim oldPreview As Control = CPanel.Controls(i)
                     CPanel.Controls.RemoveAt(i)
+                    oldPreview.Dispose()
                     Exit For
                 End If
             Next
