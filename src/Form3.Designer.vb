@@ -131,7 +131,6 @@ Partial Class Form3
         Me.Credit.FieldName = "Credit"
         Me.Credit.Name = "Credit"
         Me.Credit.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
-        Me.Credit.UnboundExpression = "Iif([Debit] = 0, 'Must Value', 0)"
         Me.Credit.UnboundType = DevExpress.Data.UnboundColumnType.[Integer]
         Me.Credit.Visible = True
         Me.Credit.VisibleIndex = 2
