@@ -37,7 +37,7 @@ Partial Class GENERALOPTION
             ElseIf _Option = "POINTS" Then
                 ' POINTS keeps its extra settings in Value2 to Value4. The discount lives in its
                 ' own POINTSDISCOUNT row and is fetched only when a POINTS row exists.
-                CHK_POINTS.CheckState = Value : TXT_POINTSAMOUNT.Text = Value2 : TXT_POINTSPOINTS.Text = Value3 : CMB_POINTSTYPE.Text = Value4
+                CHK_POINTS.CheckState = Val(Value) : TXT_POINTSAMOUNT.Text = Value2 : TXT_POINTSPOINTS.Text = Value3 : CMB_POINTSTYPE.Text = Value4
                 Txt_POINTSDISCOUNT.Text = General_Class.SingleString("Select Value1 From General_Settings Where Description='POINTSDISCOUNT'")
             ElseIf _Option = "MANUALBARCODE" Then
                 ' Value2 holds the manual barcode text shown beside the checkbox.
@@ -145,14 +145,14 @@ Partial Class GENERALOPTION
             ElseIf _Option = "CREDIT_ALLOW" Then
                 CHK_CREDIT_ALLOW.CheckState = Val(Value)
             ElseIf _Option = "NETAMOUNT_ADJUST_QTY" Then
-                CHK_NETAMOUNT_ADJUST_QTY.CheckState = Value
+                CHK_NETAMOUNT_ADJUST_QTY.CheckState = Val(Value)
 
             ElseIf _Option = "EDITCOMPANYUSER" Then
-                CHK_EDITCOMPANYUSER.CheckState = Value
+                CHK_EDITCOMPANYUSER.CheckState = Val(Value)
             ElseIf _Option = "UNSET_REPRINT_SEARCH_SETPRINT_CASHIER" Then
-                CHK_UNSET_REPRINT_SEARCH_SETPRINT_CASHIER.CheckState = Value
+                CHK_UNSET_REPRINT_SEARCH_SETPRINT_CASHIER.CheckState = Val(Value)
             ElseIf _Option = "SET_ENABLE_QTY_ONLY_CASHIER" Then
-                CHK_SET_ENABLE_QTY_ONLY_CASHIER.CheckState = Value
+                CHK_SET_ENABLE_QTY_ONLY_CASHIER.CheckState = Val(Value)
 
             ElseIf _Option = "DEFAULT_ACCOUNT" Then
                 CHK_DEFAULT_ACCOUNT.CheckState = Val(Value)
