@@ -272,9 +272,8 @@ Partial Public Class GUI_Voucher
         Dim CurrentRow As Integer = 0
 
 
-        ' This runs before 262 replaces _LLineID, so the total is for the line that was loaded
-        ' last, not necessarily this field's line.
-        _LTFWidth = General_Class.SingleInteger("Select Sum(Width) From GUI_Field_Settings Where Line_ID='" & Replace(_LLineID, "'", "''") & "' ", False)
+        ' The total is taken for this field's own line, read from the loaded row.
+        _LTFWidth = General_Class.SingleInteger("Select Sum(Width) From GUI_Field_Settings Where Line_ID='" & Replace(tbl.Rows(CurrentRow).Item("Line_ID").ToString, "'", "''") & "' ", False)
 
         _FFieldID = tbl.Rows(CurrentRow).Item("ID")
 
