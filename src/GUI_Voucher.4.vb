@@ -208,6 +208,7 @@ Partial Public Class GUI_Voucher
                 Else
 
                 End If
+                Preview.Dispose()
 
             ElseIf PRINTTYPE.ToLower = "previewonmastertab" Then
                 ' Unlike the dialog mode, this one hides Panel1, BTNMax and BTNClose and carries
@@ -245,7 +246,13 @@ Partial Public Class GUI_Voucher
                     P_PPControl.Zoom = _PZoom
                 End If
                 P_PPControl.ContextMenuStrip = CMSZoom
+                Dim OldControls As New ArrayList(PREVIEWPANEL.Controls)
                 PREVIEWPANEL.Controls.Clear()
+                For Each OldControl As Object In OldControls
+                    If TypeOf OldControl Is PrintPreviewControl Then
+                        CType(OldControl, PrintPreviewControl).Dispose()
+                    End If
+                Next
                 P_PPControl.Dock = DockStyle.Fill
                 PREVIEWPANEL.Controls.Add(P_PPControl)
             End If
