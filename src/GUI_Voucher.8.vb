@@ -258,7 +258,14 @@ Partial Public Class GUI_Voucher
                 Else
                     Dim SLNO, SLNOFIELD As String
                     Try
-                        SLNO = FIELDARR(0).ToString().Replace(" AS ", "%")
+                        SLNO = FIELDARR(0).ToString()
+                        If SLNO.StartsWith("[") Then
+                            SLNO = SLNO.Substring(SLNO.IndexOf("]") + 1)
+                            For K = 0 To RtableArr.Count - 1
+                                SLNO = SLNO.Replace("(" & K & ")", If(FIELDARR(0).ToString.StartsWith("[NUMBER"), " CONVERT(MONEY,ISNULL(" & RtableArr(K) & ",0))", " CONVERT(NVARCHAR(MAX)," & RtableArr(K) & ")"))
+                            Next
+                        End If
+                        SLNO = SLNO.Replace(" AS ", "%")
                         SLNOFIELD = SLNO.Split("%")(0)
 
                         If _PBillName = "AVRLABREPORT" Then ARSELECTION = " 0 AS SNO" Else ARSELECTION = " CONVERT(BIGINT,ROW_NUMBER() OVER(ORDER BY " & SLNOFIELD & ")) AS SNO"
@@ -271,7 +278,7 @@ Partial Public Class GUI_Voucher
             For J = 0 To FIELDARR.Count - 1
                 AGGREGATE = ""
                 I = RtableArr.Count - 1
-                If FIELDARR(J).ToString.StartsWith("[NUMBER" & J & "]") = True Then
+                If FIELDARR(J).ToString.StartsWith("[NUMBER") = True Then
                     AGGREGATE = FIELDARR(J).ToString.Remove(FIELDARR(J).ToString.IndexOf("["), FIELDARR(J).ToString.IndexOf("]") + 1)
 
                     Dim Boolean_value As Boolean = False
@@ -288,10 +295,10 @@ Partial Public Class GUI_Voucher
                     AGGREGATE = AGGREGATE.Replace(" AS ", "^")
                     AGGREGATE = "CONVERT(VARCHAR(250),(CONVERT(DECIMAL(15,2)," & AGGREGATE.Split("^")(0) & "))) AS " & AGGREGATE.Split("^")(1)
                     ARSELECTION = ARSELECTION & "," & AGGREGATE
-                ElseIf FIELDARR(J).ToString.StartsWith("[TEXT" & J & "]") = True Then
+                ElseIf FIELDARR(J).ToString.StartsWith("[TEXT") = True Then
                     AGGREGATE = FIELDARR(J).ToString.Remove(FIELDARR(J).ToString.IndexOf("["), FIELDARR(J).ToString.IndexOf("]") + 1)
                     For K = 0 To RtableArr.Count - 1
-                        AGGREGATE = AGGREGATE.Replace("(" & K & ")", " CONVERT(NVARCHAR," & RtableArr(K) & ")")
+                        AGGREGATE = AGGREGATE.Replace("(" & K & ")", " CONVERT(NVARCHAR(MAX)," & RtableArr(K) & ")")
                     Next
                     ARSELECTION = ARSELECTION & "," & AGGREGATE
                 Else
