@@ -134,6 +134,7 @@ Partial Public Class GUI_Voucher
             ' was already saved.
             Try
                 If System.IO.Directory.Exists(Application.StartupPath & "\Img") Then
+                    System.IO.File.Delete(InpFile)
                     System.IO.Directory.Delete(Application.StartupPath & "\Img")
                 End If
             Catch ex As Exception
@@ -143,13 +144,13 @@ Partial Public Class GUI_Voucher
             ' Any failure leaves the edited value in the grid even though it may not have reached
             ' the database.
             Cur_Field = ""
+            MsgBox(ex.Message)
         End Try
     End Sub
 
     Private Sub TreeView_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView.AfterSelect
-        ' Nodes are classified by their text, tested in this order. A line or field whose text
-        ' contains "header", "body" or "footer" is treated as a section. Line nodes are recognized
-        ' only if their text contains "line", and field nodes only if it contains "field".
+        ' The bill node is recognized by its text. Sections, lines and fields are recognized by
+        ' their depth in the tree, at levels 1, 2 and 3.
         If TreeView.SelectedNode.Text = "INVOICE" Then
             ' Page properties are shown only after both a bill name and a bill target are set.
             If _PBillName <> "" And _PBillFor <> "" Then
@@ -157,7 +158,7 @@ Partial Public Class GUI_Voucher
                 Dim ePageProperty As New GUI_Page_Property
                 PropertyGrid1.SelectedObject = ePageProperty
             End If
-        ElseIf TreeView.SelectedNode.Text.ToLower.Contains("header") Or TreeView.SelectedNode.Text.ToLower.Contains("body") Or TreeView.SelectedNode.Text.ToLower.Contains("footer") Then
+        ElseIf TreeView.SelectedNode.Level = 1 Then
             _LLineHead = TreeView.SelectedNode.Text
             _HTotalLines = SingleInteger("SELECT Count(*) FROM GUI_Line_Settings WHERE Bill_ID='" & SqlText(_PBillID) & "' And LineHead='" & SqlText(TreeView.SelectedNode.Text) & "'", False)
             _HTotalHeight = SingleInteger("SELECT SUM(HEIGHT) FROM GUI_Line_Settings WHERE Bill_ID='" & SqlText(_PBillID) & "' And LineHead='" & SqlText(TreeView.SelectedNode.Text) & "'", False)
@@ -170,7 +171,7 @@ Partial Public Class GUI_Voucher
                     LoadLineTree(TreeView.SelectedNode.Text)
                 End If
             End If
-        ElseIf TreeView.SelectedNode.Text.ToLower.Contains("line") Then
+        ElseIf TreeView.SelectedNode.Level = 2 Then
             _LTFWidth = SingleInteger("Select Sum(Width) From GUI_Field_Settings Where Line_ID='" & SqlText(_LLineID) & "' ", False)
             If _PBillID <> "" Then
                 LoadLine(TreeView.SelectedNode.Tag)
@@ -179,7 +180,7 @@ Partial Public Class GUI_Voucher
                 LoadFieldTree(TreeView.SelectedNode.Tag, _PBillID, _LLineHead, _LLineName)
             End If
 
-        ElseIf TreeView.SelectedNode.Text.ToLower.Contains("field") Then
+        ElseIf TreeView.SelectedNode.Level = 3 Then
             ' Fields in the body inherit the page's base table.
             If _LLineHead = "BODY" Then
                 _FBaseTable = _PBaseTable
@@ -212,6 +213,8 @@ Partial Public Class GUI_Voucher
         ' being unique within a section.
         If Cur_Field.Contains("LINENAME") Then
             If SingleInteger("Select COUNT(*) From GUI_Line_Settings Where Bill_ID='" & SqlText(_PBillID) & "' And LineHead='" & SqlText(_LLineHead) & "' And LineName ='" & SqlText(_LLineName) & "'", False) >= 1 Then
+                _LLineName = TreeView.SelectedNode.Text
+                PropertyGrid1.Refresh()
                 Exit Sub
             End If
         End If
@@ -235,9 +238,8 @@ Partial Public Class GUI_Voucher
         End If
 
         ' Font is stored as name, size and numeric style joined by commas. Arial 9.75 Bold gives
-        ' "Arial,9.75,1". Where the culture's decimal separator is a comma, the size itself adds
-        ' another comma.
-        Dim _FFontNamestr As String = _FFontName.Name & "," & _FFontName.Size & "," & _FFontName.Style
+        ' "Arial,9.75,1". The size is always written with a period as its decimal separator.
+        Dim _FFontNamestr As String = _FFontName.Name & "," & _FFontName.Size.ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & _FFontName.Style
         Cmd_Execute("Update  GUI_Field_Settings Set Bill_ID='" & SqlText(_PBillID) & "',Line_ID='" & SqlText(_LLineID) & "',FieldName='" & SqlText(_FFieldName) & "',FieldType='" & SqlText(_FFieldType) & "',Shape='" &
                     SqlText(_FShape) & "',ShapeX='" & _fShapeAxis.Left & "',ShapeY='" & _fShapeAxis.Top & "',ShapeX1='" & _fShapeAxis.Right & "',ShapeY1='" & _fShapeAxis.Bottom & "',Visible='" & _FVisible & "',BackType='" & SqlText(_FBackType) &
                     "',BackColor='" & CStr(_FBackColor.ToArgb) & "',Border='" & _FBorder & "',BorderColor='" & CStr(_FBorderColor.ToArgb) & "',BorderStyle='" & SqlText(_FBorderStyle) & "',BorderWidth='" & _FBorderWidth &
