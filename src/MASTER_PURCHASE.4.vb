@@ -34,6 +34,7 @@ Partial Public Class MASTER_PURCHASE
         GridAdjust.BTN_SHOW_Click(sender, e)
         If GridAdjust.ShowDialog() = Windows.Forms.DialogResult.OK Then
         End If
+        GridAdjust.Dispose()
     End Sub
 
 End Class
