@@ -82,6 +82,7 @@ Partial Public Class MASTER_REPORT2
         If Frm.ShowDialog = Windows.Forms.DialogResult.OK Then
             companyname.Text = Frm.SEARCHTXT.Text
         End If
+        Frm.Dispose()
 
     End Sub
     Private Sub BTN_Username_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_Username.Click
@@ -91,6 +92,7 @@ Partial Public Class MASTER_REPORT2
         If Frm.ShowDialog = Windows.Forms.DialogResult.OK Then
             Username.Text = Frm.SEARCHTXT.Text
         End If
+        Frm.Dispose()
     End Sub
     ''' <summary>The lookup of a parameter's field (the Dia_Fields entry that LoadDialog keeps on its box).</summary>
     Private Sub BTN_textname_Click(sender As Object, e As EventArgs) Handles BTN_textname1.Click, BTN_textname2.Click, BTN_textname3.Click, BTN_textname4.Click, BTN_textname5.Click, BTN_textname6.Click, BTN_textname7.Click, BTN_textname8.Click, BTN_textname9.Click
