@@ -41,7 +41,7 @@ Partial Public Class MASTER_SALES
         If (e.KeyCode = Keys.N Or e.KeyCode = Keys.U) And CtrlKeyPressed = True Then
             NewSales_Click(sender, e, True)
         End If
-        If (e.KeyCode = Keys.M Or e.KeyCode = Keys.U) And CtrlKeyPressed = True Then
+        If e.KeyCode = Keys.U And CtrlKeyPressed = True Then
             TInvoice_Click(sender, e)
         End If
         If e.KeyCode = Keys.E And CtrlKeyPressed = True Then
@@ -120,7 +120,7 @@ Partial Public Class MASTER_SALES
     End Sub
     Private Sub LMessage_Click(sender As System.Object, e As System.EventArgs) Handles TMessage.Click
         Try
-            TMessage.Text = InputBox("Enter Message", TMessage.Text)
+            TMessage.Text = InputBox("Enter Message", , TMessage.Text)
         Catch ex As Exception
         End Try
     End Sub
@@ -128,19 +128,18 @@ Partial Public Class MASTER_SALES
         Dim SUCC As Boolean
         Dim I As Integer
         Try
-            SUCC = False
+            SUCC = True
             Call General_Class.Cmd_Execute("Delete From GridAdjustment Where GridName='" & SalesType_Text & "'")
             For I = 0 To PGrid.ColumnCount - 1
                 If General_Class.SingleInteger("Select Count(*) From GridAdjustment Where Field='" & PGrid.Columns(I).Name & "' And GridName='" & SalesType_Text & "'", False) = 0 Then
-                    SUCC = General_Class.Cmd_Execute("Insert Into GridAdjustment(GridName,Field,Width,LabelName,Visiblity,Display_at)Values('" & SalesType_Text & "','" & PGrid.Columns(I).Name & "','" & PGrid.Columns(I).Width & "','" & PGrid.Columns(I).HeaderText.Replace("'", "''") & "','" & PGrid.Columns(I).Visible & "','" & PGrid.Columns(I).DisplayIndex & "')")
+                    SUCC = General_Class.Cmd_Execute("Insert Into GridAdjustment(GridName,Field,Width,LabelName,Visiblity,Display_at)Values('" & SalesType_Text & "','" & PGrid.Columns(I).Name & "','" & PGrid.Columns(I).Width & "','" & PGrid.Columns(I).HeaderText.Replace("'", "''") & "','" & PGrid.Columns(I).Visible & "','" & PGrid.Columns(I).DisplayIndex & "')") And SUCC
                 Else
-                    SUCC = General_Class.Cmd_Execute("Update GridAdjustment Set Width='" & PGrid.Columns(I).Width & "' Where Field='" & PGrid.Columns(I).Name & "' And GridName='" & SalesType_Text & "'")
+                    SUCC = General_Class.Cmd_Execute("Update GridAdjustment Set Width='" & PGrid.Columns(I).Width & "' Where Field='" & PGrid.Columns(I).Name & "' And GridName='" & SalesType_Text & "'") And SUCC
                 End If
             Next
-            If SUCC = True Then
-                If SUCC = True Then MsgBox("Template Saved") Else MsgBox("Try Again! Failed")
-            End If
+            If SUCC = True Then MsgBox("Template Saved") Else MsgBox("Try Again! Failed")
         Catch ex As Exception
+            MsgBox("Try Again! Failed" & vbCrLf & ex.Message)
         End Try
     End Sub
     Private Sub TDate_Click(sender As System.Object, e As System.EventArgs) Handles TDate.Click
@@ -199,6 +198,7 @@ Partial Public Class MASTER_SALES
         If R.ShowDialog = Windows.Forms.DialogResult.OK Then
             Template()
         End If
+        R.Dispose()
     End Sub
     Private Sub LSalesman_Click(sender As System.Object, e As System.EventArgs)
         Dim SearchDialog As New frmSEARCHDIALOG
