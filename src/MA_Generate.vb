@@ -45,7 +45,7 @@ Public Class MA_Generate
                             mfrm.Datevalue = Datevalue
                             mfrm.Loaddate()
                         Catch ex As Exception
-
+                            MsgBox(ex.Message)
                         End Try
                     End If
                     mfrm.Show()
@@ -67,7 +67,7 @@ Public Class MA_Generate
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
 
@@ -91,7 +91,9 @@ Public Class MA_Generate
             ' preview is kept.
             For i As Integer = 0 To CPanel.Controls.Count - 1
                 If CPanel.Controls(i).Name = "Print" Then
+                    Dim oldfrm As Control = CPanel.Controls(i)
                     CPanel.Controls.RemoveAt(i)
+                    oldfrm.Dispose()
                     Exit For
                 End If
             Next
