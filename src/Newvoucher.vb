@@ -32,7 +32,7 @@ Public Class Newvoucher
         BillFor.Items.Clear()
 
         ' Each row becomes PARTYTYPE joined to ID, e.g. SUPPLIER and 25 give "SUPPLIER_25".
-        dt = General_Class.Get_Datatable("select PARTYTYPE + '_' + CONVERT(NVARCHAR(15), ID) FROM MASTER_ACCOUNT WHERE (CONVERT(BIGINT, AccountType ) BETWEEN 100 AND 440) AND (ISNUMERIC(AccountType)=1)")
+        dt = General_Class.Get_Datatable("select PARTYTYPE + '_' + CONVERT(NVARCHAR(15), ID) FROM MASTER_ACCOUNT WHERE (CASE WHEN ISNUMERIC(AccountType)=1 THEN CONVERT(BIGINT, AccountType ) END BETWEEN 100 AND 440) AND (ISNUMERIC(AccountType)=1)")
         For i As Integer = 0 To dt.Rows.Count - 1
             BillFor.Items.Add(dt.Rows(i)(0))
         Next
