@@ -17,8 +17,6 @@ Public Class NoEnterColumn
                 Throw New System.InvalidCastException("Must be a NoEnterCell")
             End If
             MyBase.CellTemplate = value
-
-            MsgBox(value)
         End Set
     End Property
 End Class
