@@ -68,6 +68,7 @@ Public Class Product_Openingstock
             General_Class.Cmd_Execute("Update Master_Product Set Openingstock= " & OP & ",OpeningCost= " & Cost & " Where ID='" & ID & "'")
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Opening Stock not saved", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
