@@ -87,9 +87,9 @@ Partial Public Class Pump_Management
 
                 End If
             Next
-            Dgv.Rows(x).Cells(Balance.Name).Value = sumbalance
+            If Dgv.Rows.Count > 0 Then Dgv.Rows(x).Cells(Balance.Name).Value = sumbalance
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
 
