@@ -98,6 +98,7 @@ Partial Public Class Pump_Management
                     LoadPump()
                     a.MCalender.Value = Date.Today
                 End If
+                a.Dispose()
 
             End If
         Catch ex As Exception
@@ -219,6 +220,9 @@ Partial Public Class Pump_Management
         panl.Loadform(Datevalue)
         REP_Panel.Dock = DockStyle.Fill
         ' The old report form is removed so only the one for the current date is shown.
+        While REP_Panel.Controls.Count > 0
+            REP_Panel.Controls(0).Dispose()
+        End While
         REP_Panel.Controls.Clear()
         REP_Panel.Controls.Add(panl)
         panl.Show()
@@ -240,8 +244,8 @@ Partial Public Class Pump_Management
     End Sub
     Public Sub StockValue(ByVal i As Integer)
         TDgv.Rows(i).Cells(TotalStock.Name).Value = Val(TDgv.Rows(i).Cells(Openingstock.Name).Value) + Val(TDgv.Rows(i).Cells(Receipt.Name).Value)
-        TDgv.Rows(i).Cells(CumulativeSales.Name).Value = Val(TDgv.Rows(i).Cells(NETSales.Name).Value) + Val(TDgv.Rows(i).Cells(CumulativeSales.Name).Tag)
         TDgv.Rows(i).Cells(NETSales.Name).Value = Val(TDgv.Rows(i).Cells(SalesByMETER.Name).Value) - Val(TDgv.Rows(i).Cells(PUMPTest.Name).Value)
+        TDgv.Rows(i).Cells(CumulativeSales.Name).Value = Val(TDgv.Rows(i).Cells(NETSales.Name).Value) + Val(TDgv.Rows(i).Cells(CumulativeSales.Name).Tag)
         TDgv.Rows(i).Cells(ClosingStock.Name).Value = Val(TDgv.Rows(i).Cells(TotalStock.Name).Value) - Val(TDgv.Rows(i).Cells(NETSales.Name).Value)
         Dim uz As Decimal
         Try
