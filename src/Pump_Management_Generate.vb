@@ -101,7 +101,9 @@ Public Class Pump_Management_Generate
                 ' Only one preview is kept; Exit For stops before indexes shifted by RemoveAt are
                 ' read.
                 If CPanel.Controls(i).Name = "Print" Then
+                    Dim oldPreview As Control = CPanel.Controls(i)
                     CPanel.Controls.RemoveAt(i)
+                    oldPreview.Dispose()
                     Exit For
                 End If
             Next
@@ -140,6 +142,11 @@ Public Class Pump_Management_Generate
 
     Private Sub Daily_Generate_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         ' Empties the panel again; the next date pick or Show Data adds a fresh view.
+        Dim oldViews(CPanel.Controls.Count - 1) As Control
+        CPanel.Controls.CopyTo(oldViews, 0)
         CPanel.Controls.Clear()
+        For Each oldView As Control In oldViews
+            oldView.Dispose()
+        Next
     End Sub
 End Class
