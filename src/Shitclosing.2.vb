@@ -132,7 +132,7 @@ Partial Public Class Shitclosing
             Next
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub Rep_Panel_ADD()
@@ -146,7 +146,12 @@ Partial Public Class Shitclosing
         R_P1.Loadform(Datevalue)
         Me.REPS_Panel.Dock = DockStyle.Fill
         ' Clearing first keeps only one embedded report in the panel.
+        Dim oldControls(Me.REPS_Panel.Controls.Count - 1) As Control
+        Me.REPS_Panel.Controls.CopyTo(oldControls, 0)
         Me.REPS_Panel.Controls.Clear()
+        For Each oldControl As Control In oldControls
+            oldControl.Dispose()
+        Next
         Me.REPS_Panel.Controls.Add(R_P1)
         R_P1.Show()
     End Sub
