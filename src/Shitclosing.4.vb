@@ -69,9 +69,9 @@ Partial Public Class Shitclosing
             For i = 0 To dt.Rows.Count - 1
                 ' Grouping relies on the query's Order By Manager: each change of manager name
                 ' starts a new green header row, so unsorted rows would split a manager into
-                ' several groups. Rows with no manager sort first as '' and match the initial
-                ' empty name, so they get no header row.
-                If dt.Rows(i)("Manager") <> Manage_r Then
+                ' several groups. The first row always starts a group, so rows with no manager,
+                ' which sort first as '', also get a header row.
+                If i = 0 OrElse dt.Rows(i)("Manager") <> Manage_r Then
                     ADgv.Rows.Add()
                     ADgv.Rows(sno).Cells(AStarttime.Name).Value = "Manager:"
                     ADgv.Rows(sno).Cells(ASalesman.Name).Value = dt.Rows(i)("Manager")
@@ -182,6 +182,7 @@ Partial Public Class Shitclosing
             Next
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Sub LoadClosedAttendance()
@@ -309,7 +310,7 @@ Partial Public Class Shitclosing
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class
