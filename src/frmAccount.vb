@@ -26,10 +26,11 @@ Public Class frmAccount
             If Parenttxt.AccessibleName <> "" Then
                 ' A name not in the list gives index -1, so nothing is selected.
                 Parenttxt.SelectedIndex = Parenttxt.Items.IndexOf(Parenttxt.AccessibleName)
-            Else
+            ElseIf Parenttxt.SelectedIndex < 0 Then
                 Parenttxt.SelectedIndex = 0
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub frmAddRoom_Load(sender As Object, e As EventArgs) Handles Me.Load

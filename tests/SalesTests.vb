@@ -480,9 +480,16 @@ Public Class AccountScreensTests
         Dim Debtor = NewAccount("DEBTOR", 3, "SUNDRY DEBTORS")
         Dim Item = NewProduct("STOCK", 100D, 0)
         Dialogs.Reset()
-        Dialogs.Answer(Sub(d) d.DialogResult = DialogResult.OK)
-        Dim A = CType(Open("Account_OpeningBalance"), Account_OpeningBalance)
-        Assert.That(A.MPName.Text, Iz.EqualTo("SUNDRY DEBTORS"))
+        ' the type dialog offers SUNDRY CREDITORS first; the user picks SUNDRY DEBTORS
+        Dim Offered As String = ""
+        Dialogs.Answer(Sub(d)
+                           Offered = DirectCast(d, frmAccount).Parenttxt.Text
+                           DirectCast(d, frmAccount).Parenttxt.SelectedIndex = 0
+                           d.DialogResult = DialogResult.OK
+                       End Sub)
+        CyneRen.My.MyProject.Forms.MAINFORM.Show()
+        Dim A = CType(CyneRen.My.MyProject.Forms.MAINFORM.Open_Screen("Account_OpeningBalance"), Account_OpeningBalance)
+        Assert.That({Offered, A.MPName.Text}, Iz.EqualTo({"SUNDRY CREDITORS", "SUNDRY DEBTORS"}))
         Ui.Type(A.DGV, Line(A.DGV, "Account", "DEBTOR").Index, "Debit", "750")
         Assert.That(General_Class.SingleDecimal("Select Debit_OLD From Master_Account Where ID=" & Debtor), Iz.EqualTo(750D))
 
