@@ -40,6 +40,7 @@ Public Class frmSET_CUI_BILL
                 AC.Elements.Item(i).Elements.Add(Subele)
             Next
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Bill Layouts")
 
         End Try
 
