@@ -125,10 +125,12 @@ Public Class frmShiftCollection
 
     Private Sub DGV_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV.CellClick
         If e.RowIndex >= 0 AndAlso DGV.Columns.Item(e.ColumnIndex).Name = TDelete.Name Then
-            ' The delete reloads with stopload False. That replaces any typed note counts with the
-            ' values saved in Shiftclose_Header for this HID.
+            ' The delete reloads with stopload True, so typed note counts are kept, as in the add
+            ' reload.
             If General_Class.Cmd_Execute("Delete from Shiftamount_Body Where ID='" & Val(DGV.Rows(e.RowIndex).Tag) & "'") = True Then
+                stopload = True
                 LoadEntry()
+                stopload = False
             End If
         End If
     End Sub

@@ -336,8 +336,8 @@ Public Class BunkTests
         Shown.AddRange({C.TExpense.Text, C.LVariance.Text})
         C.Dispose()
         ' Cash 2500+200+50 = 2750; balance 500+300+200+2750+100 = 3850; variance 3850-3900 = -50
-        ' After a delete the saved note counts (none) come back, as the dialog reloads
-        Assert.That(Shown.Select(Function(t) Val(t)), Iz.EqualTo({500, 300, 200, 100, 2750, 3850, -50, 0, -2900}))
+        ' A delete keeps the typed note counts: 3850-100-3900 = -150
+        Assert.That(Shown.Select(Function(t) Val(t)), Iz.EqualTo({500, 300, 200, 100, 2750, 3850, -50, 0, -150}))
         Assert.That(Scalar("Select Count(*) From Shiftamount_Body Where HID=@H", "@H", HID), Iz.EqualTo(3))
     End Sub
 
