@@ -25,7 +25,7 @@ Public Class frmShiftModify
             Next
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
 
