@@ -73,7 +73,9 @@ Public Class frmShift_Daily_Generate
             ' Keeps a single preview; leaving right after the removal keeps the index valid.
             For Scan As Integer = 0 To CPanel.Controls.Count - 1
                 If CPanel.Controls(Scan).Name = "Print" Then
+                    Dim Old_Preview As Control = CPanel.Controls(Scan)
                     CPanel.Controls.RemoveAt(Scan)
+                    Old_Preview.Dispose()
                     Exit For
                 End If
             Next
