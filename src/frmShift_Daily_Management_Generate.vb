@@ -76,7 +76,9 @@ Public Class frmShift_Daily_Management_Generate
                     ' Exit For is required: the loop bound was fixed at the start, so going on
                     ' after RemoveAt would index past the end. It also keeps at most one "Print"
                     ' form in CPanel.
+                    Dim oldPrint As Control = CPanel.Controls(i)
                     CPanel.Controls.RemoveAt(i)
+                    oldPrint.Dispose()
 
                     Exit For
                 End If
