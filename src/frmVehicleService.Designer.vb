@@ -202,7 +202,7 @@ Partial Class frmVehicleService
         '
         'Receipt
         '
-        DataGridViewCellStyle6.Alignment = System.Windows.Forms.DataGridViewContentAlignment.BottomRight
+        DataGridViewCellStyle6.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
         DataGridViewCellStyle6.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold)
         Me.Receipt.DefaultCellStyle = DataGridViewCellStyle6
         Me.Receipt.FillWeight = 25.0!
