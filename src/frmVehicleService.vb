@@ -34,7 +34,8 @@ Public Class frmVehicleService
             Next
             LoadCal()
         Catch ex As Exception
-
+            SimpleButton1.Enabled = False
+            MsgBox("Could not load the service entries: " & ex.Message, MsgBoxStyle.Critical, Text)
         End Try
     End Sub
 
