@@ -312,7 +312,6 @@ Public Class GuI_Line_Propery
     End Property
 
     <Category("02.Appearance")> _
-    <DefaultValue(5)> _
     Public Property L07_Visible() As Boolean
         Get
             Return GUI_Voucher._LVisible
@@ -427,7 +426,6 @@ Public Class GuI_Line_Propery
     End Property
 
     <Category("06.Size")> _
-    <DefaultValue(5)> _
     Public Property L15_Size() As System.Drawing.Size
         Get
             Return GUI_Voucher._LSize
@@ -449,7 +447,6 @@ Public Class GuI_Line_Propery
     End Property
 
     <Category("08.Total Field Width")> _
-    <TypeConverter(GetType(ClsPrintOnPage))> _
     Public Property L17_LineWidth() As String
         Get
             Return GUI_Voucher._LTFWidth
