@@ -59,20 +59,20 @@ Partial Public Class CUI_Voucher
                 LoadPage(_PBillID)
                 PropertyGrid1.SelectedObject = New CUI_Page_Property
             End If
-        ElseIf Text = "HEADER" Or Text = "BODY" Or Text = "FOOTER" Then
+        ElseIf TreeView.SelectedNode.Level = 1 Then
             _LLineHead = Text
             _HTotalLines = Val(General_Class.SingleObject("Select Count(*) From CUI_Line_Settings Where Bill_ID=@Bill And LineHead=@Head", "@Bill", Val(_PBillID), "@Head", Text))
             _HTotalHeight = Val(General_Class.SingleObject("Select Sum(Height) From CUI_Line_Settings Where Bill_ID=@Bill And LineHead=@Head", "@Bill", Val(_PBillID), "@Head", Text))
             PropertyGrid1.SelectedObject = New CuI_Head_Property
             ' In Open mode a section's lines are read on its first selection.
             If Mode = "Open" AndAlso TreeView.SelectedNode.Nodes.Count = 0 Then LoadLineTree(Text)
-        ElseIf Text.ToLower.Contains("line") Then
+        ElseIf TreeView.SelectedNode.Level = 2 Then
             If _PBillID <> "" Then
                 LoadLine(TreeView.SelectedNode.Tag)
                 PropertyGrid1.SelectedObject = New CUI_Line_Propery
                 LoadFieldTree(TreeView.SelectedNode.Tag, _PBillID, _LLineHead, _LLineName)
             End If
-        ElseIf Text.ToLower.Contains("field") Then
+        ElseIf TreeView.SelectedNode.Level = 3 Then
             If _LLineHead = "BODY" Then _FBaseTable = _PBaseTable
             If _PBillID <> "" And _LLineID <> "" Then
                 LoadField(TreeView.SelectedNode.Tag)
