@@ -347,7 +347,7 @@ Partial Public Class GUI_Voucher
 
             If _PBillID = "" Or _LLineID = "" Then Exit Sub
 
-            Dim FGLFName As String = _FFontName.Name & "," & _FFontName.Size & "," & _FFontName.Style
+            Dim FGLFName As String = _FFontName.Name & "," & _FFontName.Size.ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & _FFontName.Style
 
 
             'FIELD
