@@ -114,13 +114,22 @@ Public Class BillsTests
                        End Sub)
     End Sub
 
-    ''' <summary>Field1 of the body's Line1 renamed to Field2, a name the line has: the grid shows Field1 again and a prefix edit keeps it.</summary>
+    ''' <summary>
+    ''' Field1 of the body's Line1 renamed to Field2, a name the line has: the grid shows Field1 again and a prefix edit keeps
+    ''' it. Renamed to Amount, it is still picked as a field.
+    ''' </summary>
     Private Shared Sub RenameRefused(ByVal Tree As TreeView, ByVal Grid As PropertyGrid, ByVal Kind As String)
         Pick(Tree, "BODY", "Line1", "Field1")
         Edit(Grid, "F07_FieldName", "Field2")
         Assert.That(Grid.SelectedGridItem.Value, Iz.EqualTo("Field1"))
         Edit(Grid, "F25_Prefix", "Rs ")
         Assert.That(Rows("Select FieldName,Prefix From " & Kind & "_Field_Settings Where Line_ID=@L Order By ID", "@L", Tree.SelectedNode.Parent.Tag), Iz.EqualTo({"Field1/Rs ", "Field2/"}))
+        Edit(Grid, "F07_FieldName", "Amount")
+        For Each Again In {1, 2}
+            Pick(Tree, "BODY", "Line1") : Pick(Tree, "BODY", "Line1", "Field1")
+        Next
+        Assert.That(Tree.SelectedNode.Text, Iz.EqualTo("Amount"))
+        Assert.That(Grid.SelectedObject.GetType.Name, Does.EndWith("Field_Propery"))
     End Sub
 
     Private Shared Sub Yes()

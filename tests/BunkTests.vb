@@ -88,7 +88,8 @@ Public Class BunkTests
         Main.SI_PUMB_CLOSING.PerformClick()
         Dim S = CyneRen.My.MyProject.Forms.Shitclosing
         Assert.That(Val(S.LShift.Tag), Iz.EqualTo(Shift))
-        ' Attendance
+        ' Attendance; two helpers on duty with no manager
+        Exec("Insert Into Shiftclose_Header(Salesman,Shift,Status,Amount) Values(@S,@Sh,'OPEN',500),(@S,@Sh,'OPEN',300)", "@S", Account(Uniq & " HELPER", "staff", "Salesman"), "@Sh", Shift)
         Dialogs.Answer(Sub(f)
                            Dim A = DirectCast(f, frmSTAFFAttendance)
                            A.CSTAFF.SetItemChecked(A.CSTAFF.Items.IndexOf(Uniq & " SALESMAN"), True)
@@ -98,6 +99,9 @@ Public Class BunkTests
         S.BTNAttendance.PerformClick()
         Dim HID As Integer = Scalar("Select ID From Shiftclose_Header Where Salesman=@S And Status='OPEN' And Shift=@Sh And Manager=@M", "@S", Salesman, "@Sh", Shift, "@M", Manager)
         Assert.That(HID, Iz.GreaterThan(0))
+        ' the helpers come first, under a header row of their own that carries their total
+        Assert.That(S.ADgv.Rows(0).Cells("AStarttime").Value, Iz.EqualTo("Manager:"))
+        Assert.That({Val(S.ADgv.Rows(0).Cells("ASales").Value), Val(S.ADgv.Rows(1).Cells("ASales").Value) + Val(S.ADgv.Rows(2).Cells("ASales").Value)}, Iz.EqualTo({800, 800}))
         ' Two nozzles
         S.Shift_Entry_Register.PerformClick()
         AssignNozzles(Sub() S.BTNAddNosil.PerformClick())
