@@ -96,7 +96,6 @@ Partial Public Class CUI_Voucher
     End Function
 
     Public Function Draw_FontInfo(ByVal FontName As String) As Font
-        Dim DefaultFont As Font
         Try
             Dim FontSplit As String() = FontName.ToString.Split(",")
             Dim PStyle As FontStyle = Val(FontSplit(2))
@@ -105,8 +104,7 @@ Partial Public Class CUI_Voucher
             Dim PFont As New Font(PFontName, PSize, PStyle)
             Return PFont
         Catch ex As Exception
-            DefaultFont = New Font("Times New Roman", 12, FontStyle.Regular)
-            Return DefaultFont
+            Return New Font("Times New Roman", 12, FontStyle.Regular)
         End Try
     End Function
     Public Function Draw_PenInfo(ByVal PColor As String, ByVal PWidth As String, ByVal PStyle As String) As Pen

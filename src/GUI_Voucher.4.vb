@@ -248,9 +248,9 @@ Partial Public Class GUI_Voucher
                 P_PPControl.ContextMenuStrip = CMSZoom
                 Dim OldControls As New ArrayList(PREVIEWPANEL.Controls)
                 PREVIEWPANEL.Controls.Clear()
-                For Each OldControl As Object In OldControls
+                For Each OldControl As Control In OldControls
                     If TypeOf OldControl Is PrintPreviewControl Then
-                        CType(OldControl, PrintPreviewControl).Dispose()
+                        OldControl.Dispose()
                     End If
                 Next
                 P_PPControl.Dock = DockStyle.Fill
