@@ -1,4 +1,0 @@
-Partial Class GENERALOPTION
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class MAINFORM
-    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class SUPER_MAINFORM
-    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
-
-End Class
