@@ -12,10 +12,6 @@ Public Class ManualDGV
         ' Masking with Keys.KeyCode drops modifier bits, so Shift+Enter and Ctrl+Enter also match.
         Dim keyCode As Keys = CType(msg.WParam.ToInt32 And Keys.KeyCode, Keys)
         If (msg.Msg = WM_KEYDOWN AndAlso keyCode = Keys.Enter) Then
-            If Me.CurrentCell IsNot Nothing Then
-                Dim curRow As Integer = Me.CurrentCell.RowIndex
-                Dim curCol As Integer = Me.CurrentCell.ColumnIndex
-            End If
 
             ' Forward, tab stops only, into nested containers, wrapping past the last control.
             FindForm.SelectNextControl(Me, True, True, False, True)
