@@ -93,7 +93,7 @@ Partial Public Class CUI_Voucher
                 Dim AL As New ArrayList
                 AL.Add("ID")
                 Dim VL As New ArrayList
-                VL.Add("BillName^" & "'" & BillName & "'")
+                VL.Add("BillName^" & "'" & BillName.Replace("'", "''") & "'")
                 If General_Class.Get_Duplicate_Table_Row("cui_page_settings", AL, VL, " Where ID='" & _PBillID & "'", "BillFor", BillFor) Then
                     Dim Temp_Tableid As Integer = General_Class.SingleInteger("Select Max(ID) From cui_Page_Settings", False)
                     Dim LdT As New DataTable

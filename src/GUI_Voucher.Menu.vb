@@ -113,7 +113,7 @@ Partial Public Class GUI_Voucher
                 BFor = Newvoucher.BillFor.Text
                 Dim Source, Distination As New ArrayList
                 Source.Add("ID")
-                Distination.Add("BillName^'" & BName & "'")
+                Distination.Add("BillName^'" & SqlText(BName) & "'")
 
                 Dim FindWhat As String = "", IReplcewith As String = ""
 

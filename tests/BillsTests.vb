@@ -359,6 +359,10 @@ Public Class BillsTests
         ' a rename to a name the line has is refused: the grid shows the stored name, the next edit keeps it
         Dim C = Cui()
         RenameRefused(C.TreeView, C.PropertyGrid1, "CUI")
+        ' the bill duplicated under a name with an apostrophe: the copy has its three lines
+        Pick(C.TreeView) : NewBill(K & "C16'D", Kind)
+        C.CMIDuplicateBill.PerformClick()
+        Assert.That(Rows("Select Count(*) From CUI_Line_Settings L Join CUI_Page_Settings P On P.ID=L.Bill_ID Where P.BillName=@N", "@N", K & "C16'D"), Iz.EqualTo({"3"}))
         ' the header lines moved down and up on the opened bill: rows swapped, tree and preview in the new order
         Dim Order = Function() Rows("Select LineName From CUI_Line_Settings Where Bill_ID=@B And LineHead='HEADER' Order By ID", "@B", ID)
         Dim Shown = Function() C.TreeView.Nodes(0).Nodes("HEADER").Nodes.Cast(Of TreeNode).Select(Function(n) n.Tag & "/" & n.Text)
@@ -447,12 +451,12 @@ Public Class BillsTests
         Dim LinesOf = Function(B As Integer) Rows("Select L.LineHead,L.LineName,Count(F.ID) From GUI_Line_Settings L Left Join GUI_Field_Settings F On F.Line_ID=L.ID Where L.Bill_ID=@B Group By L.LineHead,L.LineName Order By L.LineHead,L.LineName", "@B", B)
         ' duplicate with find/replace, then replace in the copy and delete it
         Pick(G.TreeView)
-        NewBill(K & "G19D", Kind) : InputText("BILL ") : InputText("INV ")
+        NewBill(K & "G19'D", Kind) : InputText("BILL ") : InputText("INV ")
         G.CMIDuplicateBill.PerformClick()
-        Dim Copy As Integer = Val(General_Class.SingleObject("Select ID From GUI_Page_Settings Where BillName=@N", "@N", K & "G19D"))
+        Dim Copy As Integer = Val(General_Class.SingleObject("Select ID From GUI_Page_Settings Where BillName=@N", "@N", K & "G19'D"))
         Assert.That(LinesOf(Copy), Iz.EqualTo(LinesOf(ID)))
         Assert.That(Rows("Select Prefix From GUI_Field_Settings Where Bill_ID=@B And BaseField='VNo'", "@B", Copy), Iz.EqualTo({"INV "}))
-        PickBill(K & "G19D")
+        PickBill(K & "G19'D")
         G.CMIOpenbill.PerformClick()
         InputText("Sales_Body") : InputText("Purchase_Body") : Yes()
         G.CMIReplace.PerformClick()
