@@ -114,10 +114,12 @@ Partial Public Class CUI_Voucher
                             Else
                                 General_Class.Cmd_Execute("Delete From cui_Page_Settings Where ID='" & Temp_Tableid & "'")
                                 General_Class.Cmd_Execute("Delete From cui_Line_Settings Where ID='" & Temp_LineID & "'")
+                                Exit Sub
 
                             End If
                         Else
                             General_Class.Cmd_Execute("Delete From cui_Page_Settings Where ID='" & Temp_Tableid & "'")
+                            Exit Sub
 
                         End If
 
@@ -385,6 +387,7 @@ Partial Public Class CUI_Voucher
             Dim linenameplus1 As String
             Dim linename As String
             Dim id As String, Linecurrentid As String
+            If TreeView.SelectedNode.NextVisibleNode Is Nothing Then Exit Sub
             linenameplus1 = TreeView.SelectedNode.NextVisibleNode.Name
             linename = TreeView.SelectedNode.Name
             id = TreeView.SelectedNode.NextVisibleNode.Tag
@@ -430,6 +433,7 @@ Partial Public Class CUI_Voucher
             Dim fieldnameplus1 As String
             Dim fieldname As String
             Dim id As String, fieldcurrentid As String
+            If TreeView.SelectedNode.NextVisibleNode Is Nothing Then Exit Sub
             fieldnameplus1 = TreeView.SelectedNode.NextVisibleNode.Name
             fieldname = TreeView.SelectedNode.Name
             id = TreeView.SelectedNode.NextVisibleNode.Tag

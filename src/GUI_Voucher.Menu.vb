@@ -153,9 +153,11 @@ Partial Public Class GUI_Voucher
                             Else
                                 Cmd_Execute("Delete From Gui_Page_Settings Where ID='" & HNewBillID & "'")
                                 Cmd_Execute("Delete From Gui_Line_Settings Where ID='" & LNewBillID & "'")
+                                Exit Sub
                             End If
                         Else
                             Cmd_Execute("Delete From Gui_Page_Settings Where ID='" & HNewBillID & "'")
+                            Exit Sub
                         End If
                     Next
                     MsgBox("Duplicate Successfull")
@@ -482,6 +484,7 @@ Partial Public Class GUI_Voucher
                 End If
             End If
         ElseIf Field = "FMovedown" Then
+            If TreeView.SelectedNode.NextVisibleNode Is Nothing Then Exit Sub
             Dim NextNodeTextName As String = TreeView.SelectedNode.NextVisibleNode.Name
             Dim SelectedNodeTextName As String = TreeView.SelectedNode.Name
             Dim NextNodeLineID As String = TreeView.SelectedNode.NextVisibleNode.Tag

@@ -379,6 +379,11 @@ Public Class BillsTests
         C.CMILMoveup.PerformClick()
         Assert.That(Order(), Iz.EqualTo({"Line1", "Line2"}))
         Assert.That(Shown(), Iz.EqualTo(Rows("Select ID,LineName From CUI_Line_Settings Where Bill_ID=@B And LineHead='HEADER' Order By LineName", "@B", ID)))
+        ' move-down on the tree's last node, the footer's one line, changes nothing
+        Pick(C.TreeView, "FOOTER") : C.CMINewline.PerformClick()
+        Pick(C.TreeView, "FOOTER", "Line1")
+        C.CMILMovedown.PerformClick()
+        Assert.That(Rows("Select LineName From CUI_Line_Settings Where Bill_ID=@B And LineHead='FOOTER'", "@B", ID), Iz.EqualTo({"Line1"}))
         Assert.That(Dialogs.Seen.Where(Function(x) x.Contains("rror")), Iz.Empty)
     End Sub
 
