@@ -789,11 +789,6 @@ Public Class ClsTableList
         Dim s As String
         s = ""
 
-        ' Both voucher lists are cleared before the dialog opens. If the dialog is cancelled they
-        ' stay empty, while the joined _PTableList string keeps its previous value.
-        GUI_Voucher._PTableArrayList.Clear()
-        CUI_Voucher._PTableArrayList.Clear()
-
         ' The target voucher is picked by text. If the instance's ToString contains "CUI" in any
         ' letter case, CUI_Voucher is used, otherwise GUI_Voucher. The same test is repeated
         ' below, so all branches write to the same voucher.
@@ -804,9 +799,10 @@ Public Class ClsTableList
             FIELDLIST.Tag = GUI_Voucher._PTableList
         End If
 
-        ' Modal call. Only OK rebuilds the lists and the string. Any other result leaves
-        ' _PTableList as it was.
+        ' Modal call. Only OK rebuilds the edited voucher's list and string. Any other result leaves
+        ' both as they were.
         If FIELDLIST.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            If Context.Instance.ToString.ToUpper.Contains("CUI") Then CUI_Voucher._PTableArrayList.Clear() Else GUI_Voucher._PTableArrayList.Clear()
             Dim i As Integer
             ' With zero items the loop does not run and s stays "", which the Else branch below
             ' turns into an empty table list.

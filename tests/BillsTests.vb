@@ -368,6 +368,13 @@ Public Class BillsTests
         Dim Shown = Function() C.TreeView.Nodes(0).Nodes("HEADER").Nodes.Cast(Of TreeNode).Select(Function(n) n.Tag & "/" & n.Text)
         Pick(C.TreeView) : PickBill(K & "C16")
         C.CMIOpenbill.PerformClick()
+        ' the table picker cancelled: the base table is still picked from the page's tables
+        Dim Root As GridItem = C.PropertyGrid1.SelectedGridItem
+        Do While Root.Parent IsNot Nothing : Root = Root.Parent : Loop
+        Dim Picker = Find(Root, "P19_Table"), Base = Find(Root, "P20_BaseTable")
+        Dialogs.Answer(Sub(f) f.DialogResult = DialogResult.Cancel)
+        Picker.PropertyDescriptor.Converter.GetStandardValues(CType(Picker, ComponentModel.ITypeDescriptorContext))
+        Assert.That(Base.PropertyDescriptor.Converter.GetStandardValues(CType(Base, ComponentModel.ITypeDescriptorContext)), Has.Member("Sales_Body"))
         Pick(C.TreeView, "HEADER") : Pick(C.TreeView, "HEADER", "Line1")
         C.CMILMovedown.PerformClick()
         Assert.That(Order(), Iz.EqualTo({"Line2", "Line1"}))
