@@ -222,9 +222,9 @@ Public Class MASTER_REPORT
         Try
             Dim RetStr As String = ""
             Dim ta As String = GetString(Str)
-            ' A digit-first input gives an empty prefix, and String.Replace throws on an empty
-            ' search string, so the result is "".
-            Str = Str.Replace(ta, "")
+            ' A digit-first input gives an empty prefix, which is left out: String.Replace throws on an
+            ' empty search string.
+            If ta <> "" Then Str = Str.Replace(ta, "")
             ' Lower-casing first means "TO" and "To" split the range too.
             Dim arr = Str.ToString.ToLower.Replace("to", "~").Split("~")
             ' For example, "INV10to20" gives prefix "INV" and the range 10 to 20. A missing "to"
@@ -286,8 +286,8 @@ Public Class MASTER_REPORT
             ' Only "Option" after an OK pre-fills the dialog. On first load, and after a cancelled
             ' first dialog, it opens with its own defaults.
             If Obj = "Option" And fromDate <> "" Then
-                Rep_Dia.Tfromdate.Value = fromDate
-                Rep_Dia.Ttodate.Value = Todate
+                Rep_Dia.Tfromdate.Value = Date.ParseExact(fromDate, "MM/dd/yyyy", Nothing)
+                Rep_Dia.Ttodate.Value = Date.ParseExact(Todate, "MM/dd/yyyy", Nothing)
                 Rep_Dia.Ttextname1.Text = textname1
                 Rep_Dia.Ttextname2.Text = textname2
                 Rep_Dia.Ttextname3.Text = textname3

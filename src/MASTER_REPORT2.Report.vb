@@ -201,7 +201,7 @@ Partial Public Class MASTER_REPORT2
         Try
             Dim LETTER As String
             LETTER = GetString(Str)
-            Str = Str.Replace(LETTER, "").ToString.ToLower.Replace("to", "~")
+            Str = If(LETTER = "", Str, Str.Replace(LETTER, "")).ToString.ToLower.Replace("to", "~")
             Dim Alpha() As String = Str.ToString.ToLower.Split("~")
             Return " ( VNo Like '" & SqlText(LETTER) & "%' And  Dbo.removechar(VNo) Between " & Val(Alpha(0)) & " And " & Val(Alpha(1)) & " ) "
         Catch ex As Exception

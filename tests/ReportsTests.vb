@@ -242,6 +242,21 @@ Public Class ReportsTests
         AnswerDialog("x", "INV10")
         R.OptionDialog("textname1~textname2", "Option")
         Assert.That(R.OptionValue("#BillToBill#"), Iz.EqualTo("''=''"))
+        ' a range with no prefix; Option again on a day-first machine keeps the dates it was given
+        Dim Culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            Dialogs.Answer(Sub(f)
+                               CType(f, Rep_Dialog).Ttextname2.Text = "10to20" : f.DialogResult = DialogResult.OK
+                           End Sub)
+            R.OptionDialog("textname1~textname2", "Option")
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Culture
+        End Try
+        Assert.That(R.OptionValue("#BillToBill#'#fromdate#'"), Iz.EqualTo(" ( VNo Like '%' And  Dbo.removechar(VNo) Between 10 And 20 ) '02/01/2030'"))
+        Dim R2 As New MASTER_REPORT2
+        R2.Ttextname2.Text = "10to20" : R2.OptionDialog("textname2", "")
+        Assert.That(R2.OptionValue("#BillToBill#"), Iz.EqualTo(" ( VNo Like '%' And  Dbo.removechar(VNo) Between 10 And 20 ) "))
     End Sub
 
     <Test>
