@@ -261,12 +261,11 @@ Partial Public Class Pump_Management
             btmA = General_Class.SingleDecimal("Select Volume from Tank_Measurement Where dip='" & btm & "' and tankname='" & Replace(tankLabel, "'", "''") & "'")
             topA = General_Class.SingleDecimal("Select Volume from Tank_Measurement Where dip='" & top & "'  and tankname='" & Replace(tankLabel, "'", "''") & "'")
             Dim po As String
-            ' A whole-number dip has no decimal part, so Split throws here and po stays 0, leaving
-            ' the floor volume.
-            po = 0 : Try : po = uz.ToString.Split(".")(1) : Catch ex As Exception : End Try
-            ' Interpolates between the table volumes for the whole dips either side. The digits
-            ' after the decimal point are read as a number and scaled by 0.2. Example: dip 45.3,
-            ' volume 9000 at 45 and 9100 at 46, gives 9000 + 100 * 3 * 0.2 = 9060.
+            ' The dip's fraction in tenths; a whole-number dip gives 0, leaving the floor volume.
+            po = 0 : Try : po = (uz - btm) * 10 : Catch ex As Exception : End Try
+            ' Interpolates between the table volumes for the whole dips either side. The fraction
+            ' in tenths is scaled by 0.2. Example: dip 45.3, volume 9000 at 45 and 9100 at 46,
+            ' gives 9000 + 100 * 3 * 0.2 = 9060; dip 45.35 gives 9070.
             Dim xUz As Decimal = Convert.ToDouble(btmA) + (Decimal.Subtract(topA, btmA) * po * 0.2)
             TDgv.Rows(i).Cells(ClosingQuantity.Name).Value = Math.Round(xUz, 0)
             ' Variation is the measured dip quantity minus the book closing stock.

@@ -182,6 +182,8 @@ Public Class BunkTests
         P.TDgv.Rows(T).Cells("Receipt").Value = 300 : Raise(P.TDgv, "OnCellEndEdit", New DataGridViewCellEventArgs(P.TDgv.Columns("Receipt").Index, T))
         P.TDgv.Rows(T).Cells("ClosingDIP").Value = 50 : Raise(P.TDgv, "OnCellEndEdit", New DataGridViewCellEventArgs(P.TDgv.Columns("ClosingDIP").Index, T))
         Assert.That(P.TDgv.Rows(T).Cells("ClosingQuantity").Value, Iz.EqualTo(0), "no measurement at dip 50")
+        P.TDgv.Rows(T).Cells("ClosingDIP").Value = 40.35 : Raise(P.TDgv, "OnCellEndEdit", New DataGridViewCellEventArgs(P.TDgv.Columns("ClosingDIP").Index, T))
+        Assert.That(Val(P.TDgv.Rows(T).Cells("ClosingQuantity").Value), Iz.EqualTo(4070), "dip 40.35: 4000 + 100 * 3.5 * 0.2")
         P.TDgv.Rows(T).Cells("ClosingDIP").Value = 41 : Raise(P.TDgv, "OnCellEndEdit", New DataGridViewCellEventArgs(P.TDgv.Columns("ClosingDIP").Index, T))
         Dim Saved = Table("Select OpeningStock,Receipt,ClosingDIP,ClosingQty,ShiftID From Tank_Reading Where TankName=@T And Date=@D", "@T", Tank, "@D", D)
         Assert.That(Saved.Rows.Count, Iz.EqualTo(1))
