@@ -47,7 +47,7 @@ Partial Public Class MASTER_PURCHASE
                 AssignInfo(I)
                 Query = "INSERT INTO " & TABLE & "_Body (VNo,Product,SalesRate,MRPRate,Purchaserate,Gross,Quantity,Pricelist,UnitQty,Unit,Salesman,DiscountRate,DiscountAmount,Tax,TaxAmount,NetAmount,Inclrate,Company,Systemname,Username,Remarks1) VALUES ('" & TInvoice.Text & "','" & Val(PGrid.Rows(I).Cells("Product").Tag) & "','" & Val(PGrid.Rows(I).Cells(Purchaserate.Name).Value) & "','" & Val(PGrid.Rows(I).Cells("MRPRate").Value) & "' ,'" & 0 & "','" & Val(PGrid.Rows(I).Cells(Gross.Name).Value) & "','" & Val(PGrid.Rows(I).Cells("Quantity").Value) & "','STANDARD','0',NULL," & PGrid.Rows(I).Cells("Salesman").Tag & ",'0','0','" & PGrid.Rows(I).Cells("Tax").Tag & "','" & Val(PGrid.Rows(I).Cells("TaxAmount").Value) & "','" & PGrid.Rows(I).Cells("NetAmount").Value & "','" & Val(PGrid.Rows(I).Cells("inclrate").Value) & "','" & Val(MAINFORM.CompanyName.Tag) & "','" & Val(MAINFORM.Systemname.Caption) & "','" & Val(MAINFORM.Username.Tag) & "','0')"
                 If General_Class.Cmd_Execute(Query) = False Then
-                    Cash_Executed = General_Class.Cmd_Execute("Delete from " & TABLE & "_header where vno='" & TInvoice.Text & "'")
+                    If Action = "insert" Then Cash_Executed = General_Class.Cmd_Execute("Delete from " & TABLE & "_header where vno='" & TInvoice.Text & "'")
                     MsgBox(TInvoice.Text & " failed, please check the error") : Return False
                 End If
             Next

@@ -122,7 +122,7 @@ Partial Public Class MASTER_SALES
 
                 If Cmd_Execute(cmdstring) = False Then
 
-                    Success = Cmd_Execute("Delete from " & TABLE & "_header where vno='" & SqlText(TInvoice.Text) & "'")
+                    If Action = "insert" Then Success = Cmd_Execute("Delete from " & TABLE & "_header where vno='" & SqlText(TInvoice.Text) & "'")
                     MsgBox(TInvoice.Text & " failed, please check the error")
                     Return False
                 End If
