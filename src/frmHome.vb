@@ -48,7 +48,7 @@ Public Class frmHome
                                                       " Union All  " & _
                                                       " Select Max(date) as Date,(Select Phone1  from Master_Account Where ID=M.Account ) as Phone1,(Select Name from Master_Account Where ID=M.Account ) as Name,0 as Balance from Sales_Header M Where Account In (Select ID from Master_Account Where   AccountType In (3)) " & _
                                                       " Group By Account  )T " & _
-                                                      " group by Name,Phone1 Having SUM(Balance)>0 And Datediff(Day,Max(Date),'" & Format(Date.Today, "MM/dd/yyyy") & "')>=15 )K ")
+                                                      " group by Name,Phone1 Having SUM(Balance)>0 And Datediff(Day,Max(Date),'" & Format(Date.Today, "yyyyMMdd") & "')>=15 )K ")
     End Sub
 
     Private Sub TI_Receivable_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles TI_Receivable.ItemClick
@@ -120,13 +120,13 @@ Public Class frmHome
         ' Reuses the age-balance query from LoadInformation so the report matches the tile. VNo
         ' carries the days since the last date and NetAmount is fixed at 0 to fill the report's
         ' columns. The oldest balances come first.
-        FRM.Query = "Select  Name as CName,Phone1 as Contact,Datediff(Day,Max(Date),'" & Format(Date.Today, "MM/dd/yyyy") & "') as VNo ,0 as Netamount, Convert(Decimal(15,2),Sum(Balance)) as Balance from ( " & _
+        FRM.Query = "Select  Name as CName,Phone1 as Contact,Datediff(Day,Max(Date),'" & Format(Date.Today, "yyyyMMdd") & "') as VNo ,0 as Netamount, Convert(Decimal(15,2),Sum(Balance)) as Balance from ( " & _
                                                       " Select (Select Startdate from Master_Company Where ID=1) as Date,Phone1,Name,(Select SUM(IsNull(Debit,0)-ISNULL(Credit,0)) from S_Accountledger  Where M.ID=Account) as Balance " & _
                                                       " from Master_Account M Where AccountType In (3)  " & _
                                                       " Union All  " & _
                                                       " Select Max(date) as Date,(Select Phone1  from Master_Account Where ID=M.Account ) as Phone1,(Select Name from Master_Account Where ID=M.Account ) as Name,0 as Balance from Sales_Header M Where Account In (Select ID from Master_Account Where   AccountType In (3)) " & _
                                                       " Group By Account  )T " & _
-                                                      " group by Name,Phone1 Having SUM(Balance)>0 And Datediff(Day,Max(Date),'" & Format(Date.Today, "MM/dd/yyyy") & "')>=15 Order BY VNo Desc"
+                                                      " group by Name,Phone1 Having SUM(Balance)>0 And Datediff(Day,Max(Date),'" & Format(Date.Today, "yyyyMMdd") & "')>=15 Order BY VNo Desc"
         If FRM.ShowDialog = DialogResult.OK Then
 
         End If

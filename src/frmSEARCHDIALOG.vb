@@ -154,7 +154,7 @@ Public Class frmSEARCHDIALOG
         If Me.Tag = "DAYCASH" Then
             RetKey = " Top(50) ID,VNO,DATE ,BALANCE,TODAYCASH"
             tbl = " Daycash_clear "
-            WHERECONDITION = "(VNO Like '%#VALUES#%') AND (Convert(Varchar(20),Date,103) Like '%#VALUES#%')"
+            WHERECONDITION = "(VNO Like '%#VALUES#%') OR (Convert(Varchar(20),Date,103) Like '%#VALUES#%')"
         End If
         If Me.Tag = "INVOICE" Then
 

@@ -47,6 +47,7 @@ Public Class frmSET_GUI_BILL
             Next
 
         Catch Exception As Exception
+            MsgBox(Exception.Message, MsgBoxStyle.Critical, "Bill Layouts")
         End Try
     End Sub
 
