@@ -453,6 +453,14 @@ Public Class BillsTests
         Click(SC.LabelControl1)
         StringAssert.IsMatch(VNo & " +1234\.50", Printed(Before)(0))
         Assert.That(Dialogs.Seen.Where(Function(x) x.Contains("rror") Or x.Contains("rinter")), Iz.Empty)
+        ' a layout made with no kind: the list tells why it stops
+        Dim G = Gui()
+        Pick(G.TreeView) : NewBill(K & "G18E", "")
+        G.CMINewbill.PerformClick()
+        Main().BL_GUI_SETTINGS.PerformClick()
+        Click(SG.BTN_DEFAULT_BILL)
+        Assert.That(Dialogs.Seen, Has.Some.Contains("Bill Layouts"))
+        Exec("Delete From GUI_Page_Settings Where BillName=@N", "@N", K & "G18E")
     End Sub
 
     <Test>
